@@ -1,0 +1,52 @@
+Partial Class Client
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents spltClientHoriz As System.Windows.Forms.SplitContainer
+    Friend WithEvents CleanersmateDataSet As CleanersMate.cleanersmateDataSet
+    Friend WithEvents TblClientBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblClientTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblClientTableAdapter
+    Friend WithEvents TblClientBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TblClientBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CliClientIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliClientFirstNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliClientLastNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliAdd1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliAdd2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliAdd3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliTownTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliCountyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliPostCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliHomeTelTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliWorkTelTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliMobileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliEmailTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliCreated_dtDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CliNotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CliSourceIDComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents lblLine1 As System.Windows.Forms.Label
+    Friend WithEvents lblLine3 As System.Windows.Forms.Label
+    Friend WithEvents errProv As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tabClientExtras As System.Windows.Forms.TabControl
+    Friend WithEvents pgeInvoices As System.Windows.Forms.TabPage
+    Friend WithEvents pgeQuotes As System.Windows.Forms.TabPage
+    Friend WithEvents toolInvoices As System.Windows.Forms.ToolStrip
+    Friend WithEvents TblInvoiceTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblInvoiceTableAdapter
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopyToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TblInvoiceBindingSource As System.Windows.Forms.BindingSource
+End Class

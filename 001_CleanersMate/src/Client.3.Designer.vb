@@ -1,0 +1,55 @@
+Partial Class Client
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnClientEmail As System.Windows.Forms.Button
+    Friend WithEvents CliTitleIDComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlTitleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlTitleTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plTitleTableAdapter
+    Friend WithEvents PlClientTypeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlClientTypeTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plClientTypeTableAdapter
+    Friend WithEvents PlSourceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlSourceTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plSourceTableAdapter
+    Friend WithEvents lnkViewMap As System.Windows.Forms.LinkLabel
+    Friend WithEvents pnlButtons As System.Windows.Forms.Panel
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PlPaymentTermsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlPaymentTermsTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plPaymentTermsTableAdapter
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Public WithEvents TblInvoiceDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CliClientRefTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvoiceTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents strpClient As System.Windows.Forms.ToolStrip
+    Friend WithEvents strpbtnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents strpbtnNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents strpbtnEmail As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents strpbtnInvoice As System.Windows.Forms.ToolStripButton
+    Friend WithEvents sepInvoices As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents strpbtnQuotes As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CliClientTypeIdComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents sepQuoteMaster As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents strpbtnLetters As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pgeMarketing As System.Windows.Forms.TabPage
+    Friend WithEvents TblInvoiceDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblInvoiceDetailsTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblInvoiceDetailsTableAdapter
+    Friend WithEvents TblQuoteTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblInvoiceTableAdapter
+    Friend WithEvents TblQuoteBindingSource As System.Windows.Forms.BindingSource
+    Public WithEvents TblQuoteDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents toolQuotes As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents NewQToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenQToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintQToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopyQToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EmailToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents QryInvoiceReportTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plSourceTableAdapter
+    Friend WithEvents QryInvoiceReportTableAdapter1 As CleanersMate.cleanersmateDataSetTableAdapters.qryInvoiceReportTableAdapter
+    Friend WithEvents QryInvoiceReportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents imgWaitAnim As PictureBox
+    Friend WithEvents lblWait As Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class Invoice
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CleanersmateDataSet As CleanersMate.cleanersmateDataSet
+    Friend WithEvents TblInvoiceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblInvoiceTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblInvoiceTableAdapter
+    Friend WithEvents TblInvoiceDetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblInvoiceDetailsTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblInvoiceDetailsTableAdapter
+    Friend WithEvents TblClientTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.tblClientTableAdapter
+    Friend WithEvents PlPaymentTermsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlPaymentTermsTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plPaymentTermsTableAdapter
+    Friend WithEvents pnlButtons As System.Windows.Forms.Panel
+    Friend WithEvents pnlInvoice As System.Windows.Forms.Panel
+    Friend WithEvents invInvoiceCreated_dtNullDateTimePicker As ProjectMentor.Windows.Controls.NullDateTimePicker
+    Friend WithEvents InvInvoiceSent_dtNullDateTimePicker As ProjectMentor.Windows.Controls.NullDateTimePicker
+    Friend WithEvents InvInvoiceTypeIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceTermsIDComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents InvClientIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents grpInvoiceClient As System.Windows.Forms.GroupBox
+    Friend WithEvents rtxtClient As System.Windows.Forms.RichTextBox
+    Friend WithEvents InvInvoiceIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceOurRefTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceTheirRefTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceCommentsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceNotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceDeliveryChargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TblInvoiceBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TblInvoiceBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pnlInvoiceDetails As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents stpbtnPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Public WithEvents TblInvoiceDetailsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents InvInvoiceTotalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents InvInvoiceSubTotalTextBox As System.Windows.Forms.TextBox
+End Class

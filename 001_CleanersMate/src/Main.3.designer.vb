@@ -1,0 +1,62 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlTabReports As System.Windows.Forms.Panel
+    Friend WithEvents pnlReportsBottom As System.Windows.Forms.Panel
+    Friend WithEvents pnlReportsTop As System.Windows.Forms.Panel
+    Friend WithEvents pnlReportsTopCorners As CustomPanel
+    Friend WithEvents stpTabSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stpTabClients As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stpTabInvoices As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stpTabQuotes As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stpTabMerge As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stpTabReports As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents imgLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents txtMergePostCode As System.Windows.Forms.TextBox
+    Friend WithEvents lblMergeSelection As System.Windows.Forms.Label
+    Friend WithEvents PlTotalAmtBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlTotalAmtTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plTotalAmtTableAdapter
+    Friend WithEvents cboMergeTotalAmt As System.Windows.Forms.ComboBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents imgMergeServiceClear As System.Windows.Forms.PictureBox
+    Friend WithEvents imgMergeSpendClear As System.Windows.Forms.PictureBox
+    Friend WithEvents imgMergeSourceClear As System.Windows.Forms.PictureBox
+    Friend WithEvents btnMergeGet As System.Windows.Forms.Button
+    Friend WithEvents dgvMergeResults As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pnlMergeBottomButtons As System.Windows.Forms.Panel
+    Friend WithEvents btnMergeDoc As System.Windows.Forms.Button
+    Friend WithEvents CustomPanel4 As CustomPanel
+    Friend WithEvents lblMerge As System.Windows.Forms.Label
+    Friend WithEvents lblMergeResults As System.Windows.Forms.Label
+    Friend WithEvents imgMergePostCodeClear As System.Windows.Forms.PictureBox
+    Friend WithEvents opnFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents sveFile As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents imgSearchlogo As System.Windows.Forms.PictureBox
+    Friend WithEvents chkMergeEmail As System.Windows.Forms.CheckBox
+    Friend WithEvents cboMergeMonth As System.Windows.Forms.ComboBox
+    Friend WithEvents PlInvoiceSourceBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlInvoiceSourceTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plInvoiceSourceTableAdapter
+    Friend WithEvents cboMergeSource As System.Windows.Forms.ComboBox
+    Friend WithEvents cboMergeYear As System.Windows.Forms.ComboBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cboRepYear As System.Windows.Forms.ComboBox
+    Friend WithEvents cboRepMonth As System.Windows.Forms.ComboBox
+    Friend WithEvents lnkDevelopedTorreRex As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblDeveloped2 As System.Windows.Forms.Label
+    Friend WithEvents lblDeveloped As System.Windows.Forms.Label
+    Friend WithEvents dtRepMoreThan As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtRepLessThan As System.Windows.Forms.DateTimePicker
+    Friend WithEvents grpRepType As System.Windows.Forms.GroupBox
+    Friend WithEvents rdoRepService As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRepInvSource As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRepClientType As System.Windows.Forms.RadioButton
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents btnReports As System.Windows.Forms.Button
+    Friend WithEvents zGraph As ZedGraph.ZedGraphControl
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rdoRepNone As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRepBetween As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRepLess As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRepGreater As System.Windows.Forms.RadioButton
+    Friend WithEvents PlPaymentTermsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlPaymentTermsTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plPaymentTermsTableAdapter
+    Friend WithEvents PlResourcesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PlResourcesTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.plResourcesTableAdapter
+    Friend WithEvents pnlEmployees As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ResourcesPopupCheckedListBoxControl1 As DevExpress.XtraScheduler.UI.ResourcesPopupCheckedListBoxControl
+    Friend WithEvents chkEmployees As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents stpTabSales As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pgeSales As System.Windows.Forms.TabPage
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CustomPanel5 As CleanersMate.CustomPanel
+    Friend WithEvents grpSalesDates As System.Windows.Forms.GroupBox
+    Friend WithEvents rdoSalesNone As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoSalesBetween As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoSalesLess As System.Windows.Forms.RadioButton
+    Friend WithEvents btnSales As System.Windows.Forms.Button
+    Friend WithEvents rdoSalesGreater As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cboSalesMonth As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSalesYear As System.Windows.Forms.ComboBox
+    Friend WithEvents imgSalesMonthClear As System.Windows.Forms.PictureBox
+    Friend WithEvents dtSalesMoreThan As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtSalesLessThan As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents dgvSaleResults As System.Windows.Forms.DataGridView
+    Friend WithEvents btnCalEditResources As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grpSalesCSV As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents btnSalesSaveCSV As System.Windows.Forms.Button
+    Friend WithEvents lblSalesWait As System.Windows.Forms.Label
+    Friend WithEvents grpSalesEmail As System.Windows.Forms.GroupBox
+    Friend WithEvents txtSalesEmailSubject As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalesEmail As System.Windows.Forms.TextBox
+    Friend WithEvents btnSalesEmail As System.Windows.Forms.Button
+    Friend WithEvents imgSalesHelp As System.Windows.Forms.PictureBox
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents rdoRepInvoiceTotalPaid As System.Windows.Forms.RadioButton
+    Friend WithEvents chkMergeMobile As System.Windows.Forms.CheckBox
+    Friend WithEvents QryMainInvoiceListTableAdapter As CleanersMate.cleanersmateDataSetTableAdapters.qryMainInvoiceListTableAdapter
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents invInvoiceID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents invServicesSummary As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents invInvoiceTermsID As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cliHomeTel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cliWorkTel As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cliMobile As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents colOpen As System.Windows.Forms.DataGridViewImageColumn
+
+End Class

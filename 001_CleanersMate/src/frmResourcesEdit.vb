@@ -1,0 +1,50 @@
+Public Class frmResourcesEdit
+
+    Private Sub PlResourcesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlResourcesBindingNavigatorSaveItem.Click, btnSave.Click
+        Me.Validate()
+        Me.PlResourcesBindingSource.EndEdit()
+        Me.PlResourcesTableAdapter.Update(Me.CleanersmateDataSet.plResources)
+        ' The toolbar save keeps the form open; only the Save button closes it.
+        If sender.name = "btnSave" Then
+            Me.DialogResult = DialogResult.OK
+            Me.Hide()
+        End If
+    End Sub
+
+    Private Sub frmResources_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
+        If Me.PlResourcesBindingSource.Count = 0 Then
+            Me.PlResourcesBindingSource.AddNew()
+        End If
+        Update_Colour()
+    End Sub
+
+    ''' <summary>
+    ''' The picker is not data-bound; its colour is saved only as an OLE integer in the bound text
+    ''' box, e.g. pure red gives 255.
+    ''' </summary>
+    Private Sub resColourEdit_ColorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles resColourEdit.ColorChanged
+        Dim tempColor As Color = resColourEdit.EditValue
+        Dim tempOle As Integer = ColorTranslator.ToOle(tempColor)
+        ResColourTextBox.Text = tempOle
+    End Sub
+
+    Private Sub PlResourcesBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlResourcesBindingSource.CurrentChanged
+        Update_Colour()
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Hide()
+    End Sub
+
+    Sub Update_Colour()
+        Try
+            ' Empty or non-numeric text, as on a new row, throws here and only clears the picker.
+            Dim tempOle As Integer = CInt(ResColourTextBox.Text)
+            resColourEdit.EditValue = ColorTranslator.FromOle(tempOle)
+        Catch eX As Exception
+            resColourEdit.DeselectAll()
+        End Try
+    End Sub
+
+End Class
