@@ -13,12 +13,12 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Main
+            Me.MainForm = Global.CleanersMate.Main
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateSplashScreen()
-            Me.SplashScreen = Global.frmSplash
+            Me.SplashScreen = Global.CleanersMate.frmSplash
         End Sub
     End Class
 End Namespace
