@@ -4,7 +4,7 @@ Imports System.Configuration
 Imports System.ComponentModel
 Imports System.IO
 Imports DevExpress.XtraGrid.Views.Layout
-Imports TaldaLix.AuthenticatedLicensing
+Imports IxroNex.Licensing
 
 
 #End Region

@@ -730,7 +730,7 @@ L0:
 
     Public Function Is_Licensed() As Boolean
 
-        Dim currentLicense As CleanersMate.AuthenticatedLicense
+        Dim currentLicense As IxroNex.Licensing.AuthenticatedLicense
         currentLicense = My.Application.License
         If currentLicense Is Nothing Then
             Is_Licensed = False
@@ -744,7 +744,7 @@ L0:
     ''' Assumes a license is present; call only after Is_Licensed returns True.
     ''' </summary>
     Public Function Get_Key() As String
-        Dim currentLicense As CleanersMate.AuthenticatedLicense
+        Dim currentLicense As IxroNex.Licensing.AuthenticatedLicense
         currentLicense = My.Application.License
         Get_Key = currentLicense.LicenseKey
     End Function
