@@ -414,6 +414,92 @@ Partial Public Class cleanersmateDataSet
         Return type
     End Function
     
+    Public Delegate Sub plClientTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As plClientTypeRowChangeEvent)
+    
+    Public Delegate Sub plPaymentTermsRowChangeEventHandler(ByVal sender As Object, ByVal e As plPaymentTermsRowChangeEvent)
+    
+    Public Delegate Sub plServiceRowChangeEventHandler(ByVal sender As Object, ByVal e As plServiceRowChangeEvent)
+    
+    Public Delegate Sub plSourceRowChangeEventHandler(ByVal sender As Object, ByVal e As plSourceRowChangeEvent)
+    
+    Public Delegate Sub plTitleRowChangeEventHandler(ByVal sender As Object, ByVal e As plTitleRowChangeEvent)
+    
+    Public Delegate Sub tblClientRowChangeEventHandler(ByVal sender As Object, ByVal e As tblClientRowChangeEvent)
+    
+    Public Delegate Sub tblInvoiceRowChangeEventHandler(ByVal sender As Object, ByVal e As tblInvoiceRowChangeEvent)
+    
+    Public Delegate Sub tblInvoiceDetailsRowChangeEventHandler(ByVal sender As Object, ByVal e As tblInvoiceDetailsRowChangeEvent)
+    
+    Public Delegate Sub plInvoiceTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As plInvoiceTypeRowChangeEvent)
+    
+    Public Delegate Sub qrySearchResultsRowChangeEventHandler(ByVal sender As Object, ByVal e As qrySearchResultsRowChangeEvent)
+    
+    Public Delegate Sub qryInvoiceReportRowChangeEventHandler(ByVal sender As Object, ByVal e As qryInvoiceReportRowChangeEvent)
+    
+    Public Delegate Sub tblSettingsRowChangeEventHandler(ByVal sender As Object, ByVal e As tblSettingsRowChangeEvent)
+    
+    Public Delegate Sub qryClientLetterRowChangeEventHandler(ByVal sender As Object, ByVal e As qryClientLetterRowChangeEvent)
+    
+    Public Delegate Sub tblUsersRowChangeEventHandler(ByVal sender As Object, ByVal e As tblUsersRowChangeEvent)
+    
+    Public Delegate Sub plUserRoleRowChangeEventHandler(ByVal sender As Object, ByVal e As plUserRoleRowChangeEvent)
+    
+    Public Delegate Sub plTotalAmtRowChangeEventHandler(ByVal sender As Object, ByVal e As plTotalAmtRowChangeEvent)
+    
+    Public Delegate Sub tblPickListEditorRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPickListEditorRowChangeEvent)
+    
+    Public Delegate Sub qryLastInvoiceDateRowChangeEventHandler(ByVal sender As Object, ByVal e As qryLastInvoiceDateRowChangeEvent)
+    
+    Public Delegate Sub qryClientServicesRowChangeEventHandler(ByVal sender As Object, ByVal e As qryClientServicesRowChangeEvent)
+    
+    Public Delegate Sub qryClientMailMergeRowChangeEventHandler(ByVal sender As Object, ByVal e As qryClientMailMergeRowChangeEvent)
+    
+    Public Delegate Sub tblMarketingRowChangeEventHandler(ByVal sender As Object, ByVal e As tblMarketingRowChangeEvent)
+    
+    Public Delegate Sub lnkClientMarketingRowChangeEventHandler(ByVal sender As Object, ByVal e As lnkClientMarketingRowChangeEvent)
+    
+    Public Delegate Sub tblEmailRowChangeEventHandler(ByVal sender As Object, ByVal e As tblEmailRowChangeEvent)
+    
+    Public Delegate Sub plMarketingTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As plMarketingTypeRowChangeEvent)
+    
+    Public Delegate Sub plInvoiceSourceRowChangeEventHandler(ByVal sender As Object, ByVal e As plInvoiceSourceRowChangeEvent)
+    
+    Public Delegate Sub qryInvoiceSourcesRowChangeEventHandler(ByVal sender As Object, ByVal e As qryInvoiceSourcesRowChangeEvent)
+    
+    Public Delegate Sub qryMarketingSummaryRowChangeEventHandler(ByVal sender As Object, ByVal e As qryMarketingSummaryRowChangeEvent)
+    
+    Public Delegate Sub repInvoiceTotalsRowChangeEventHandler(ByVal sender As Object, ByVal e As repInvoiceTotalsRowChangeEvent)
+    
+    Public Delegate Sub tblFranchiseRowChangeEventHandler(ByVal sender As Object, ByVal e As tblFranchiseRowChangeEvent)
+    
+    Public Delegate Sub tblAppointmentRowChangeEventHandler(ByVal sender As Object, ByVal e As tblAppointmentRowChangeEvent)
+    
+    Public Delegate Sub plResourcesRowChangeEventHandler(ByVal sender As Object, ByVal e As plResourcesRowChangeEvent)
+    
+    Public Delegate Sub tblPackageRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPackageRowChangeEvent)
+    
+    Public Delegate Sub tblPackageItemRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPackageItemRowChangeEvent)
+    
+    Public Delegate Sub tblQuoteRowChangeEventHandler(ByVal sender As Object, ByVal e As tblQuoteRowChangeEvent)
+    
+    Public Delegate Sub tblQuoteItemRowChangeEventHandler(ByVal sender As Object, ByVal e As tblQuoteItemRowChangeEvent)
+    
+    Public Delegate Sub splPackageFeaturesRowChangeEventHandler(ByVal sender As Object, ByVal e As splPackageFeaturesRowChangeEvent)
+    
+    Public Delegate Sub tblPackageLocationRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPackageLocationRowChangeEvent)
+    
+    Public Delegate Sub tblPackageTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As tblPackageTypeRowChangeEvent)
+    
+    Public Delegate Sub tblMaintenanceRowChangeEventHandler(ByVal sender As Object, ByVal e As tblMaintenanceRowChangeEvent)
+    
+    Public Delegate Sub tblMaintenanceItemRowChangeEventHandler(ByVal sender As Object, ByVal e As tblMaintenanceItemRowChangeEvent)
+    
+    Public Delegate Sub tblBulkDiscountRowChangeEventHandler(ByVal sender As Object, ByVal e As tblBulkDiscountRowChangeEvent)
+    
+    Public Delegate Sub qryMainInvoiceListRowChangeEventHandler(ByVal sender As Object, ByVal e As qryMainInvoiceListRowChangeEvent)
+    
+    Public Delegate Sub plSubtractionReasonRowChangeEventHandler(ByVal sender As Object, ByVal e As plSubtractionReasonRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
