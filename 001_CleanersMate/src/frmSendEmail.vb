@@ -90,8 +90,8 @@ Public Class frmSendEmail
         Dim DTATemplate As New DataTable
         Dim OleDAT As OleDb.OleDbDataAdapter
 
-        Dim sbText As Text.StringBuilder
-        Dim sbBody As Text.StringBuilder
+        Dim sbText As System.Text.StringBuilder
+        Dim sbBody As System.Text.StringBuilder
 
         Dim sSMTP As String
 
@@ -142,8 +142,8 @@ Public Class frmSendEmail
 
 
             ' 250 is only the starting capacity; longer templates grow the builder.
-            sbText = New Text.StringBuilder(EmlSubject, 250)
-            sbBody = New Text.StringBuilder(EmlBody, 250)
+            sbText = New System.Text.StringBuilder(EmlSubject, 250)
+            sbBody = New System.Text.StringBuilder(EmlBody, 250)
 
             Try
 

@@ -21,6 +21,20 @@ Public Class frmSendSMS
     Dim intResult As Integer   'store result of Balance query 
     Private waitSize As Size
 
+    ''' <summary>
+    ''' A receipt (SMSType 1) goes to MobileNumber, shown as ClientName; bulk (2) goes to the Mobile
+    ''' column of DT's client rows, which also get the marketing links.
+    ''' </summary>
+    Public Sub New(ByVal MobileNumber As String, ByVal ClientName As String, ByVal SMSType As Integer, ByVal DT As DataTable)
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        passMobileNumber = MobileNumber
+        passClientName = ClientName
+        passType = SMSType
+        passDT = DT
+    End Sub
+
     Private Sub txtMessage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMessage.TextChanged
         'show number of characters so far
         lblChars.Text = "You have used " & txtMessage.TextLength & " characters."
