@@ -4,9 +4,6 @@
 ' test has unlocked it through UnlockForTests.
 Imports System.Net
 Imports System.Net.Mail
-Imports System.Runtime.CompilerServices
-
-<Assembly: InternalsVisibleTo("CleanersMate.Tests")>
 
 Namespace Chilkat
 
