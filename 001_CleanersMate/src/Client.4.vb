@@ -184,7 +184,6 @@ Partial Public Class Client
         End Try
     End Function
 
-    Public Delegate Sub Show_WaitDelegate(ByVal blnShow As Boolean, ByVal strWait As String)
     ''' <summary>
     ''' Shows or hides the wait label and animation, and disables the four email buttons while shown
     ''' so no second email starts. Calls from other threads are sent to the UI thread with Invoke,
