@@ -459,6 +459,7 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Protected Friend Overrides Sub PrintBricks(ByVal graph As IBrickGraphics, ByVal bounds As RectangleF)
+            If BackColor.A > 0 OrElse Borders <> BorderSide.None Then graph.DrawBrick(New VisualBrick With {.Style = CreateStyle()}, bounds)
             Dim x As Single = bounds.X
             For Each cell As XRTableCell In PrintedCells()
                 If cell.OnBeforePrint() Then cell.PrintBricks(graph, New RectangleF(x, bounds.Y, cell.WidthF, bounds.Height))
@@ -480,13 +481,14 @@ Namespace DevExpress.XtraReports.UI
     ''' <summary>Rows of cells, one below the other.</summary>
     Public Class XRTable
         Inherits XRControl
+        Implements ISupportInitialize
 
         Public ReadOnly Property Rows As New XRTableRowCollection
 
-        Public Sub BeginInit()
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit()
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
         Private Function PrintedRows() As List(Of XRTableRow)
@@ -668,18 +670,20 @@ Namespace DevExpress.XtraReports.UI
                 If control.OnBeforePrint() Then printed.Add(control)
             Next
             printed.Sort(Function(a, b) a.TopF.CompareTo(b.TopF))
-            ' Each control moves by the largest change of the controls that end above it and overlap it sideways.
+            ' Each control moves with the controls just above it (above it, beside it sideways, with no
+            ' control between them): by the largest move plus growth (or shrinking) among them.
             Dim heights As New Dictionary(Of XRControl, Single)
             Dim shifts As New Dictionary(Of XRControl, Single)
             Dim bottom As Single = 0
             Dim lastBottom As Single = 0
             For Each control As XRControl In printed
-                Dim shift As Single = 0
+                Dim shift As Single = Single.MinValue
                 For Each above As XRControl In heights.Keys
-                    If above.TopF + above.HeightF <= control.TopF AndAlso above.LeftF < control.LeftF + control.WidthF AndAlso control.LeftF < above.LeftF + above.WidthF Then
+                    If IsAbove(above, control) AndAlso Not heights.Keys.Any(Function(between) IsAbove(above, between) AndAlso IsAbove(between, control) AndAlso Overlaps(between, above)) Then
                         shift = Math.Max(shift, shifts(above) + heights(above) - above.HeightF)
                     End If
                 Next
+                If shift = Single.MinValue Then shift = 0
                 heights(control) = control.MeasureHeight(control.WidthF)
                 shifts(control) = shift
                 bottom = Math.Max(bottom, control.TopF + shift + heights(control))
@@ -699,6 +703,18 @@ Namespace DevExpress.XtraReports.UI
             Return content
         End Function
     End Class
+
+    Friend Module BandLayout
+        ''' <summary>Whether two controls share some of their width.</summary>
+        Friend Function Overlaps(ByVal a As XRControl, ByVal b As XRControl) As Boolean
+            Return a.LeftF < b.LeftF + b.WidthF AndAlso b.LeftF < a.LeftF + a.WidthF
+        End Function
+
+        ''' <summary>Whether a ends above where b starts and shares some of its width.</summary>
+        Friend Function IsAbove(ByVal a As XRControl, ByVal b As XRControl) As Boolean
+            Return a IsNot b AndAlso a.TopF + a.HeightF <= b.TopF AndAlso Overlaps(a, b)
+        End Function
+    End Module
 
     ''' <summary>A band laid out for one row.</summary>
     Public Class BandContent
