@@ -29,8 +29,11 @@ Namespace DevExpress.XtraEditors.Repository
         ''' <summary>Raised when a setting that the editor shows (items, data source, caption) changes.</summary>
         Public Event PropertiesChanged As EventHandler
 
+        ''' <summary>Set while a grid gives its in-place editor the cell's value, which is no change by the user.</summary>
+        Friend EditValueChangedLocked As Boolean
+
         Friend Sub RaiseEditValueChanged(ByVal editor As Object, ByVal e As EventArgs)
-            RaiseEvent EditValueChanged(editor, e)
+            If Not EditValueChangedLocked Then RaiseEvent EditValueChanged(editor, e)
         End Sub
 
         Protected Sub OnPropertiesChanged()

@@ -175,7 +175,9 @@ Namespace DevExpress.XtraEditors
         Public Property EditValue As Object
             Get
                 If SelectedIndex < 0 Then Return Nothing
-                Return If(ValueMember <> "", SelectedValue, SelectedItem)
+                ' Read from the selected item: on Mono, SelectedValue still holds the old value while
+                ' SelectedIndexChanged runs.
+                Return If(ValueMember <> "", FilterItemOnProperty(SelectedItem, ValueMember), SelectedItem)
             End Get
             Set(ByVal value As Object)
                 If value Is Nothing OrElse IsDBNull(value) Then

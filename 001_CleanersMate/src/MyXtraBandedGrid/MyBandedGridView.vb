@@ -13,6 +13,25 @@ Imports DevExpress.XtraPrinting
 
 Namespace MyXtraBandedGrid
 ''' <summary>
+''' The banded view of the quote lines. It prints through MyXtraBandedGridViewPrintInfo, which
+''' adds the bulk discount labels to the printed footer.
+''' </summary>
+Public Class MyBandedGridView
+    Inherits BandedGridView
+
+    Public Sub New()
+    End Sub
+
+    Public Sub New(ByVal ownerGrid As GridControl)
+        MyBase.New(ownerGrid)
+    End Sub
+
+    Protected Overrides Function CreatePrintInfoInstance(ByVal args As PrintInfoArgs) As BaseViewPrintInfo
+        Return New MyXtraBandedGridViewPrintInfo(args)
+    End Function
+End Class
+
+''' <summary>
 ''' Registers the view under the name MyBandedGridView so that a grid creates MyBandedGridView with
 ''' the standard banded view info.
 ''' </summary>
