@@ -57,10 +57,74 @@ Namespace DevExpress.XtraScheduler
         Public AllDayArea As Boolean
     End Class
 
+    ''' <summary>The parts of a view that a painter draws.</summary>
+    <Flags()>
+    Friend Enum ViewParts
+        ResourceHeaders = 1
+        DateHeaders = 2
+        Ruler = 4
+        Cells = 8
+        All = 15
+    End Enum
+
+    ''' <summary>What a view is drawn on: the screen, or the bricks of a report.</summary>
+    Friend MustInherit Class ViewCanvas
+        Public MustOverride Sub FillRect(ByVal colour As Color, ByVal rect As Rectangle)
+        Public MustOverride Sub DrawRect(ByVal colour As Color, ByVal width As Single, ByVal rect As Rectangle)
+        Public MustOverride Sub DrawLine(ByVal colour As Color, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        ''' <summary>Black text in the box, centred or from its top left, wrapped when asked; what does not fit is left out.</summary>
+        Public MustOverride Sub DrawText(ByVal text As String, ByVal font As Font, ByVal rect As Rectangle, ByVal centred As Boolean, ByVal wrap As Boolean)
+        Public MustOverride Function LineHeight(ByVal font As Font) As Integer
+    End Class
+
+    Friend Class GraphicsViewCanvas
+        Inherits ViewCanvas
+
+        Private ReadOnly _graphics As Graphics
+
+        Public Sub New(ByVal graphics As Graphics)
+            _graphics = graphics
+        End Sub
+
+        Public Overrides Sub FillRect(ByVal colour As Color, ByVal rect As Rectangle)
+            Using brush As New SolidBrush(colour)
+                _graphics.FillRectangle(brush, rect)
+            End Using
+        End Sub
+
+        Public Overrides Sub DrawRect(ByVal colour As Color, ByVal width As Single, ByVal rect As Rectangle)
+            Using pen As New Pen(colour, width)
+                _graphics.DrawRectangle(pen, rect)
+            End Using
+        End Sub
+
+        Public Overrides Sub DrawLine(ByVal colour As Color, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+            Using pen As New Pen(colour)
+                _graphics.DrawLine(pen, x1, y1, x2, y2)
+            End Using
+        End Sub
+
+        Public Overrides Sub DrawText(ByVal text As String, ByVal font As Font, ByVal rect As Rectangle, ByVal centred As Boolean, ByVal wrap As Boolean)
+            Using format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter}
+                If centred Then
+                    format.Alignment = StringAlignment.Center
+                    format.LineAlignment = StringAlignment.Center
+                End If
+                If Not wrap Then format.FormatFlags = StringFormatFlags.NoWrap
+                _graphics.DrawString(text, font, Brushes.Black, rect, format)
+            End Using
+        End Sub
+
+        Public Overrides Function LineHeight(ByVal font As Font) As Integer
+            Return font.Height
+        End Function
+    End Class
+
     ''' <summary>
-    ''' Lays out and draws the appointments of some days: as columns of time slots (the day views) or
-    ''' as day boxes seven to a row (week and month prints, the month view). Grouped by resource, the
-    ''' columns repeat for each resource, and the box rows split into a row for each resource.
+    ''' Lays out and draws the appointments of some days: as columns of time slots under a time ruler
+    ''' (the day views), or as day boxes seven to a row (the month view, week and month prints). Grouped
+    ''' by resource, the columns repeat for each resource under its header. Parts says which of the
+    ''' headers, the ruler and the cells are drawn, so that each report control draws its own.
     ''' </summary>
     Friend Class ViewPainter
         Public Storage As SchedulerStorage
@@ -72,6 +136,9 @@ Namespace DevExpress.XtraScheduler
         ''' <summary>In a month, the month whose days are not greyed.</summary>
         Public Month As Integer
         Public Font As Font = SystemFonts.DefaultFont
+        Public Parts As ViewParts = ViewParts.All
+        ''' <summary>The colour a label or header colour is drawn in (a print may turn it grey or white).</summary>
+        Public Colouring As Func(Of Color, Color) = Function(c) c
         Public Selected As Appointment
         Public SelectedCell As ViewCell
 
@@ -81,17 +148,23 @@ Namespace DevExpress.XtraScheduler
         Private Const RULER As Integer = 50
         Private Const HEADER As Integer = 20
 
+        ' The layout of the drawing under way.
+        Private _canvas As ViewCanvas
+        Private _groups As List(Of Resource)
+        Private _dayColumns As Integer
+        Private _left As Integer
+        Private _top As Integer
+        Private _columnWidth As Single
+
         Private ReadOnly Property Grouped As Boolean
             Get
                 Return Resources IsNot Nothing AndAlso Resources.Count > 0
             End Get
         End Property
 
-        Private ReadOnly Property Groups As List(Of Resource)
-            Get
-                Return If(Grouped, Resources, New List(Of Resource) From {Nothing})
-            End Get
-        End Property
+        Private Function Has(ByVal part As ViewParts) As Boolean
+            Return (Parts And part) = part
+        End Function
 
         Private Function AppointmentsOf(ByVal interval As TimeInterval, ByVal res As Resource) As List(Of Appointment)
             If Storage Is Nothing Then Return New List(Of Appointment)
@@ -102,90 +175,104 @@ Namespace DevExpress.XtraScheduler
             Return apt.AllDay OrElse apt.Duration >= TimeSpan.FromDays(1)
         End Function
 
-        ''' <summary>The first of the days, and the day after the last.</summary>
-        Public ReadOnly Property Interval As TimeInterval
-            Get
-                If Days.Count = 0 Then Return TimeInterval.Empty
-                Return New TimeInterval(Days(0), Days(Days.Count - 1).AddDays(1))
-            End Get
-        End Property
+        Private Function ColumnLeft(ByVal column As Integer) As Integer
+            Return _left + CInt(column * _columnWidth)
+        End Function
 
-        Public Sub Draw(ByVal g As Graphics, ByVal bounds As Rectangle)
+        Public Sub Draw(ByVal canvas As ViewCanvas, ByVal bounds As Rectangle)
             Cells.Clear()
             Shapes.Clear()
-            g.FillRectangle(Brushes.White, bounds)
-            If Days.Count = 0 OrElse bounds.Width < 2 * RULER OrElse bounds.Height < 3 * HEADER Then Return
-            If Boxes Then DrawBoxes(g, bounds) Else DrawColumns(g, bounds)
+            _canvas = canvas
+            canvas.FillRect(Color.White, bounds)
+            If Days.Count = 0 OrElse bounds.Width < 10 OrElse bounds.Height < 10 Then Return
+            _groups = If(Grouped, Resources, New List(Of Resource) From {Nothing})
+            _dayColumns = If(Boxes, Math.Min(7, Days.Count), Days.Count)
+            Dim rulerWidth As Integer = If(Boxes OrElse Not Has(ViewParts.Ruler), 0, If(Parts = ViewParts.Ruler, bounds.Width, RULER))
+            Dim resourceHeader As Integer = If(Grouped AndAlso Has(ViewParts.ResourceHeaders), If(Parts = ViewParts.ResourceHeaders, bounds.Height, HEADER), 0)
+            Dim dateHeader As Integer = If(Has(ViewParts.DateHeaders), If(Parts = ViewParts.DateHeaders, bounds.Height, HEADER), 0)
+            _left = bounds.Left + rulerWidth
+            _top = bounds.Top + resourceHeader + dateHeader
+            _columnWidth = CSng(bounds.Right - _left) / (_groups.Count * _dayColumns)
+
+            For g As Integer = 0 To _groups.Count - 1
+                If resourceHeader > 0 Then
+                    Dim groupLeft As Integer = ColumnLeft(g * _dayColumns)
+                    DrawHeader(_groups(g).Caption, New Rectangle(groupLeft, bounds.Top, ColumnLeft((g + 1) * _dayColumns) - groupLeft, resourceHeader), _groups(g).Color)
+                End If
+                For d As Integer = 0 To _dayColumns - 1
+                    If dateHeader = 0 Then Exit For
+                    Dim c As Integer = g * _dayColumns + d
+                    Dim width As Integer = ColumnLeft(c + 1) - ColumnLeft(c)
+                    Dim caption As String = If(Boxes, Days(d).ToString(If(width > 80, "dddd", "ddd")), DayCaption(Days(d), width))
+                    DrawHeader(caption, New Rectangle(ColumnLeft(c), bounds.Top + resourceHeader, width, dateHeader), Color.Empty)
+                Next
+            Next
+            If Not Has(ViewParts.Cells) AndAlso Not Has(ViewParts.Ruler) Then Return
+            If Boxes Then DrawBoxes(bounds) Else DrawColumns(bounds, rulerWidth)
+            canvas.DrawRect(Color.Gray, 1, bounds)
         End Sub
 
 #Region "Columns of time slots"
-        Private Sub DrawColumns(ByVal g As Graphics, ByVal bounds As Rectangle)
-            Dim groupList As List(Of Resource) = Groups
-            Dim columnCount As Integer = groupList.Count * Days.Count
-            Dim columnWidth As Single = CSng(bounds.Width - RULER) / columnCount
-            Dim lineHeight As Integer = Font.Height + 4
-            Dim top As Integer = bounds.Top + If(Grouped, HEADER, 0) + HEADER
+        Private Sub DrawColumns(ByVal bounds As Rectangle, ByVal rulerWidth As Integer)
+            Dim columnCount As Integer = _groups.Count * _dayColumns
+            Dim lineHeight As Integer = _canvas.LineHeight(Font) + 4
 
             ' The all-day strip holds the appointments of a day or more, one line each.
-            Dim allDay As New Dictionary(Of Integer, List(Of Appointment))
+            Dim allDay As New List(Of List(Of Appointment))
             Dim allDayLines As Integer = 1
             For c As Integer = 0 To columnCount - 1
-                Dim dayInterval As New TimeInterval(Days(c Mod Days.Count), Days(c Mod Days.Count).AddDays(1))
-                allDay(c) = AppointmentsOf(dayInterval, groupList(c \ Days.Count)).FindAll(AddressOf IsAllDayShape)
+                Dim day As Date = Days(c Mod _dayColumns)
+                allDay.Add(AppointmentsOf(New TimeInterval(day, day.AddDays(1)), _groups(c \ _dayColumns)).FindAll(AddressOf IsAllDayShape))
                 allDayLines = Math.Max(allDayLines, allDay(c).Count)
             Next
-            Dim allDayHeight As Integer = Math.Min(allDayLines * lineHeight + 4, (bounds.Bottom - top) \ 3)
-            Dim slotTop As Integer = top + allDayHeight
+            Dim allDayHeight As Integer = Math.Min(allDayLines * lineHeight + 4, (bounds.Bottom - _top) \ 3)
+            Dim slotTop As Integer = _top + allDayHeight
             Dim slots As Integer = Math.Max(1, CInt(Math.Ceiling(VisibleTime.Duration.TotalMinutes / SlotMinutes)))
             Dim slotHeight As Single = CSng(bounds.Bottom - slotTop) / slots
 
             ' The ruler: one label an hour.
             For s As Integer = 0 To slots - 1
+                If rulerWidth = 0 Then Exit For
                 Dim time As TimeSpan = VisibleTime.Start + TimeSpan.FromMinutes(s * SlotMinutes)
-                If time.Minutes = 0 OrElse s = 0 Then g.DrawString(New Date(1, 1, 1).Add(time).ToString("HH:mm"), Font, Brushes.Black, bounds.Left + 2, slotTop + s * slotHeight + 1)
-                If time.Minutes = 0 Then g.DrawLine(Pens.Gray, bounds.Left, slotTop + s * slotHeight, bounds.Left + RULER, slotTop + s * slotHeight)
-            Next
-            For c As Integer = 0 To columnCount - 1
-                Dim day As Date = Days(c Mod Days.Count)
-                Dim res As Resource = groupList(c \ Days.Count)
-                Dim left As Integer = bounds.Left + RULER + CInt(c * columnWidth)
-                Dim right As Integer = bounds.Left + RULER + CInt((c + 1) * columnWidth)
-                If Grouped AndAlso c Mod Days.Count = 0 Then
-                    DrawHeader(g, res.Caption, New Rectangle(left, bounds.Top, CInt(Days.Count * columnWidth), HEADER), res.Color)
+                Dim y As Integer = slotTop + CInt(s * slotHeight)
+                If time.Minutes = 0 OrElse s = 0 Then
+                    _canvas.DrawText(New Date(1, 1, 1).Add(time).ToString("HH:mm"), Font, New Rectangle(bounds.Left + 2, y + 1, rulerWidth - 4, lineHeight), False, False)
+                    _canvas.DrawLine(Color.Gray, bounds.Left, y, bounds.Left + rulerWidth, y)
                 End If
-                DrawHeader(g, DayCaption(day, right - left), New Rectangle(left, top - HEADER, right - left, HEADER), Color.Empty)
+            Next
+            If Not Has(ViewParts.Cells) Then Return
+
+            For c As Integer = 0 To columnCount - 1
+                Dim day As Date = Days(c Mod _dayColumns)
+                Dim res As Resource = _groups(c \ _dayColumns)
+                Dim left As Integer = ColumnLeft(c)
+                Dim right As Integer = ColumnLeft(c + 1)
 
                 ' The cells: the all-day strip, then a cell a time slot.
-                AddCell(g, New ViewCell With {.Bounds = New Rectangle(left, top, right - left, allDayHeight), .Interval = New TimeInterval(day, day.AddDays(1)), .Resource = res, .AllDayArea = True})
+                AddCell(New ViewCell With {.Bounds = New Rectangle(left, _top, right - left, allDayHeight), .Interval = New TimeInterval(day, day.AddDays(1)), .Resource = res, .AllDayArea = True})
                 For s As Integer = 0 To slots - 1
                     Dim slotStart As Date = day + VisibleTime.Start + TimeSpan.FromMinutes(s * SlotMinutes)
                     Dim y As Integer = slotTop + CInt(s * slotHeight)
-                    AddCell(g, New ViewCell With {.Bounds = New Rectangle(left, y, right - left, slotTop + CInt((s + 1) * slotHeight) - y), .Interval = New TimeInterval(slotStart, slotStart.AddMinutes(SlotMinutes)), .Resource = res})
-                    g.DrawLine(If(slotStart.Minute = 0, Pens.Gray, Pens.Gainsboro), left, y, right, y)
+                    AddCell(New ViewCell With {.Bounds = New Rectangle(left, y, right - left, slotTop + CInt((s + 1) * slotHeight) - y), .Interval = New TimeInterval(slotStart, slotStart.AddMinutes(SlotMinutes)), .Resource = res})
+                    _canvas.DrawLine(If(slotStart.Minute = 0, Color.Gray, Color.Gainsboro), left, y, right, y)
                 Next
-                g.DrawLine(Pens.Gray, left, bounds.Top, left, bounds.Bottom)
-                g.DrawLine(Pens.Gray, left, slotTop, right, slotTop)
+                _canvas.DrawLine(Color.Gray, left, _top, left, bounds.Bottom)
+                _canvas.DrawLine(Color.Gray, left, slotTop, right, slotTop)
 
                 For i As Integer = 0 To allDay(c).Count - 1
-                    Dim y As Integer = top + 2 + i * lineHeight
+                    Dim y As Integer = _top + 2 + i * lineHeight
                     If y + lineHeight > slotTop Then Exit For
-                    DrawAppointment(g, allDay(c)(i), New Rectangle(left + 2, y, right - left - 4, lineHeight - 2), False)
+                    DrawAppointment(allDay(c)(i), New Rectangle(left + 2, y, right - left - 4, lineHeight - 2), False)
                 Next
-                DrawTimedAppointments(g, day, res, left, right, slotTop, slotHeight)
+                DrawTimedAppointments(day, res, left, right, slotTop, slotHeight)
             Next
-            g.DrawRectangle(Pens.Gray, bounds.Left, bounds.Top, bounds.Width - 1, bounds.Height - 1)
-        End Sub
-
-        Private Sub AddCell(ByVal g As Graphics, ByVal cell As ViewCell)
-            Cells.Add(cell)
-            If SelectedCell IsNot Nothing AndAlso SameCell(cell, SelectedCell) Then g.FillRectangle(Brushes.LightBlue, cell.Bounds)
         End Sub
 
         ''' <summary>
         ''' The appointments of less than a day: each from its start to its end within the visible
         ''' time, side by side in lanes where they overlap.
         ''' </summary>
-        Private Sub DrawTimedAppointments(ByVal g As Graphics, ByVal day As Date, ByVal res As Resource, ByVal left As Integer, ByVal right As Integer, ByVal slotTop As Integer, ByVal slotHeight As Single)
+        Private Sub DrawTimedAppointments(ByVal day As Date, ByVal res As Resource, ByVal left As Integer, ByVal right As Integer, ByVal slotTop As Integer, ByVal slotHeight As Single)
             Dim shown As New TimeInterval(day + VisibleTime.Start, day + VisibleTime.End)
             Dim cluster As New List(Of KeyValuePair(Of Appointment, Integer))
             Dim laneEnds As New List(Of Date)
@@ -193,7 +280,7 @@ Namespace DevExpress.XtraScheduler
             For Each apt As Appointment In AppointmentsOf(New TimeInterval(day, day.AddDays(1)), res)
                 If IsAllDayShape(apt) Then Continue For
                 If cluster.Count > 0 AndAlso apt.Start >= clusterEnd Then
-                    DrawCluster(g, cluster, laneEnds.Count, shown, left, right, slotTop, slotHeight)
+                    DrawCluster(cluster, laneEnds.Count, shown, left, right, slotTop, slotHeight)
                     cluster.Clear()
                     laneEnds.Clear()
                 End If
@@ -207,21 +294,22 @@ Namespace DevExpress.XtraScheduler
                 cluster.Add(New KeyValuePair(Of Appointment, Integer)(apt, lane))
                 If cluster.Count = 1 OrElse apt.End > clusterEnd Then clusterEnd = apt.End
             Next
-            If cluster.Count > 0 Then DrawCluster(g, cluster, laneEnds.Count, shown, left, right, slotTop, slotHeight)
+            If cluster.Count > 0 Then DrawCluster(cluster, laneEnds.Count, shown, left, right, slotTop, slotHeight)
         End Sub
 
-        Private Sub DrawCluster(ByVal g As Graphics, ByVal cluster As List(Of KeyValuePair(Of Appointment, Integer)), ByVal lanes As Integer, ByVal shown As TimeInterval, ByVal left As Integer, ByVal right As Integer, ByVal slotTop As Integer, ByVal slotHeight As Single)
+        Private Sub DrawCluster(ByVal cluster As List(Of KeyValuePair(Of Appointment, Integer)), ByVal lanes As Integer, ByVal shown As TimeInterval, ByVal left As Integer, ByVal right As Integer, ByVal slotTop As Integer, ByVal slotHeight As Single)
             Dim minuteHeight As Single = slotHeight / SlotMinutes
             Dim laneWidth As Single = CSng(right - left - 6) / lanes
+            Dim lineHeight As Integer = _canvas.LineHeight(Font) + 2
             Dim bottom As Integer = slotTop + CInt(shown.Duration.TotalMinutes * minuteHeight)
             For Each placed As KeyValuePair(Of Appointment, Integer) In cluster
                 Dim apt As Appointment = placed.Key
                 Dim startTime As Date = If(apt.Start < shown.Start, shown.Start, If(apt.Start > shown.End, shown.End, apt.Start))
                 Dim endTime As Date = If(apt.End > shown.End, shown.End, If(apt.End < shown.Start, shown.Start, apt.End))
                 ' An appointment outside the visible time still shows, at the edge it lies beyond.
-                Dim y1 As Integer = Math.Min(slotTop + CInt((startTime - shown.Start).TotalMinutes * minuteHeight), bottom - Font.Height - 2)
-                Dim y2 As Integer = Math.Max(y1 + Font.Height + 2, slotTop + CInt((endTime - shown.Start).TotalMinutes * minuteHeight))
-                DrawAppointment(g, apt, New Rectangle(left + 2 + CInt(placed.Value * laneWidth), y1, CInt(laneWidth) - 1, y2 - y1), True)
+                Dim y1 As Integer = Math.Min(slotTop + CInt((startTime - shown.Start).TotalMinutes * minuteHeight), bottom - lineHeight)
+                Dim y2 As Integer = Math.Max(y1 + lineHeight, slotTop + CInt((endTime - shown.Start).TotalMinutes * minuteHeight))
+                DrawAppointment(apt, New Rectangle(left + 2 + CInt(placed.Value * laneWidth), y1, CInt(laneWidth) - 1, y2 - y1), True)
             Next
         End Sub
 
@@ -231,84 +319,62 @@ Namespace DevExpress.XtraScheduler
 #End Region
 
 #Region "Day boxes"
-        Private Sub DrawBoxes(ByVal g As Graphics, ByVal bounds As Rectangle)
-            Dim groupList As List(Of Resource) = Groups
+        Private Sub DrawBoxes(ByVal bounds As Rectangle)
             Dim weeks As Integer = CInt(Math.Ceiling(Days.Count / 7.0))
-            Dim columns As Integer = Math.Min(7, Days.Count)
-            Dim nameWidth As Integer = If(Grouped, 80, 0)
-            Dim cellWidth As Single = CSng(bounds.Width - nameWidth) / columns
-            Dim rowHeight As Single = CSng(bounds.Height - HEADER) / (weeks * groupList.Count)
-            Dim lineHeight As Integer = Font.Height + 2
-
-            For d As Integer = 0 To columns - 1
-                Dim left As Integer = bounds.Left + nameWidth + CInt(d * cellWidth)
-                DrawHeader(g, Days(d).ToString(If(cellWidth > 80, "dddd", "ddd")), New Rectangle(left, bounds.Top, CInt(cellWidth), HEADER), Color.Empty)
-            Next
-            For w As Integer = 0 To weeks - 1
-                For r As Integer = 0 To groupList.Count - 1
-                    Dim res As Resource = groupList(r)
-                    Dim top As Integer = bounds.Top + HEADER + CInt((w * groupList.Count + r) * rowHeight)
-                    Dim bottom As Integer = bounds.Top + HEADER + CInt((w * groupList.Count + r + 1) * rowHeight)
-                    If Grouped Then DrawHeader(g, res.Caption, New Rectangle(bounds.Left, top, nameWidth, bottom - top), res.Color)
-                    For d As Integer = 0 To columns - 1
-                        If w * 7 + d >= Days.Count Then Exit For
-                        Dim day As Date = Days(w * 7 + d)
-                        Dim cell As New ViewCell With {.Interval = New TimeInterval(day, day.AddDays(1)), .Resource = res, .AllDayArea = True,
-                                                       .Bounds = New Rectangle(bounds.Left + nameWidth + CInt(d * cellWidth), top, CInt((d + 1) * cellWidth) - CInt(d * cellWidth), bottom - top)}
-                        Cells.Add(cell)
-                        If SelectedCell IsNot Nothing AndAlso SameCell(cell, SelectedCell) Then
-                            g.FillRectangle(Brushes.LightBlue, cell.Bounds)
-                        ElseIf Month <> 0 AndAlso day.Month <> Month Then
-                            g.FillRectangle(Brushes.WhiteSmoke, cell.Bounds)
-                        End If
-                        g.DrawRectangle(Pens.Gray, cell.Bounds)
-                        Dim dateText As String = day.ToString(If(day.Day = 1 OrElse w * 7 + d = 0, "d MMM", "%d"))
-                        Using bold As New Font(Font, FontStyle.Bold)
-                            g.DrawString(dateText, bold, Brushes.Black, cell.Bounds.Left + 2, cell.Bounds.Top + 1)
-                        End Using
+            Dim rowHeight As Single = CSng(bounds.Bottom - _top) / weeks
+            Dim lineHeight As Integer = _canvas.LineHeight(Font) + 2
+            Using bold As New Font(Font, FontStyle.Bold)
+                For w As Integer = 0 To weeks - 1
+                    Dim top As Integer = _top + CInt(w * rowHeight)
+                    Dim bottom As Integer = _top + CInt((w + 1) * rowHeight)
+                    For c As Integer = 0 To _groups.Count * _dayColumns - 1
+                        Dim index As Integer = w * 7 + c Mod _dayColumns
+                        If index >= Days.Count Then Continue For
+                        Dim day As Date = Days(index)
+                        Dim cell As New ViewCell With {.Interval = New TimeInterval(day, day.AddDays(1)), .Resource = _groups(c \ _dayColumns), .AllDayArea = True,
+                                                       .Bounds = New Rectangle(ColumnLeft(c), top, ColumnLeft(c + 1) - ColumnLeft(c), bottom - top)}
+                        If Month <> 0 AndAlso day.Month <> Month Then _canvas.FillRect(Color.WhiteSmoke, cell.Bounds)
+                        AddCell(cell)
+                        _canvas.DrawRect(Color.Gray, 1, cell.Bounds)
+                        _canvas.DrawText(day.ToString(If(day.Day = 1 OrElse index = 0, "d MMM", "%d")), bold, New Rectangle(cell.Bounds.Left + 2, cell.Bounds.Top + 1, cell.Bounds.Width - 4, lineHeight), False, False)
                         Dim y As Integer = cell.Bounds.Top + lineHeight + 2
-                        Dim list As List(Of Appointment) = AppointmentsOf(cell.Interval, res)
-                        For i As Integer = 0 To list.Count - 1
+                        For Each apt As Appointment In AppointmentsOf(cell.Interval, cell.Resource)
                             If y + lineHeight > cell.Bounds.Bottom Then
-                                g.DrawString("...", Font, Brushes.Black, cell.Bounds.Right - 16, cell.Bounds.Bottom - lineHeight)
+                                _canvas.DrawText("...", Font, New Rectangle(cell.Bounds.Right - 16, cell.Bounds.Bottom - lineHeight, 14, lineHeight), False, False)
                                 Exit For
                             End If
-                            DrawAppointment(g, list(i), New Rectangle(cell.Bounds.Left + 2, y, cell.Bounds.Width - 4, lineHeight - 1), False)
+                            DrawAppointment(apt, New Rectangle(cell.Bounds.Left + 2, y, cell.Bounds.Width - 4, lineHeight - 1), False)
                             y += lineHeight
                         Next
                     Next
                 Next
-            Next
+            End Using
         End Sub
 #End Region
 
-        Private Sub DrawHeader(ByVal g As Graphics, ByVal text As String, ByVal bounds As Rectangle, ByVal colour As Color)
-            Using back As New SolidBrush(If(colour.IsEmpty, Color.Gainsboro, colour)), format As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
-                g.FillRectangle(back, bounds)
-                g.DrawRectangle(Pens.Gray, bounds)
-                g.DrawString(text, Font, Brushes.Black, bounds, format)
-            End Using
+        Private Sub AddCell(ByVal cell As ViewCell)
+            Cells.Add(cell)
+            If SelectedCell IsNot Nothing AndAlso SameCell(cell, SelectedCell) Then _canvas.FillRect(Color.LightBlue, cell.Bounds)
+        End Sub
+
+        Private Sub DrawHeader(ByVal text As String, ByVal bounds As Rectangle, ByVal colour As Color)
+            _canvas.FillRect(Colouring(If(colour.IsEmpty, Color.Gainsboro, colour)), bounds)
+            _canvas.DrawRect(Color.Gray, 1, bounds)
+            _canvas.DrawText(text, Font, bounds, True, False)
         End Sub
 
         ''' <summary>An appointment: its label colour, its status as a stripe, its time, subject and (when there is room) location.</summary>
-        Private Sub DrawAppointment(ByVal g As Graphics, ByVal apt As Appointment, ByVal bounds As Rectangle, ByVal wrap As Boolean)
+        Private Sub DrawAppointment(ByVal apt As Appointment, ByVal bounds As Rectangle, ByVal wrap As Boolean)
             If bounds.Width < 4 OrElse bounds.Height < 2 Then Return
             Shapes.Add(New KeyValuePair(Of Rectangle, Appointment)(bounds, apt))
-            Using back As New SolidBrush(LabelColour(apt.LabelId)), status As New SolidBrush(StatusColour(apt.StatusId))
-                g.FillRectangle(back, bounds)
-                g.FillRectangle(status, bounds.Left, bounds.Top, 4, bounds.Height)
-            End Using
+            _canvas.FillRect(Colouring(LabelColour(apt.LabelId)), bounds)
+            _canvas.FillRect(Colouring(StatusColour(apt.StatusId)), New Rectangle(bounds.Left, bounds.Top, 4, bounds.Height))
             Dim isSelected As Boolean = Selected IsNot Nothing AndAlso (apt Is Selected OrElse (apt.RecurrencePattern IsNot Nothing AndAlso apt.RecurrencePattern Is Selected.RecurrencePattern AndAlso apt.RecurrenceIndex = Selected.RecurrenceIndex))
-            Using border As New Pen(Color.Black, If(isSelected, 2, 1))
-                g.DrawRectangle(border, bounds)
-            End Using
+            _canvas.DrawRect(Color.Black, If(isSelected, 2, 1), bounds)
             Dim text As String = apt.Subject
             If Not apt.AllDay Then text = apt.Start.ToString("HH:mm") & If(wrap, "-" & apt.End.ToString("HH:mm"), "") & " " & text
             If wrap AndAlso apt.Location <> "" Then text &= vbLf & apt.Location
-            Using format As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter}
-                If Not wrap Then format.FormatFlags = StringFormatFlags.NoWrap
-                g.DrawString(text, Font, Brushes.Black, New RectangleF(bounds.Left + 5, bounds.Top + 1, bounds.Width - 6, bounds.Height - 1), format)
-            End Using
+            _canvas.DrawText(text, Font, New Rectangle(bounds.Left + 5, bounds.Top + 1, bounds.Width - 6, bounds.Height - 1), False, wrap)
         End Sub
 
         Private Shared Function SameCell(ByVal a As ViewCell, ByVal b As ViewCell) As Boolean
@@ -578,7 +644,7 @@ Namespace DevExpress.XtraScheduler
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             PreparePainter()
-            _painter.Draw(e.Graphics, ClientRectangle)
+            _painter.Draw(New GraphicsViewCanvas(e.Graphics), ClientRectangle)
             If Focused Then ControlPaint.DrawFocusRectangle(e.Graphics, ClientRectangle)
         End Sub
 
