@@ -131,6 +131,8 @@ Namespace DevExpress.XtraScheduler
         Public Days As New List(Of Date)
         Public Resources As List(Of Resource)
         Public Boxes As Boolean
+        ''' <summary>The day boxes a row: 7 (a month), or 2 (a week, its days down two columns).</summary>
+        Public BoxColumns As Integer = 7
         Public VisibleTime As TimeOfDayInterval = TimeOfDayInterval.Day
         Public SlotMinutes As Integer = 30
         ''' <summary>In a month, the month whose days are not greyed.</summary>
@@ -186,7 +188,7 @@ Namespace DevExpress.XtraScheduler
             canvas.FillRect(Color.White, bounds)
             If Days.Count = 0 OrElse bounds.Width < 10 OrElse bounds.Height < 10 Then Return
             _groups = If(Grouped, Resources, New List(Of Resource) From {Nothing})
-            _dayColumns = If(Boxes, Math.Min(7, Days.Count), Days.Count)
+            _dayColumns = If(Boxes, Math.Min(BoxColumns, Days.Count), Days.Count)
             Dim rulerWidth As Integer = If(Boxes OrElse Not Has(ViewParts.Ruler), 0, If(Parts = ViewParts.Ruler, bounds.Width, RULER))
             Dim resourceHeader As Integer = If(Grouped AndAlso Has(ViewParts.ResourceHeaders), If(Parts = ViewParts.ResourceHeaders, bounds.Height, HEADER), 0)
             Dim dateHeader As Integer = If(Has(ViewParts.DateHeaders), If(Parts = ViewParts.DateHeaders, bounds.Height, HEADER), 0)
@@ -200,7 +202,7 @@ Namespace DevExpress.XtraScheduler
                     DrawHeader(_groups(g).Caption, New Rectangle(groupLeft, bounds.Top, ColumnLeft((g + 1) * _dayColumns) - groupLeft, resourceHeader), _groups(g).Color)
                 End If
                 For d As Integer = 0 To _dayColumns - 1
-                    If dateHeader = 0 Then Exit For
+                    If dateHeader = 0 OrElse (Boxes AndAlso _dayColumns <> 7) Then Exit For
                     Dim c As Integer = g * _dayColumns + d
                     Dim width As Integer = ColumnLeft(c + 1) - ColumnLeft(c)
                     Dim caption As String = If(Boxes, Days(d).ToString(If(width > 80, "dddd", "ddd")), DayCaption(Days(d), width))
@@ -319,24 +321,29 @@ Namespace DevExpress.XtraScheduler
 #End Region
 
 #Region "Day boxes"
+        ''' <summary>
+        ''' Seven boxes a row, a row a week (a month); or, with BoxColumns 2, the days down two columns
+        ''' (a week at a glance).
+        ''' </summary>
         Private Sub DrawBoxes(ByVal bounds As Rectangle)
-            Dim weeks As Integer = CInt(Math.Ceiling(Days.Count / 7.0))
-            Dim rowHeight As Single = CSng(bounds.Bottom - _top) / weeks
+            Dim byWeek As Boolean = (_dayColumns = 7)
+            Dim rows As Integer = CInt(Math.Ceiling(Days.Count / CDbl(_dayColumns)))
+            Dim rowHeight As Single = CSng(bounds.Bottom - _top) / rows
             Dim lineHeight As Integer = _canvas.LineHeight(Font) + 2
             Using bold As New Font(Font, FontStyle.Bold)
-                For w As Integer = 0 To weeks - 1
-                    Dim top As Integer = _top + CInt(w * rowHeight)
-                    Dim bottom As Integer = _top + CInt((w + 1) * rowHeight)
-                    For c As Integer = 0 To _groups.Count * _dayColumns - 1
-                        Dim index As Integer = w * 7 + c Mod _dayColumns
-                        If index >= Days.Count Then Continue For
+                For g As Integer = 0 To _groups.Count - 1
+                    For index As Integer = 0 To Days.Count - 1
                         Dim day As Date = Days(index)
-                        Dim cell As New ViewCell With {.Interval = New TimeInterval(day, day.AddDays(1)), .Resource = _groups(c \ _dayColumns), .AllDayArea = True,
-                                                       .Bounds = New Rectangle(ColumnLeft(c), top, ColumnLeft(c + 1) - ColumnLeft(c), bottom - top)}
+                        Dim row As Integer = If(byWeek, index \ 7, index Mod rows)
+                        Dim c As Integer = g * _dayColumns + If(byWeek, index Mod 7, index \ rows)
+                        Dim top As Integer = _top + CInt(row * rowHeight)
+                        Dim cell As New ViewCell With {.Interval = New TimeInterval(day, day.AddDays(1)), .Resource = _groups(g), .AllDayArea = True,
+                                                       .Bounds = New Rectangle(ColumnLeft(c), top, ColumnLeft(c + 1) - ColumnLeft(c), _top + CInt((row + 1) * rowHeight) - top)}
                         If Month <> 0 AndAlso day.Month <> Month Then _canvas.FillRect(Color.WhiteSmoke, cell.Bounds)
                         AddCell(cell)
                         _canvas.DrawRect(Color.Gray, 1, cell.Bounds)
-                        _canvas.DrawText(day.ToString(If(day.Day = 1 OrElse index = 0, "d MMM", "%d")), bold, New Rectangle(cell.Bounds.Left + 2, cell.Bounds.Top + 1, cell.Bounds.Width - 4, lineHeight), False, False)
+                        Dim caption As String = day.ToString(If(Not byWeek, "dddd d MMMM", If(day.Day = 1 OrElse index = 0, "d MMM", "%d")))
+                        _canvas.DrawText(caption, bold, New Rectangle(cell.Bounds.Left + 2, cell.Bounds.Top + 1, cell.Bounds.Width - 4, lineHeight), False, False)
                         Dim y As Integer = cell.Bounds.Top + lineHeight + 2
                         For Each apt As Appointment In AppointmentsOf(cell.Interval, cell.Resource)
                             If y + lineHeight > cell.Bounds.Bottom Then
@@ -372,8 +379,9 @@ Namespace DevExpress.XtraScheduler
             Dim isSelected As Boolean = Selected IsNot Nothing AndAlso (apt Is Selected OrElse (apt.RecurrencePattern IsNot Nothing AndAlso apt.RecurrencePattern Is Selected.RecurrencePattern AndAlso apt.RecurrenceIndex = Selected.RecurrenceIndex))
             _canvas.DrawRect(Color.Black, If(isSelected, 2, 1), bounds)
             Dim text As String = apt.Subject
-            If Not apt.AllDay Then text = apt.Start.ToString("HH:mm") & If(wrap, "-" & apt.End.ToString("HH:mm"), "") & " " & text
-            If wrap AndAlso apt.Location <> "" Then text &= vbLf & apt.Location
+            Dim wide As Boolean = wrap OrElse bounds.Width > 200
+            If Not apt.AllDay Then text = apt.Start.ToString("HH:mm") & If(wide, "-" & apt.End.ToString("HH:mm"), "") & " " & text
+            If wide AndAlso apt.Location <> "" Then text &= If(wrap, vbLf, " - ") & apt.Location
             _canvas.DrawText(text, Font, New Rectangle(bounds.Left + 5, bounds.Top + 1, bounds.Width - 6, bounds.Height - 1), False, wrap)
         End Sub
 
