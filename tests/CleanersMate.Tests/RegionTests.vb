@@ -1,0 +1,52 @@
+Imports System.IO
+Imports Xunit
+Imports CleanersMate
+
+''' <summary>
+''' frmRegion, the first-run question for the region and the tax rate: both reach tblSettings
+''' through its bound spin editors, the region through the hidden one that follows the combo box.
+''' </summary>
+Public Class RegionTests
+    Implements IDisposable
+
+    Private ReadOnly _data As New TestData
+    ' The form reads Data\regions.xml beside the program, which under the test run is the test host:
+    ' the copy the build puts beside the tests goes there while the test runs.
+    Private ReadOnly _regions As String = Path.Combine(Application.StartupPath, "Data", "regions.xml")
+    Private ReadOnly _regionsAdded As Boolean = Not File.Exists(_regions)
+    Private ReadOnly _folderAdded As Boolean = Not Directory.Exists(Path.GetDirectoryName(_regions))
+
+    Public Sub New()
+        If _regionsAdded Then
+            Directory.CreateDirectory(Path.GetDirectoryName(_regions))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "regions.xml"), _regions)
+        End If
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _regionsAdded Then File.Delete(_regions)
+        If _folderAdded Then Directory.Delete(Path.GetDirectoryName(_regions))
+        _data.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub The_chosen_region_and_the_tax_rate_typed_in_are_saved()
+        Using form As New frmRegion
+            form.Show()
+            Application.DoEvents()
+            Assert.True(form.TblSetRegionIDComboBox.Items.Count > 1)
+            form.TblSetRegionIDComboBox.SelectedIndex = 1
+            ' The rate is typed into its box, and OK is clicked.
+            form.TblSetTaxValueSpinEdit.Focus()
+            form.TblSetTaxValueSpinEdit.Text = "13.5"
+            form.btnOK.Focus()
+            form.btnOK.PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
+
+        Dim settings As New cleanersmateDataSet.tblSettingsDataTable
+        Call New cleanersmateDataSetTableAdapters.tblSettingsTableAdapter().Fill(settings)
+        Assert.Equal(1S, settings(0).tblSetRegionID)
+        Assert.Equal(13.5D, settings(0).tblSetTaxValue)
+    End Sub
+End Class
