@@ -1,0 +1,131 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Xunit
+Imports CleanersMate
+Imports DevExpress.XtraPrinting.Preview
+
+''' <summary>
+''' The program's reports as its forms make them, read back from the preview's pages and from the PDF
+''' (with pdftotext).
+''' </summary>
+Public Class ReportTests
+    Implements IDisposable
+
+    Private ReadOnly _data As New TestData
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _data.Dispose()
+    End Sub
+
+    ''' <summary>Puts rows in place (dates as stored: 'yyyy-MM-dd HH:mm:ss').</summary>
+    Private Sub Run(ByVal sql As String)
+        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & _data.DatabaseFile)
+            cnn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cnn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Where the program writes its PDF reports (CommonApplicationData\CleanersMate\Reports).</summary>
+    Private Shared Function ReportFile(ByVal name As String) As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "CleanersMate", "Reports", name)
+    End Function
+
+    Private Shared Function OneLine(ByVal text As String) As String
+        Return Regex.Replace(text, "\s+", " ")
+    End Function
+
+    ''' <summary>The text of a PDF as pdftotext reads it, on one line.</summary>
+    Private Shared Function PdfText(ByVal file As String) As String
+        Dim start As New ProcessStartInfo("pdftotext", """" & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using reader As Process = Process.Start(start)
+            Dim text As String = reader.StandardOutput.ReadToEnd()
+            reader.WaitForExit()
+            Return OneLine(text)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs action, closing each preview or message box that opens meanwhile (modal, or on another
+    ''' thread) once seen has looked at it, and waits until count of them have been closed.
+    ''' </summary>
+    Private Shared Sub Closing_Windows(ByVal action As Action, ByVal seen As Action(Of Form), Optional ByVal count As Integer = 1)
+        Dim closed As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If closed.Contains(f) OrElse Not (TypeOf f Is PrintPreviewFormEx OrElse f.GetType().DeclaringType Is GetType(MessageBox)) Then Continue For
+                    closed.Add(f)
+                    f.Invoke(Sub()
+                                 seen(f)
+                                 f.Close()
+                             End Sub)
+                    Exit For
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+            Dim started As Date = Now
+            While closed.Count < count AndAlso (Now - started).TotalSeconds < 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+        Finally
+            timer.Stop()
+        End Try
+        Assert.Equal(count, closed.Count)
+    End Sub
+
+    <Fact>
+    Public Sub A_statement_prints_and_mails_the_invoices_of_its_period_and_a_period_without_any_has_nothing_to_print()
+        Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
+        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal, invServicesSummary) VALUES " &
+            "(900, 1, 3, 'INV0101', '2024-03-05 00:00:00', 120.5, 'Carpets'), (900, 1, 4, 'INV0102', '2024-03-20 00:00:00', 80, 'Upholstery'), " &
+            "(900, 1, 3, 'INV0103', '2024-05-02 00:00:00', 999, 'Stairs'), (900, 2, 3, 'QUO0104', '2024-03-10 00:00:00', 555, 'Rugs'), " &
+            "(901, 1, 3, 'INV0105', '2024-03-11 00:00:00', 777, 'Hall')")
+        Dim pdf As String = ReportFile("ClientStatement.pdf")
+        If File.Exists(pdf) Then File.Delete(pdf)
+
+        ' March's two invoices of this client, not May's, nor the quote, nor another client's; the
+        ' second one's terms are paid, so only the first is outstanding.
+        Dim check = Sub(text As String)
+                        Assert.Contains("Client Statement: Jane Smith - Invoices Between 01 03 2024 and 31 03 2024", text)
+                        Assert.Contains("INV0101", text)
+                        Assert.Contains("INV0102", text)
+                        Assert.DoesNotContain("INV0103", text)
+                        Assert.DoesNotContain("QUO0104", text)
+                        Assert.DoesNotContain("INV0105", text)
+                        Assert.Matches("Total: \D*200\.50", text)
+                        Assert.Matches("Outstanding: \D*120\.50", text)
+                    End Sub
+
+        Using frm As New frmClientStatement(900, "Jane Smith")
+            frm.Show()
+            frm.rdoBetween.Checked = True
+            frm.dtMoreThan.Value = New Date(2024, 3, 1)
+            frm.dtLessThan.Value = New Date(2024, 3, 31)
+            frm.btnStatement.PerformClick()
+
+            Dim printed As String = ""
+            Closing_Windows(Sub() frm.btnPrint.PerformClick(),
+                            Sub(preview) printed = String.Join(" ", CType(preview, PrintPreviewFormEx).PrintingSystem.Pages.Select(Function(p) p.Text)))
+            check(OneLine(printed))
+
+            ' Mailing writes the PDF, then stops at the MAPI call, which can't run here.
+            frm.txtEmail.Text = "jane@example.test"
+            Dim caption As String = ""
+            Closing_Windows(Sub() frm.btnEmail.PerformClick(), Sub(box) caption = box.Text)
+            Assert.Equal("Error Generating Email", caption)
+            check(PdfText(pdf))
+
+            frm.dtMoreThan.Value = New Date(2023, 1, 1)
+            frm.dtLessThan.Value = New Date(2023, 12, 31)
+            frm.btnStatement.PerformClick()
+            Assert.False(frm.btnPrint.Enabled)
+            Assert.False(frm.btnEmail.Enabled)
+        End Using
+    End Sub
+End Class
