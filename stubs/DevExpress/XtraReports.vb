@@ -603,13 +603,28 @@ Namespace DevExpress.XtraReports.UI
                 Next
             Else
                 Dim picture As New Bitmap(Math.Max(1, WinControl.Width), Math.Max(1, WinControl.Height))
-                WinControl.DrawToBitmap(picture, New Rectangle(0, 0, picture.Width, picture.Height))
+                Using g As Graphics = Graphics.FromImage(picture)
+                    DrawControl(WinControl, g, Point.Empty)
+                End Using
                 ' Screen pixels are 1/96 inch; the picture is made narrower if it is wider than the container.
                 Dim size As New SizeF(picture.Width * 100.0! / 96.0!, picture.Height * 100.0! / 96.0!)
                 If size.Width > width Then size = New SizeF(width, size.Height * width / size.Width)
                 _printed.Add(New ImageBrick With {.Image = picture, .SizeMode = ImageSizeMode.StretchImage, .Rect = New RectangleF(PointF.Empty, size)})
                 _printedHeight = size.Height
             End If
+        End Sub
+
+        ''' <summary>Draws a control as it shows, with its child controls over it.</summary>
+        Private Shared Sub DrawControl(ByVal control As System.Windows.Forms.Control, ByVal g As Graphics, ByVal location As Point)
+            If control.Width <= 0 OrElse control.Height <= 0 Then Return
+            Using picture As New Bitmap(control.Width, control.Height)
+                control.DrawToBitmap(picture, New Rectangle(0, 0, control.Width, control.Height))
+                g.DrawImage(picture, location)
+            End Using
+            For i As Integer = control.Controls.Count - 1 To 0 Step -1
+                Dim child As System.Windows.Forms.Control = control.Controls(i)
+                If child.Visible Then DrawControl(child, g, New Point(location.X + child.Left, location.Y + child.Top))
+            Next
         End Sub
 
         Protected Friend Overrides Function MeasureHeight(ByVal width As Single) As Single
