@@ -210,8 +210,8 @@ Namespace DevExpress.XtraScheduler.UI
             edtStartTime.EditValue = apt.Start
             edtEndDate.EditValue = If(apt.AllDay AndAlso apt.End > apt.Start, apt.End.AddDays(-1).Date, apt.End.Date)
             edtEndTime.EditValue = apt.End
-            edtLabel.SelectedIndex = If(apt.LabelId < edtLabel.Items.Count, apt.LabelId, -1)
-            edtShowTimeAs.SelectedIndex = If(apt.StatusId < edtShowTimeAs.Items.Count, apt.StatusId, -1)
+            edtLabel.SelectedIndex = If(apt.LabelId >= 0 AndAlso apt.LabelId < edtLabel.Items.Count, apt.LabelId, -1)
+            edtShowTimeAs.SelectedIndex = If(apt.StatusId >= 0 AndAlso apt.StatusId < edtShowTimeAs.Items.Count, apt.StatusId, -1)
 
             edtResource.Properties.Items.Clear()
             edtResource.Properties.Items.Add("(None)")
