@@ -25,6 +25,16 @@ Public Class TestData
         End Get
     End Property
 
+    ''' <summary>Puts rows or settings in place with SQLite's own SQL.</summary>
+    Public Sub Run(ByVal sql As String)
+        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & DatabaseFile)
+            cnn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cnn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
             Directory.Delete(Folder, True)
