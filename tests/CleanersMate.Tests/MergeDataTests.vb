@@ -16,13 +16,8 @@ Public Class MergeDataTests
 
     <Fact>
     Public Sub A_letter_s_merge_data_holds_the_merge_fields_and_the_client_quoted_as_CSV_needs()
-        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & _data.DatabaseFile)
-            cnn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO tblClient (cliClientID, cliClientRef, cliTitleID, cliClientFirstName, cliClientLastName, cliAdd1, cliTown) " &
-                                                            "VALUES (5, 'C005', 2, 'John', 'Smith', 'Flat 2, ""The Maltings""', 'York')", cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientRef, cliTitleID, cliClientFirstName, cliClientLastName, cliAdd1, cliTown) " &
+                  "VALUES (5, 'C005', 2, 'John', 'Smith', 'Flat 2, ""The Maltings""', 'York')")
         Dim csvFile As String = Path.Combine(_data.Folder, "mergedata.txt")
 
         Using form As New frmSingleLetter(5)
