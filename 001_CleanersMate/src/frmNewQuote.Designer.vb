@@ -171,7 +171,6 @@ Partial Class frmNewQuote
         '
         Me.TblQuoteBindingSource.DataMember = "tblQuote"
         Me.TblQuoteBindingSource.DataSource = Me.CleanersmateDataSet
-        Me.TblQuoteBindingSource.Sort = "quoQuoteCreated_dt DESC"
         '
         'TblQuoteTableAdapter
         '
@@ -242,6 +241,8 @@ Partial Class frmNewQuote
         CType(Me.TblPackageTypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridQuotes, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblQuoteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sorted once initialized: Mono's BindingSource refuses a sort while it is initializing.
+        Me.TblQuoteBindingSource.Sort = "quoQuoteCreated_dt DESC"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

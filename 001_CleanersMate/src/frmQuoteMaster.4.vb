@@ -170,10 +170,13 @@ Partial Public Class frmQuoteMaster
             ' Validate commits the value still being edited in the focused control before the
             ' binding sources end their edits.
             Me.Validate()
+            ' Boxes filled in code were not validated, and Mono's EndEdit writes only validated ones.
+            For Each quoteBinding As Binding In Me.TblQuoteBindingSource.CurrencyManager.Bindings : quoteBinding.WriteValue() : Next
             Me.TblQuoteBindingSource.EndEdit()
             ' The quote header is written before its lines.
             Me.TblQuoteTableAdapter.Update(Me.CleanersmateDataSet.tblQuote)
             Me.TblQuoteItemBindingSource.EndEdit()
+            If newQuote Then Set_Saved_Quote_ID()
             Me.TblQuoteItemTableAdapter.Update(Me.CleanersmateDataSet.tblQuoteItem)
 
             Return True
@@ -183,6 +186,28 @@ Partial Public Class frmQuoteMaster
             Return False
         End Try
     End Function
+
+    ''' <summary>
+    ''' A new quote and its lines carry the ID the dataset gave it, which need not be the one the
+    ''' database gave the saved quote: both are pointed at the saved quote's ID.
+    ''' </summary>
+    Sub Set_Saved_Quote_ID()
+        Using cnn As New OleDbConnection(My.Settings.cleanersmateConnectionString)
+            cnn.Open()
+            Dim cmd As New OleDbCommand("SELECT MAX(quoQuoteID) FROM tblQuote WHERE quoClientID = ?", cnn)
+            cmd.Parameters.AddWithValue("?", passClientID)
+            Dim savedID As Integer = CInt(cmd.ExecuteScalar())
+            For Each drowItem As DataRow In Me.CleanersmateDataSet.tblQuoteItem.Select("qitQuoteID = " & passQuoteID)
+                drowItem("qitQuoteID") = savedID
+            Next
+            Dim drowQuote As DataRow = CType(TblQuoteBindingSource.Current, DataRowView).Row
+            drowQuote("quoQuoteID") = savedID
+            drowQuote.AcceptChanges()
+            passQuoteID = savedID
+            TblQuoteItemBindingSource.Filter = "qitQuoteID = " & CStr(passQuoteID)
+            newQuote = False
+        End Using
+    End Sub
 
     Sub Save_Selections(ByVal chkList As DevExpress.XtraEditors.CheckedListBoxControl, ByVal txtBox As System.Windows.Forms.TextBox, ByVal IDField As String)
         Dim sCheckedItems As String = ""

@@ -266,9 +266,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Moves the focus after the row it leaves has passed validation; False when it stays.</summary>
         Private Function MoveFocus(ByVal rowHandle As Integer) As Boolean
             If rowHandle = _focused Then Return True
+            If Not ValidateFocusedRow() Then Return False
+            ' The row just ended may be the one the focus goes to.
             If rowHandle <> XtraGrid.GridControl.NewItemRowHandle AndAlso rowHandle <> XtraGrid.GridControl.InvalidRowHandle AndAlso
                (rowHandle < 0 OrElse rowHandle >= _rows.Count) Then Return False
-            If Not ValidateFocusedRow() Then Return False
             SetFocus(rowHandle)
             Return True
         End Function

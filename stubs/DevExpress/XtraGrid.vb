@@ -131,14 +131,23 @@ Namespace DevExpress.XtraGrid
             Dim source As BindingSource = CreateSource()
             main.Attach(_mainHost, source)
 
+            BindDetail(source)
+        End Sub
+
+        ''' <summary>The first level's template view shows the focused row's rows of its relation, once the rows are ready.</summary>
+        Private Sub BindDetail(ByVal source As BindingSource)
             Dim node As GridLevelNode = If(LevelTree.Nodes.Count > 0, LevelTree.Nodes(0), Nothing)
             Dim detail As ColumnView = If(node Is Nothing, Nothing, TryCast(node.LevelTemplate, ColumnView))
-            If detail IsNot Nothing AndAlso node.RelationName <> "" AndAlso _detailHost Is Nothing Then
-                _detailHost = New GridViewHost With {.Dock = DockStyle.Bottom, .Height = Math.Max(Height \ 2, 120)}
-                Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
-                Controls.Add(_detailHost)
-                detail.Attach(_detailHost, New BindingSource(source, node.RelationName))
+            If detail Is Nothing OrElse node.RelationName = "" OrElse _detailHost IsNot Nothing Then Return
+            Dim initializing As ISupportInitializeNotification = source
+            If Not initializing.IsInitialized Then
+                AddHandler initializing.Initialized, Sub(sender, e) BindDetail(source)
+                Return
             End If
+            _detailHost = New GridViewHost With {.Dock = DockStyle.Bottom, .Height = Math.Max(Height \ 2, 120)}
+            Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
+            Controls.Add(_detailHost)
+            detail.Attach(_detailHost, New BindingSource(source, node.RelationName))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -437,7 +446,7 @@ Namespace DevExpress.XtraGrid
                 If _view Is Nothing OrElse _view.IsInitializing Then Return
                 For Each column As GridColumn In _view.GetVisibleColumns()
                     Dim tableColumn As DataGridViewColumn
-                    If TypeOf column.ColumnEdit Is RepositoryItemCheckEdit Then
+                    If TypeOf column.ColumnEdit Is RepositoryItemCheckEdit OrElse (column.ColumnEdit Is Nothing AndAlso _view.GetColumnType(column) Is GetType(Boolean)) Then
                         tableColumn = New DataGridViewCheckBoxColumn
                     Else
                         tableColumn = New DataGridViewTextBoxColumn
