@@ -12,12 +12,12 @@ Public Class DataTypes
         End Sub
 
         ''' <summary>
-        ''' Column names must match tblPackageType. A DBNull in any of these three columns makes
-        ''' CStr or CInt throw.
+        ''' Column names must match tblPackageType. A DBNull in the value or features column makes
+        ''' CStr or CInt throw; an empty details label reads as "".
         ''' </summary>
         Public Sub New(ByVal DataRow As DataRow)
             _Type = CStr(DataRow("plPackageTypeValue"))
-            _Details = CStr(DataRow("plPackageTypeDetailsLabel"))
+            _Details = CStr(CheckDBNull(DataRow("plPackageTypeDetailsLabel"), enumObjectType.StrType))
             _FeaturesID = CInt(DataRow("plPackageTypeFeaturesID"))
         End Sub
 

@@ -28,6 +28,10 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
             Return New BandedGridColumnCollection(Me)
         End Function
 
+        Protected Overrides Function CreatePrintInfoInstance(ByVal args As Printing.PrintInfoArgs) As Printing.BaseViewPrintInfo
+            Return New Printing.BandedGridViewPrintInfo(args)
+        End Function
+
         Public Shadows ReadOnly Property Columns As BandedGridColumnCollection
             Get
                 Return DirectCast(MyBase.Columns, BandedGridColumnCollection)

@@ -48,6 +48,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overridable Sub OnEndInit()
         End Sub
+
+        ''' <summary>What prints the view; a view of its own kind may print in its own way.</summary>
+        Protected Overridable Function CreatePrintInfoInstance(ByVal args As Printing.PrintInfoArgs) As Printing.BaseViewPrintInfo
+            Return New Printing.BaseViewPrintInfo(args)
+        End Function
+
+        Friend Function CreatePrintInfo() As Printing.BaseViewPrintInfo
+            Return CreatePrintInfoInstance(New Printing.PrintInfoArgs(Me))
+        End Function
     End Class
 
     ''' <summary>
@@ -354,6 +363,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If item IsNot Nothing Then Return TypeDescriptor.GetProperties(item).Find(lookup.DisplayMember, True)?.GetValue(item)
             End If
             Return value
+        End Function
+
+        ''' <summary>A cell's text: what it shows, in the column's DisplayFormat.</summary>
+        Friend Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
+            Dim value As Object = GetRowCellDisplayValue(rowHandle, column)
+            Dim formattable As IFormattable = TryCast(value, IFormattable)
+            If formattable IsNot Nothing AndAlso column.DisplayFormat.FormatString <> "" Then Return formattable.ToString(column.DisplayFormat.FormatString, Nothing)
+            Return Convert.ToString(value)
         End Function
 
         Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
@@ -784,6 +801,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim row As DataRowView = TryCast(GetRow(rowHandle), DataRowView)
             If row Is Nothing OrElse GridControl Is Nothing OrElse GridControl.LevelTree.Nodes.Count = 0 Then Return True
             Return row.CreateChildView(GridControl.LevelTree.Nodes(0).RelationName).Count = 0
+        End Function
+
+        Protected Overrides Function CreatePrintInfoInstance(ByVal args As Printing.PrintInfoArgs) As Printing.BaseViewPrintInfo
+            Return New Printing.GridViewPrintInfo(args)
+        End Function
+
+        ''' <summary>The column's width on screen, in pixels.</summary>
+        Friend Function GetColumnScreenWidth(ByVal column As GridColumn) As Integer
+            Dim table As DataGridView = GridControlTable()
+            Dim index As Integer = GetVisibleColumns().IndexOf(column)
+            If table IsNot Nothing AndAlso index >= 0 AndAlso index < table.ColumnCount Then Return table.Columns(index).Width
+            Return If(column.Width > 0, column.Width, 75)
         End Function
 
         Private Function GridControlTable() As DataGridView

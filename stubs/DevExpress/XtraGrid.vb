@@ -24,7 +24,7 @@ Namespace DevExpress.XtraGrid
     ''' </summary>
     Public Class GridControl
         Inherits Panel
-        Implements ISupportInitialize
+        Implements ISupportInitialize, XtraPrinting.IPrintable
 
         ''' <summary>The handle of no row.</summary>
         Public Const InvalidRowHandle As Integer = Integer.MinValue
@@ -157,6 +157,11 @@ Namespace DevExpress.XtraGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             Bind()
+        End Sub
+
+        ''' <summary>A report prints the grid through its main view's print info.</summary>
+        Private Sub CreateArea(ByVal areaName As String, ByVal graph As XtraPrinting.IBrickGraphics) Implements XtraPrinting.IPrintable.CreateArea
+            _mainView?.CreatePrintInfo().CreateArea(areaName, graph)
         End Sub
     End Class
 

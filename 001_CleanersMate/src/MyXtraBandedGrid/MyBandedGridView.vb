@@ -100,7 +100,7 @@ Public Class MyXtraBandedGridViewPrintInfo
                     ' count above the number of parts throws into the Catch.
                     For i = 0 To gblgrdFooterCount - 1
                         If i = gblgrdFooterCount - 1 Then
-                            s = Parts(i)
+                            s = s & Parts(i)
                         Else
                             s = s & Parts(i) & vbCrLf
                         End If

@@ -1,0 +1,295 @@
+Imports System.Text.RegularExpressions
+Imports Xunit
+Imports CleanersMate
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraPrinting.Preview
+
+''' <summary>
+''' Quote Master: package types set up in frmQuoteMasterSetup, quotes made in frmQuoteMaster (opened from
+''' frmNewQuote), their prices, bulk discount and maintenance plans, saved and printed. Rows are entered
+''' in the grids' new item rows, as the user types them, and left by moving the focus.
+''' </summary>
+Public Class QuoteMasterTests
+
+    <Fact>
+    Public Sub A_package_type_with_items_and_a_package_is_set_up_saved_and_quoted()
+        Using data As New TestData, boxes As New MessageBoxes
+            ' A new type is refused without its feature, then saved with it (and no details label).
+            Dim setup As New frmQuoteMasterSetup
+            setup.Show()
+            Dim types = setup.grdPackageType
+            types.SetRowCellValue(GridControl.NewItemRowHandle, "plPackageTypeValue", "Windows")
+            types.FocusedRowHandle = 0
+            Assert.Equal(GridControl.NewItemRowHandle, types.FocusedRowHandle)
+            types.SetRowCellValue(GridControl.NewItemRowHandle, "plPackageTypeFeaturesID", 1)
+            types.FocusedRowHandle = 0
+            setup.btnSave.PerformClick()
+
+            ' Its items and a package, entered with the type focused.
+            setup = New frmQuoteMasterSetup
+            setup.Show()
+            types = setup.grdPackageType
+            Dim windows As Integer = 0
+            While CStr(types.GetRowCellValue(windows, "plPackageTypeValue")) <> "Windows"
+                windows += 1
+            End While
+            types.FocusedRowHandle = windows
+            For Each item In {New Object() {"Small pane", 1.5}, New Object() {"Large pane", 3}}
+                setup.grdPackageItem.SetRowCellValue(GridControl.NewItemRowHandle, "plPackageItemValue", item(0))
+                setup.grdPackageItem.SetRowCellValue(GridControl.NewItemRowHandle, "plPackageItemAmt", item(1))
+                setup.grdPackageItem.FocusedRowHandle = 0
+            Next
+            setup.grdPackages.SetRowCellValue(GridControl.NewItemRowHandle, "tblPackageName", "Inside and out")
+            setup.grdPackages.SetRowCellValue(GridControl.NewItemRowHandle, "tblPackageAmt", 50)
+            setup.grdPackages.SetRowCellValue(GridControl.NewItemRowHandle, "tblPackageDefault", True)
+            setup.grdPackages.FocusedRowHandle = 0
+            setup.btnSave.PerformClick()
+
+            Dim ds As New cleanersmateDataSet
+            Call New cleanersmateDataSetTableAdapters.tblPackageTypeTableAdapter().Fill(ds.tblPackageType)
+            Call New cleanersmateDataSetTableAdapters.tblPackageItemTableAdapter().Fill(ds.tblPackageItem)
+            Call New cleanersmateDataSetTableAdapters.tblPackageTableAdapter().Fill(ds.tblPackage)
+            Dim type As DataRow = ds.tblPackageType.Select("plPackageTypeValue = 'Windows'").Single()
+            Assert.Equal(1, type("plPackageTypeFeaturesID"))
+            Assert.Equal({"Large pane", "Small pane"}, ds.tblPackageItem.Select("plPackageItemTypeID = " & type("plPackageTypeID").ToString(), "plPackageItemValue").Select(Function(r) r("plPackageItemValue")))
+            Assert.Equal("Inside and out", ds.tblPackage.Select("tblPackageTypeID = " & type("plPackageTypeID").ToString()).Single()("tblPackageName"))
+
+            ' A new quote of the type offers its items and prices its default package, under the grid's own caption for the lines.
+            Using quote As New frmQuoteMaster(CInt(type("plPackageTypeID")), 0, 0)
+                quote.Show()
+                Assert.Equal("Windows Quotation", quote.lblHeader.Text)
+                Assert.Equal("Location", quote.grdvwQuoteLines.Columns("qitLocation").Caption)
+                Assert.Equal(2, quote.TblPackageItemBindingSource.Count)
+                Assert.Equal("Inside and out", quote.grdvwQuoteLines.Bands("bndPackages").Columns.Single().Caption)
+            End Using
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
+    ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
+    ''' </summary>
+    Private Shared Function Arrange_Carpets(ByRef itemID As Integer, ByRef packageID As Integer) As Integer
+        Dim ds As New cleanersmateDataSet
+        Dim clients As New cleanersmateDataSetTableAdapters.tblClientTableAdapter
+        ds.tblClient.AddtblClientRow(ds.tblClient.NewtblClientRow())
+        ds.tblClient(0).cliClientLastName = "Smith"
+        clients.Update(ds.tblClient)
+        Dim items As New cleanersmateDataSetTableAdapters.tblPackageItemTableAdapter
+        Dim item = ds.tblPackageItem.NewtblPackageItemRow()
+        item.plPackageItemValue = "Carpet"
+        item.plPackageItemAmt = 2
+        item.plPackageItemTypeID = 1
+        item.plPackageItemStairs = False
+        ds.tblPackageItem.AddtblPackageItemRow(item)
+        items.Update(ds.tblPackageItem)
+        Dim packages As New cleanersmateDataSetTableAdapters.tblPackageTableAdapter
+        Dim package = ds.tblPackage.NewtblPackageRow()
+        package.tblPackageName = "Deep Clean"
+        package.tblPackageAmt = 15
+        package.tblPackageTypeID = 1
+        package.tblPackageDefault = True
+        ds.tblPackage.AddtblPackageRow(package)
+        packages.Update(ds.tblPackage)
+        Dim discount = ds.tblBulkDiscount.NewtblBulkDiscountRow()
+        discount.tblBulkDiscountName = "Over 30"
+        discount.tblBulkDiscountMore = 30
+        discount.tblBulkDiscountLess = 100
+        discount.tblBulkDiscountAmt = 10
+        discount.tblBulkDiscountTypeID = 1
+        ds.tblBulkDiscount.AddtblBulkDiscountRow(discount)
+        Call New cleanersmateDataSetTableAdapters.tblBulkDiscountTableAdapter().Update(ds.tblBulkDiscount)
+
+        ds = New cleanersmateDataSet
+        clients.Fill(ds.tblClient)
+        items.Fill(ds.tblPackageItem)
+        packages.Fill(ds.tblPackage)
+        itemID = CInt(ds.tblPackageItem.Select("plPackageItemValue = 'Carpet'").Single()("plPackageItemID"))
+        packageID = CInt(ds.tblPackage.Select("tblPackageName = 'Deep Clean'").Single()("tblPackageID"))
+        Return CInt(ds.tblClient(0)("cliClientID"))
+    End Function
+
+    ''' <summary>Enters a carpet line of the given size in the quote's new item row.</summary>
+    Private Shared Sub Enter_Line(ByVal quote As frmQuoteMaster, ByVal location As String, ByVal itemID As Integer, ByVal length As Double, ByVal width As Double)
+        Dim lines = quote.grdvwQuoteLines
+        lines.SetRowCellValue(GridControl.NewItemRowHandle, "qitLocation", location)
+        lines.SetRowCellValue(GridControl.NewItemRowHandle, "qitPackageItemID", itemID)
+        lines.SetRowCellValue(GridControl.NewItemRowHandle, "qitLength", length)
+        lines.SetRowCellValue(GridControl.NewItemRowHandle, "qitWidth", width)
+        lines.FocusedRowHandle = 0
+    End Sub
+
+    ''' <summary>The footer lines of a column as the grid draws them, after the footer has been drawn a few times.</summary>
+    Private Shared Function Footer(ByVal quote As frmQuoteMaster, ByVal fieldName As String) As List(Of String)
+        Dim lines As New SortedDictionary(Of Integer, String)
+        Dim draw As New DevExpress.XtraGrid.Views.Grid.GridView.CustomDrawFooterCellEventHandler(
+            Sub(sender, e) If e.Column.FieldName = fieldName Then lines(e.Bounds.Y) = e.Info.DisplayText)
+        AddHandler quote.grdvwQuoteLines.CustomDrawFooterCell, draw
+        For i As Integer = 1 To 3
+            quote.grdQuotes.Refresh()
+            Application.DoEvents()
+        Next
+        RemoveHandler quote.grdvwQuoteLines.CustomDrawFooterCell, draw
+        Return lines.Values.ToList()
+    End Function
+
+    <Fact>
+    Public Sub A_quote_of_two_lines_prices_its_area_and_takes_the_bulk_discount_on_the_total()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            Dim areas, prices As New List(Of Object)
+            Dim totals As New List(Of String)
+            Dim list As New frmNewQuote(clientID)
+            list.Show()
+            list.TblPackageTypeComboBox.SelectedValue = 1
+            OnShown(Of frmQuoteMaster)(
+                Sub(quote)
+                    Enter_Line(quote, "Lounge", itemID, 4.5, 3.2)
+                    Enter_Line(quote, "Hall", itemID, 5, 4)
+                    For line As Integer = 0 To 1
+                        areas.Add(quote.grdvwQuoteLines.GetRowCellValue(line, "calcTotalArea"))
+                        prices.Add(quote.grdvwQuoteLines.GetRowCellValue(line, "Package" & packageID))
+                    Next
+                    totals = Footer(quote, "Package" & packageID)
+                    quote.btnSave.PerformClick()
+                End Sub)
+            list.btnCreate.PerformClick()
+
+            ' 4.5 x 3.2 = 14.4 and 5 x 4 = 20 units at 2.00, with 15% on top: 33.12 and 46.00; the
+            ' 34.4 units take 10% off the 79.12: 7.91, leaving 71.21.
+            Assert.Equal({14.4D, 20D}, areas.Cast(Of Decimal))
+            Assert.Equal({33.12D, 46D}, prices.Cast(Of Decimal))
+            Assert.Equal({String.Format("{0:c2}", 79.12D), String.Format("{0:c2}", 7.912D), String.Format("{0:c2}", 71.208D)}, totals)
+            Dim ds As New cleanersmateDataSet
+            Call New cleanersmateDataSetTableAdapters.tblQuoteTableAdapter().Fill(ds.tblQuote)
+            Call New cleanersmateDataSetTableAdapters.tblQuoteItemTableAdapter().Fill(ds.tblQuoteItem)
+            Dim saved As DataRow = ds.tblQuote.Select("quoClientID = " & clientID).Single()
+            Assert.Equal("1," & packageID, saved("quoPackages"))
+            Assert.Equal(2, ds.tblQuoteItem.Select("qitQuoteID = " & saved("quoQuoteID").ToString()).Length)
+            Assert.Equal(1, list.GridQuotes.RowCount)
+            Assert.Empty(boxes.Shown)
+            list.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_printed_quote_leaves_out_its_hidden_lines_and_labels_its_bulk_discount()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            Using quote As New frmQuoteMaster(1, clientID, 0)
+                quote.Show()
+                Enter_Line(quote, "Lounge", itemID, 4.5, 3.2)
+                Enter_Line(quote, "Hall", itemID, 5, 4)
+                Enter_Line(quote, "Cupboard", itemID, 2, 2)
+                quote.grdvwQuoteLines.SetRowCellValue(2, "qitHidePrint", True)
+                quote.grdvwQuoteLines.FocusedRowHandle = 0
+                Footer(quote, "qitLocation")
+                Dim printed As String = ""
+                OnShown(Of PrintPreviewFormEx)(
+                    Sub(preview)
+                        printed = Regex.Replace(String.Join(" ", preview.PrintingSystem.Pages.Select(Function(p) p.Text)), "\s+", " ")
+                        preview.Close()
+                    End Sub)
+                quote.btnPrint.PerformClick()
+
+                Assert.Contains("Lounge", printed)
+                Assert.Contains("Hall", printed)
+                Assert.DoesNotContain("Cupboard", printed)
+                Assert.Contains("Totals Over 30 You Pay", printed)
+                Assert.Contains(String.Format("{0:c2}", 7.912D), printed)
+                Assert.Equal("Cupboard", quote.grdvwQuoteLines.GetRowCellValue(2, "qitLocation"))
+            End Using
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_maintenance_plan_is_refused_until_its_package_is_in_the_quote()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            Dim ds As New cleanersmateDataSet
+            Dim packages As New cleanersmateDataSetTableAdapters.tblPackageTableAdapter
+            packages.Fill(ds.tblPackage)
+            ds.tblPackage.FindBytblPackageID(packageID).tblPackageDefault = False
+            packages.Update(ds.tblPackage)
+            Dim plans As New cleanersmateDataSetTableAdapters.tblMaintenanceTableAdapter
+            Dim plan = ds.tblMaintenance.NewtblMaintenanceRow()
+            plan.tblMaintenanceName = "Monthly"
+            plan.tblPackageTypeID = 1
+            plan.tblMaintenanceDefault = False
+            ds.tblMaintenance.AddtblMaintenanceRow(plan)
+            plans.Update(ds.tblMaintenance)
+            ds.tblMaintenance.Clear()
+            plans.Fill(ds.tblMaintenance)
+            Dim planItem = ds.tblMaintenanceItem.NewtblMaintenanceItemRow()
+            planItem.tblMaintenanceItemMaintenanceID = CInt(ds.tblMaintenance(0)("tblMaintenanceID"))
+            planItem.tblMaintenanceItemName = "Per month"
+            planItem.tblMaintenanceItemSplit = 12
+            planItem.tblMaintenanceItemPackageID = packageID
+            ds.tblMaintenanceItem.AddtblMaintenanceItemRow(planItem)
+            Call New cleanersmateDataSetTableAdapters.tblMaintenanceItemTableAdapter().Update(ds.tblMaintenanceItem)
+
+            Using quote As New frmQuoteMaster(1, clientID, 0)
+                quote.Show()
+                Dim monthly As Integer = IndexOf(quote.chkdMaintenancePlans, "tblMaintenanceID", ds.tblMaintenance(0)("tblMaintenanceID"))
+                quote.chkdMaintenancePlans.SetItemCheckState(monthly, CheckState.Checked)
+                Application.DoEvents()
+                Assert.Equal({"Unable to add Maintenance Plan"}, boxes.Shown)
+                Assert.Equal(CheckState.Unchecked, quote.chkdMaintenancePlans.GetItemCheckState(monthly))
+                Assert.Null(quote.grdvwQuoteLines.Bands("Monthly"))
+
+                ' With its package in the quote, the plan's band comes with a column of the package's price in 12 parts.
+                quote.chkdPackages.SetItemCheckState(IndexOf(quote.chkdPackages, "tblPackageID", packageID), CheckState.Checked)
+                quote.chkdMaintenancePlans.SetItemCheckState(monthly, CheckState.Checked)
+                ' 6 x 5 = 30 units at 2.00 with 15% on top: 69.00, 5.75 a month.
+                Enter_Line(quote, "Lounge", itemID, 6, 5)
+                Assert.Equal(CheckState.Checked, quote.chkdMaintenancePlans.GetItemCheckState(monthly))
+                Assert.Equal(5.75D, quote.grdvwQuoteLines.Bands("Monthly").Columns.Select(Function(c) quote.grdvwQuoteLines.GetRowCellValue(0, c)).Single())
+                Assert.Equal(1, boxes.Shown.Count)
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function IndexOf(ByVal list As DevExpress.XtraEditors.CheckedListBoxControl, ByVal field As String, ByVal value As Object) As Integer
+        For i As Integer = 0 To list.ItemCount - 1
+            If DirectCast(list.GetItem(i), DataRowView)(field).Equals(value) Then Return i
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>Runs the action on the next form of the type that opens (a dialog, which blocks its opener meanwhile).</summary>
+    Private Shared Sub OnShown(Of T As Form)(ByVal action As Action(Of T))
+        Dim before As List(Of T) = Application.OpenForms.OfType(Of T)().ToList()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim form As T = Application.OpenForms.OfType(Of T)().Except(before).FirstOrDefault()
+                                   If form Is Nothing OrElse Not form.Visible Then Return
+                                   timer.Dispose()
+                                   action(form)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Closes the message boxes the program shows while it lives, keeping their captions.</summary>
+    Private Class MessageBoxes
+        Implements IDisposable
+
+        Public ReadOnly Shown As New List(Of String)
+        Private WithEvents _timer As New Timer With {.Interval = 50, .Enabled = True}
+
+        Private Sub _timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+            For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(MessageBox)).ToList()
+                Shown.Add(box.Text)
+                box.Close()
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _timer.Dispose()
+        End Sub
+    End Class
+End Class
