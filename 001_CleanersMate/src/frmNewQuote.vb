@@ -76,7 +76,8 @@ Public Class frmNewQuote
                     Dim QTID As Integer = Convert.ToInt32(GridQuotes.CurrentRow.Cells(0).Value)
 
                     'Remove row from databound grid     
-                    GridQuotes.Rows.Remove(GridQuotes.CurrentRow)
+                    ' The grid's current row is the binding source's; Mono's grid would drop only its own row.
+                    TblQuoteBindingSource.RemoveCurrent()
 
                     'update the db
                     Me.TblQuoteTableAdapter.Update(Me.CleanersmateDataSet.tblQuote)

@@ -170,6 +170,16 @@ Public Class QuoteMasterTests
             Assert.Equal(2, ds.tblQuoteItem.Select("qitQuoteID = " & saved("quoQuoteID").ToString()).Length)
             Assert.Equal(1, list.GridQuotes.RowCount)
             Assert.Empty(boxes.Shown)
+
+            ' Deleted from the list, with its lines.
+            boxes.Answer = "Yes"
+            list.GridQuotes.CurrentCell = list.GridQuotes.Rows(0).Cells(1)
+            list.btnDelete.PerformClick()
+            Assert.Equal({"Delete Quote?"}, boxes.Shown)
+            ds = New cleanersmateDataSet
+            Call New cleanersmateDataSetTableAdapters.tblQuoteTableAdapter().Fill(ds.tblQuote)
+            Call New cleanersmateDataSetTableAdapters.tblQuoteItemTableAdapter().Fill(ds.tblQuoteItem)
+            Assert.Equal(0, ds.tblQuote.Count + ds.tblQuoteItem.Count)
             list.Dispose()
         End Using
     End Sub
@@ -274,17 +284,22 @@ Public Class QuoteMasterTests
         timer.Start()
     End Sub
 
-    ''' <summary>Closes the message boxes the program shows while it lives, keeping their captions.</summary>
+    ''' <summary>
+    ''' Answers the message boxes the program shows while it lives with the button Answer names (or
+    ''' closes them), keeping their captions.
+    ''' </summary>
     Private Class MessageBoxes
         Implements IDisposable
 
         Public ReadOnly Shown As New List(Of String)
+        Public Property Answer As String = ""
         Private WithEvents _timer As New Timer With {.Interval = 50, .Enabled = True}
 
         Private Sub _timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
             For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().DeclaringType Is GetType(MessageBox)).ToList()
                 Shown.Add(box.Text)
-                box.Close()
+                Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = Answer)
+                If button IsNot Nothing Then button.PerformClick() Else box.Close()
             Next
         End Sub
 
