@@ -288,10 +288,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal showInGroupColumnFooter As GridColumn, ByVal displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
-            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
-
-        Public Property ShowInGroupColumnFooter As GridColumn
     End Class
 
     ''' <summary>Summary items that tell their owner when they, or the list, change.</summary>
