@@ -19,7 +19,7 @@ Partial Public Class frmCalendarPrint
     Private printInterval As TimeInterval = TimeInterval.Empty
     Private visibleTime As TimeOfDayInterval = TimeOfDayInterval.Day
 
-    Private Sub grpViewType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grpViewType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpViewType.SelectedIndexChanged
         ' Order matters: the view is set, then the report type, then the preview is refreshed.
         Set_View()
         Set_Report_Type()
@@ -168,11 +168,11 @@ Partial Public Class frmCalendarPrint
         Update_View()
     End Sub
 
-    Private Sub tmeDayStart_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmeDayStart_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmeDayStart.EditValueChanged
         UpdateVisibleTime()
     End Sub
 
-    Private Sub tmeDayEnd_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tmeDayEnd_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmeDayEnd.EditValueChanged
         UpdateVisibleTime()
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class frmCalendarPrint
 
 #End Region
 
-    Private Sub rdogrpWeekAppointments_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rdogrpWeekAppointments_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdogrpWeekAppointments.SelectedIndexChanged
         Try
             Select Case rdogrpWeekAppointments.SelectedIndex
                 Case 0
@@ -205,12 +205,12 @@ Partial Public Class frmCalendarPrint
 
     End Sub
 
-    Private Sub cboResources_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboResources_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboResources.EditValueChanged
         Update_View()
 
     End Sub
 
-    Private Sub chkEmployees_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkEmployees_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEmployees.CheckedChanged
         fShowResources = chkEmployees.Checked
         ' Toggling the employee option resets the selection to all employees.
         cboResources.CheckAll()
@@ -219,5 +219,128 @@ Partial Public Class frmCalendarPrint
         Set_Report_Type()
         Update_View()
     End Sub
+
+#Region "View"
+    ''' <summary>
+    ''' Shows the options of the layout chosen in grpViewType: 0 day, 1 week, 2 month.
+    ''' </summary>
+    Private Sub Set_View()
+        Select Case grpViewType.SelectedIndex
+            Case 0
+                tabTopOptions.SelectedTabPage = pgeDay
+            Case 1
+                tabTopOptions.SelectedTabPage = pgeWeek
+            Case 2
+                tabTopOptions.SelectedTabPage = pgeMonth
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The pickers start on the calendar's date (its day, the week from the first day of its week,
+    ''' its month) and the day's hours on the working hours. The layout follows the calendar's view;
+    ''' a work week prints as a week. The layout is chosen last, so its handler previews the span set.
+    ''' </summary>
+    Private Sub Set_View_Defaults()
+        UnsubscribeEvents()
+        StartDate = fStartDate.Date
+        EndDate = fStartDate.Date.AddDays(1)
+        StartWeek = fStartDate.Date.AddDays(-((7 + fStartDate.DayOfWeek - Globalization.CultureInfo.CurrentCulture.DateTimeFormat.FirstDayOfWeek) Mod 7))
+        EndWeek = StartWeek.AddDays(7)
+        dteMonthStart.DateTime = New Date(fStartDate.Year, fStartDate.Month, 1)
+        dteMonthEnd.DateTime = dteMonthStart.DateTime
+        tmeDayStart.EditValue = myStartDate
+        tmeDayEnd.EditValue = myEndDate
+        SubscribeEvents()
+
+        Select Case fViewType
+            Case SchedulerViewType.Day
+                grpViewType.SelectedIndex = 0
+            Case SchedulerViewType.Month
+                grpViewType.SelectedIndex = 2
+            Case Else
+                grpViewType.SelectedIndex = 1
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Makes the report of the chosen layout, by employee when chkEmployees is ticked, and shows it
+    ''' in the preview. The day layout prints the hours of visibleTime.
+    ''' </summary>
+    Private Sub Set_Report_Type()
+        Dim newReport As XtraSchedulerReport
+        Select Case grpViewType.SelectedIndex
+            Case 0
+                newReport = New repCalendarDay(visibleTime, fShowResources)
+            Case 1
+                newReport = New repCalendarWeek(fShowResources)
+            Case 2
+                newReport = New repCalendarMonth(fShowResources)
+            Case Else
+                Exit Sub
+        End Select
+        If previewReport IsNot Nothing Then
+            previewReport.Dispose()
+        End If
+        previewReport = newReport
+        previewReport.PrintAdapter = fPrintAdapter
+        prvReport.PrintingSystem = previewReport.PrintingSystem
+    End Sub
+
+    ''' <summary>
+    ''' Previews the report over the span of the chosen layout's pickers (whole months for the month
+    ''' layout) and, by employee, over the employees ticked in cboResources (all when none is).
+    ''' </summary>
+    Private Sub Update_View()
+        If previewReport Is Nothing Then
+            Exit Sub
+        End If
+        Select Case grpViewType.SelectedIndex
+            Case 0
+                printInterval = New TimeInterval(StartDate, EndDate)
+            Case 1
+                printInterval = New TimeInterval(StartWeek, EndWeek)
+            Case 2
+                Dim firstMonth As New Date(dteMonthStart.DateTime.Year, dteMonthStart.DateTime.Month, 1)
+                Dim lastMonth As New Date(dteMonthEnd.DateTime.Year, dteMonthEnd.DateTime.Month, 1)
+                printInterval = New TimeInterval(firstMonth, lastMonth.AddMonths(1))
+        End Select
+        fPrintAdapter.SchedulerStorage = fStorage
+        fPrintAdapter.TimeInterval = printInterval
+        fPrintAdapter.ResourceIds = CStr(cboResources.EditValue).Split(","c)
+        previewReport.CreateDocument()
+    End Sub
+
+    ''' <summary>
+    ''' Attaches the date pickers' handlers, which keep each start before its end and refresh the
+    ''' preview.
+    ''' </summary>
+    Private Sub SubscribeEvents()
+        AddHandler dteDayStart.EditValueChanged, AddressOf dteDayStart_EditValueChanged
+        AddHandler dteDayEnd.EditValueChanged, AddressOf dteDayEnd_EditValueChanged
+        AddHandler dteWeekStart.EditValueChanged, AddressOf dteWeekStart_EditValueChanged
+        AddHandler dteWeekEnd.EditValueChanged, AddressOf dteWeekEnd_EditValueChanged
+        AddHandler dteMonthStart.EditValueChanged, AddressOf dteMonthStart_EditValueChanged
+        AddHandler dteMonthEnd.EditValueChanged, AddressOf dteMonthEnd_EditValueChanged
+    End Sub
+
+    Private Sub UnsubscribeEvents()
+        RemoveHandler dteDayStart.EditValueChanged, AddressOf dteDayStart_EditValueChanged
+        RemoveHandler dteDayEnd.EditValueChanged, AddressOf dteDayEnd_EditValueChanged
+        RemoveHandler dteWeekStart.EditValueChanged, AddressOf dteWeekStart_EditValueChanged
+        RemoveHandler dteWeekEnd.EditValueChanged, AddressOf dteWeekEnd_EditValueChanged
+        RemoveHandler dteMonthStart.EditValueChanged, AddressOf dteMonthStart_EditValueChanged
+        RemoveHandler dteMonthEnd.EditValueChanged, AddressOf dteMonthEnd_EditValueChanged
+    End Sub
+
+    ''' <summary>
+    ''' The day layout prints only the hours between the two time pickers, so its report is made
+    ''' again for them.
+    ''' </summary>
+    Private Sub UpdateVisibleTime()
+        visibleTime = New TimeOfDayInterval(CDate(tmeDayStart.EditValue).TimeOfDay, CDate(tmeDayEnd.EditValue).TimeOfDay)
+        Set_Report_Type()
+        Update_View()
+    End Sub
+#End Region
 
 End Class

@@ -2,6 +2,8 @@ Public Class frmResourcesEdit
 
     Private Sub PlResourcesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlResourcesBindingNavigatorSaveItem.Click, btnSave.Click
         Me.Validate()
+        ' The colour box is filled in code, not validated, and Mono's EndEdit writes only validated boxes.
+        ResColourTextBox.DataBindings("Text").WriteValue()
         Me.PlResourcesBindingSource.EndEdit()
         Me.PlResourcesTableAdapter.Update(Me.CleanersmateDataSet.plResources)
         ' The toolbar save keeps the form open; only the Save button closes it.
@@ -31,6 +33,16 @@ Public Class frmResourcesEdit
 
     Private Sub PlResourcesBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlResourcesBindingSource.CurrentChanged
         Update_Colour()
+    End Sub
+
+    ''' <summary>
+    ''' The row the navigator adds becomes the current one, as on Windows; Mono's BindingSource
+    ''' leaves the position where it was.
+    ''' </summary>
+    Private Sub PlResourcesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PlResourcesBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.PlResourcesBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

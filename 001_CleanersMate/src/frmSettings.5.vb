@@ -459,17 +459,17 @@ Partial Public Class frmSettings
         Try
             Dim bk As Integer
             Dim dt As DateTime
-            bk = ResResourceNameComboBox.SelectedIndex
+            bk = ResResourceNameComboBox.SelectedValue
             dt = datCalendarUpdate.Value
             ' Only appointments with no resource that start strictly before the chosen date and
-            ' time are set to resource 1. Appointments that already have a resource are untouched.
-            Dim strAppt As String = "UPDATE tblAppointment SET tblAppointment.appResourceID = 1 WHERE ((tblAppointment.appResourceID Is Null) AND (tblAppointment.appStartDate< ?));"
+            ' time are given the selected user. Appointments that already have a resource are untouched.
+            Dim strAppt As String = "UPDATE tblAppointment SET tblAppointment.appResourceID = ? WHERE ((tblAppointment.appResourceID Is Null) AND (tblAppointment.appStartDate< ?));"
             Dim sConnection As String = My.Settings.cleanersmateConnectionString
             Dim objConnection As Object = New OleDb.OleDbConnection(sConnection)
             objConnection.Open()
             Dim objcommand As Object = New OleDb.OleDbCommand(strAppt, objConnection)
-            ' OleDb binds parameters by position, not by name, so this must stay the only "?" or
-            ' stay in matching order.
+            ' OleDb binds parameters by position, not by name, so these must stay in matching order.
+            objcommand.Parameters.Add("?", OleDb.OleDbType.Integer).Value = bk
             objcommand.Parameters.Add("?", OleDb.OleDbType.Date).Value = dt
             objcommand.ExecuteNonQuery()
             objcommand.dispose()

@@ -226,7 +226,8 @@ Namespace DevExpress.XtraEditors
                     _emptyValue = newValue
                     If Not wasEmpty Then OnEditValueChanged(EventArgs.Empty)
                 ElseIf CDate(newValue) <> Value Then
-                    Value = CDate(newValue)
+                    ' A time alone (CDate of a time is on 1 January of year 1) keeps its time of day.
+                    Value = If(CDate(newValue) < MinDate, MinDate.Date + CDate(newValue).TimeOfDay, CDate(newValue))
                 ElseIf wasEmpty Then
                     _isEmpty = False
                     OnEditValueChanged(EventArgs.Empty)
@@ -509,6 +510,8 @@ Namespace DevExpress.XtraEditors
 
         Private WithEvents _properties As New RepositoryItemCheckedComboBoxEdit
         Private WithEvents _list As New CheckedListBox With {.CheckOnClick = True, .Size = New Size(200, 120)}
+        ' The DataSource's rows, listed again when they change.
+        Private WithEvents _rows As IBindingList
         Private ReadOnly _dropDown As New ToolStripDropDown
 
         Public Sub New()
@@ -553,9 +556,10 @@ Namespace DevExpress.XtraEditors
             Return Convert.ToString(If(member Is Nothing, row, member.GetValue(row)))
         End Function
 
-        Private Sub FillList() Handles _properties.PropertiesChanged
+        Private Sub FillList() Handles _properties.PropertiesChanged, _rows.ListChanged
             _list.Items.Clear()
             _list.DisplayMember = _properties.DisplayMember
+            _rows = If(_properties.DataSource Is Nothing, Nothing, TryCast(ListBindingHelper.GetList(_properties.DataSource), IBindingList))
             If _properties.DataSource IsNot Nothing Then
                 For Each row As Object In ListBindingHelper.GetList(_properties.DataSource)
                     _list.Items.Add(row)

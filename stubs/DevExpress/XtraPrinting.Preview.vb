@@ -1,7 +1,7 @@
 ' Stand-in for the preview of DevExpress.XtraPrinting (DevExpress.XtraPrinting.Control and .Preview), which can't be
 ' had here: PrintControl shows a printing system's pages, the preview form wraps it with a tool bar (print, zoom,
 ' pages, PDF export, watermark, close) whose commands follow PrintingSystem.SetCommandVisibility, and the bar and item
-' types that the program's print form declares.
+' types that the program's print form declares, whose preview bars run their items' commands on its PrintControl.
 Imports System.ComponentModel
 Imports DevExpress.XtraPrinting.Control
 
@@ -232,9 +232,14 @@ Namespace DevExpress.XtraPrinting.Preview
         End Sub
     End Class
 
-    ''' <summary>Links preview bar items to the PrintControl whose commands they run.</summary>
+    ''' <summary>
+    ''' Links preview bar items to the PrintControl whose commands they run: each preview bar of its
+    ''' Bars shows its items as buttons, and a button runs its item's command on the control's pages.
+    ''' </summary>
     Public Class PrintBarManager
         Inherits XtraBars.BarManager
+
+        Private WithEvents _bars As New XtraEditors.Controls.NotifyingCollection(Of XtraBars.Bar)
 
         Public Sub New()
         End Sub
@@ -244,13 +249,83 @@ Namespace DevExpress.XtraPrinting.Preview
         End Sub
 
         Public Property PrintControl As PrintControl
+
+        Public ReadOnly Property Bars As XtraEditors.Controls.NotifyingCollection(Of XtraBars.Bar)
+            Get
+                Return _bars
+            End Get
+        End Property
+
+        Private Sub _bars_CollectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles _bars.CollectionChanged
+            For Each bar As XtraBars.Bar In _bars
+                If TypeOf bar Is PreviewBar Then DirectCast(bar, PreviewBar).Manager = Me
+            Next
+        End Sub
+
+        ''' <summary>Runs a command on the pages that PrintControl shows.</summary>
+        Friend Sub ExecCommand(ByVal command As PrintingSystemCommand)
+            Dim ps As PrintingSystemBase = PrintControl?.PrintingSystem
+            If ps Is Nothing Then Return
+            Select Case command
+                Case PrintingSystemCommand.Print
+                    Using document As System.Drawing.Printing.PrintDocument = ps.CreatePrintDocument(), dialog As New PrintDialog With {.Document = document, .UseEXDialog = True}
+                        If dialog.ShowDialog(PrintControl.FindForm()) = DialogResult.OK Then document.Print()
+                    End Using
+                Case PrintingSystemCommand.PrintDirect : ps.Print()
+                Case PrintingSystemCommand.ZoomIn : PrintControl.Zoom *= 1.25!
+                Case PrintingSystemCommand.ZoomOut : PrintControl.Zoom /= 1.25!
+                Case PrintingSystemCommand.ShowFirstPage : PrintControl.SelectedPageIndex = 0
+                Case PrintingSystemCommand.ShowPrevPage : PrintControl.SelectedPageIndex -= 1
+                Case PrintingSystemCommand.ShowNextPage : PrintControl.SelectedPageIndex += 1
+                Case PrintingSystemCommand.ShowLastPage : PrintControl.SelectedPageIndex = PrintControl.PageCount - 1
+                Case PrintingSystemCommand.ExportPdf
+                    Using dialog As New SaveFileDialog With {.Filter = "PDF files (*.pdf)|*.pdf", .FileName = ps.DocumentName & ".pdf"}
+                        If dialog.ShowDialog(PrintControl.FindForm()) = DialogResult.OK Then ps.ExportToPdf(dialog.FileName)
+                    End Using
+                Case PrintingSystemCommand.ClosePreview : PrintControl.FindForm()?.Close()
+            End Select
+        End Sub
     End Class
 
+    ''' <summary>A preview tool bar: shown in its StandaloneBarDockControl, a button for each command item given to it.</summary>
     Public Class PreviewBar
         Inherits XtraBars.Bar
 
+        Private ReadOnly _items As New List(Of XtraBars.BarItem)
+        Private WithEvents _toolStrip As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .AutoSize = True}
+        Private _dockControl As XtraBars.StandaloneBarDockControl
+
         Public Property BarName As String = ""
         Public Property Text As String = ""
+        Friend Property Manager As PrintBarManager
+
+        Public Property StandaloneBarDockControl As XtraBars.StandaloneBarDockControl
+            Get
+                Return _dockControl
+            End Get
+            Set(ByVal value As XtraBars.StandaloneBarDockControl)
+                _dockControl?.Controls.Remove(_toolStrip)
+                _dockControl = value
+                value?.Controls.Add(_toolStrip)
+            End Set
+        End Property
+
+        Public Sub AddItems(ByVal items() As XtraBars.BarItem)
+            _items.AddRange(items)
+            ShowItems()
+        End Sub
+
+        ' Shown again when the bar first shows, as the items' captions may be set after they are added.
+        Private Sub ShowItems() Handles _toolStrip.HandleCreated
+            _toolStrip.Items.Clear()
+            For Each item As XtraBars.BarItem In _items
+                Dim command As PrintPreviewBarItem = TryCast(item, PrintPreviewBarItem)
+                If command Is Nothing Then Continue For
+                Dim button As New ToolStripButton(command.Caption)
+                AddHandler button.Click, Sub() Manager?.ExecCommand(command.Command)
+                _toolStrip.Items.Add(button)
+            Next
+        End Sub
     End Class
 
     ''' <summary>A preview tool bar button that runs one printing-system command.</summary>
