@@ -356,6 +356,7 @@ Partial Public Class repClientStatement
         Me.DataMember = "qryInvoiceReport"
         Me.Margins = New System.Drawing.Printing.Margins(50, 50, 50, 50)
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Version = "11.2"
         CType(Me.tblLinesHeader, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tblLine, System.ComponentModel.ISupportInitialize).EndInit()

@@ -585,6 +585,7 @@ Partial Public Class repInvoice
         Me.DataMember = "qryInvoiceReport"
         Me.Margins = New System.Drawing.Printing.Margins(50, 50, 50, 50)
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Version = "11.2"
         Me.Watermark.Font = New System.Drawing.Font("Verdana", 60.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Watermark.ForeColor = System.Drawing.Color.Red

@@ -193,6 +193,7 @@ Partial Public Class repQuoteMaster
         Me.Landscape = True
         Me.Margins = New System.Drawing.Printing.Margins(100, 99, 50, 50)
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Version = "11.2"
         CType(Me.CleanersmateDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
