@@ -155,11 +155,11 @@ Namespace DevExpress.XtraPrinting.Preview
             AddCommand("Quick Print", PrintingSystemCommand.PrintDirect, Sub() PrintingSystem.Print())
             AddCommand("Zoom In", PrintingSystemCommand.ZoomIn, Sub() PrintControl.Zoom *= 1.25!)
             AddCommand("Zoom Out", PrintingSystemCommand.ZoomOut, Sub() PrintControl.Zoom /= 1.25!)
-            AddCommand("First Page", PrintingSystemCommand.ShowFirstPage, Sub() GoToPage(0))
-            AddCommand("Previous Page", PrintingSystemCommand.ShowPrevPage, Sub() GoToPage(PrintControl.SelectedPageIndex - 1))
-            AddCommand("Next Page", PrintingSystemCommand.ShowNextPage, Sub() GoToPage(PrintControl.SelectedPageIndex + 1))
-            AddCommand("Last Page", PrintingSystemCommand.ShowLastPage, Sub() GoToPage(PrintControl.PageCount - 1))
-            AddCommand("Export to PDF...", PrintingSystemCommand.ExportPdf, AddressOf ExportPdf)
+            AddCommand("First", PrintingSystemCommand.ShowFirstPage, Sub() GoToPage(0))
+            AddCommand("Previous", PrintingSystemCommand.ShowPrevPage, Sub() GoToPage(PrintControl.SelectedPageIndex - 1))
+            AddCommand("Next", PrintingSystemCommand.ShowNextPage, Sub() GoToPage(PrintControl.SelectedPageIndex + 1))
+            AddCommand("Last", PrintingSystemCommand.ShowLastPage, Sub() GoToPage(PrintControl.PageCount - 1))
+            AddCommand("PDF...", PrintingSystemCommand.ExportPdf, AddressOf ExportPdf)
             AddCommand("Watermark...", PrintingSystemCommand.Watermark, AddressOf EditWatermark)
             AddCommand("Close", PrintingSystemCommand.ClosePreview, AddressOf Close)
             _bar.Items.Add(_pageLabel)
@@ -183,7 +183,15 @@ Namespace DevExpress.XtraPrinting.Preview
 
         Private Sub AddCommand(ByVal caption As String, ByVal command As PrintingSystemCommand, ByVal action As Action)
             Dim button As New ToolStripButton(caption) With {.Tag = command}
-            AddHandler button.Click, Sub() action()
+            AddHandler button.Click,
+                Sub()
+                    Try
+                        action()
+                    Catch ex As Exception
+                        ' No printer, or a file that can't be written: the preview stays open.
+                        MessageBox.Show(Me, ex.Message, caption.TrimEnd("."c), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End Try
+                End Sub
             _bar.Items.Add(button)
         End Sub
 
