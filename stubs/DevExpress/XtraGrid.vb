@@ -24,7 +24,7 @@ Namespace DevExpress.XtraGrid
     ''' </summary>
     Public Class GridControl
         Inherits Panel
-        Implements ISupportInitialize
+        Implements ISupportInitialize, XtraPrinting.IPrintable
 
         ''' <summary>The handle of no row.</summary>
         Public Const InvalidRowHandle As Integer = Integer.MinValue
@@ -131,14 +131,23 @@ Namespace DevExpress.XtraGrid
             Dim source As BindingSource = CreateSource()
             main.Attach(_mainHost, source)
 
+            BindDetail(source)
+        End Sub
+
+        ''' <summary>The first level's template view shows the focused row's rows of its relation, once the rows are ready.</summary>
+        Private Sub BindDetail(ByVal source As BindingSource)
             Dim node As GridLevelNode = If(LevelTree.Nodes.Count > 0, LevelTree.Nodes(0), Nothing)
             Dim detail As ColumnView = If(node Is Nothing, Nothing, TryCast(node.LevelTemplate, ColumnView))
-            If detail IsNot Nothing AndAlso node.RelationName <> "" AndAlso _detailHost Is Nothing Then
-                _detailHost = New GridViewHost With {.Dock = DockStyle.Bottom, .Height = Math.Max(Height \ 2, 120)}
-                Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
-                Controls.Add(_detailHost)
-                detail.Attach(_detailHost, New BindingSource(source, node.RelationName))
+            If detail Is Nothing OrElse node.RelationName = "" OrElse _detailHost IsNot Nothing Then Return
+            Dim initializing As ISupportInitializeNotification = source
+            If Not initializing.IsInitialized Then
+                AddHandler initializing.Initialized, Sub(sender, e) BindDetail(source)
+                Return
             End If
+            _detailHost = New GridViewHost With {.Dock = DockStyle.Bottom, .Height = Math.Max(Height \ 2, 120)}
+            Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
+            Controls.Add(_detailHost)
+            detail.Attach(_detailHost, New BindingSource(source, node.RelationName))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -148,6 +157,11 @@ Namespace DevExpress.XtraGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             Bind()
+        End Sub
+
+        ''' <summary>A report prints the grid through its main view's print info.</summary>
+        Private Sub CreateArea(ByVal areaName As String, ByVal graph As XtraPrinting.IBrickGraphics) Implements XtraPrinting.IPrintable.CreateArea
+            _mainView?.CreatePrintInfo().CreateArea(areaName, graph)
         End Sub
     End Class
 
@@ -274,10 +288,7 @@ Namespace DevExpress.XtraGrid
 
         Public Sub New(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal showInGroupColumnFooter As GridColumn, ByVal displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
-            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
-
-        Public Property ShowInGroupColumnFooter As GridColumn
     End Class
 
     ''' <summary>Summary items that tell their owner when they, or the list, change.</summary>
@@ -437,7 +448,7 @@ Namespace DevExpress.XtraGrid
                 If _view Is Nothing OrElse _view.IsInitializing Then Return
                 For Each column As GridColumn In _view.GetVisibleColumns()
                     Dim tableColumn As DataGridViewColumn
-                    If TypeOf column.ColumnEdit Is RepositoryItemCheckEdit Then
+                    If TypeOf column.ColumnEdit Is RepositoryItemCheckEdit OrElse (column.ColumnEdit Is Nothing AndAlso _view.GetColumnType(column) Is GetType(Boolean)) Then
                         tableColumn = New DataGridViewCheckBoxColumn
                     Else
                         tableColumn = New DataGridViewTextBoxColumn
