@@ -17,16 +17,6 @@ Public Class ReportTests
         _data.Dispose()
     End Sub
 
-    ''' <summary>Puts rows in place (dates as stored: 'yyyy-MM-dd HH:mm:ss').</summary>
-    Private Sub Run(ByVal sql As String)
-        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & _data.DatabaseFile)
-            cnn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>Where the program writes its PDF reports (CommonApplicationData\CleanersMate\Reports).</summary>
     Private Shared Function ReportFile(ByVal name As String) As String
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "CleanersMate", "Reports", name)
@@ -81,8 +71,8 @@ Public Class ReportTests
 
     <Fact>
     Public Sub A_statement_prints_and_mails_the_invoices_of_its_period_and_a_period_without_any_has_nothing_to_print()
-        Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal, invServicesSummary) VALUES " &
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal, invServicesSummary) VALUES " &
             "(900, 1, 3, 'INV0101', '2024-03-05 00:00:00', 120.5, 'Carpets'), (900, 1, 4, 'INV0102', '2024-03-20 00:00:00', 80, 'Upholstery'), " &
             "(900, 1, 3, 'INV0103', '2024-05-02 00:00:00', 999, 'Stairs'), (900, 2, 3, 'QUO0104', '2024-03-10 00:00:00', 555, 'Rugs'), " &
             "(901, 1, 3, 'INV0105', '2024-03-11 00:00:00', 777, 'Hall')")
