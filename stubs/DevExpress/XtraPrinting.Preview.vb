@@ -330,7 +330,15 @@ Namespace DevExpress.XtraPrinting.Preview
                 Dim command As PrintPreviewBarItem = TryCast(item, PrintPreviewBarItem)
                 If command Is Nothing Then Continue For
                 Dim button As New ToolStripButton(command.Caption)
-                AddHandler button.Click, Sub() Manager?.ExecCommand(command.Command)
+                AddHandler button.Click,
+                    Sub()
+                        Try
+                            Manager?.ExecCommand(command.Command)
+                        Catch ex As Exception
+                            ' No printer, or a file that can't be written: the form stays open.
+                            MessageBox.Show(_toolStrip.FindForm(), ex.Message, command.Caption.TrimEnd("."c), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    End Sub
                 _toolStrip.Items.Add(button)
             Next
         End Sub
