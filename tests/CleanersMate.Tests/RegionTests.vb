@@ -1,4 +1,3 @@
-Imports System.IO
 Imports Xunit
 Imports CleanersMate
 
@@ -10,22 +9,8 @@ Public Class RegionTests
     Implements IDisposable
 
     Private ReadOnly _data As New TestData
-    ' The form reads Data\regions.xml beside the program, which under the test run is the test host:
-    ' the copy the build puts beside the tests goes there while the test runs.
-    Private ReadOnly _regions As String = Path.Combine(Application.StartupPath, "Data", "regions.xml")
-    Private ReadOnly _regionsAdded As Boolean = Not File.Exists(_regions)
-    Private ReadOnly _folderAdded As Boolean = Not Directory.Exists(Path.GetDirectoryName(_regions))
-
-    Public Sub New()
-        If _regionsAdded Then
-            Directory.CreateDirectory(Path.GetDirectoryName(_regions))
-            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "regions.xml"), _regions)
-        End If
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If _regionsAdded Then File.Delete(_regions)
-        If _folderAdded Then Directory.Delete(Path.GetDirectoryName(_regions))
         _data.Dispose()
     End Sub
 

@@ -5,18 +5,26 @@ Imports System.IO
 
 ''' <summary>
 ''' A fresh copy of the template database in a temporary DataDirectory, as the program's startup
-''' sets it, removed again when the test ends.
+''' sets it, removed again when the test ends. The forms also read Data\regions.xml beside the
+''' program, which under the test run is the test host: the copy the build puts beside the tests
+''' stands there while the test runs.
 ''' </summary>
 Public Class TestData
     Implements IDisposable
 
     Public ReadOnly Folder As String
+    Private ReadOnly _regions As String = Path.Combine(Application.StartupPath, "Data", "regions.xml")
+    Private ReadOnly _regionsAdded As Boolean = Not File.Exists(_regions)
 
     Public Sub New()
         Folder = Path.Combine(Path.GetTempPath(), "cleanersmate-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Folder, "Data"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "cleanersmate.mdb"), DatabaseFile)
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        If _regionsAdded Then
+            Directory.CreateDirectory(Path.GetDirectoryName(_regions))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "regions.xml"), _regions)
+        End If
     End Sub
 
     Public ReadOnly Property DatabaseFile As String
@@ -36,6 +44,7 @@ Public Class TestData
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If _regionsAdded Then File.Delete(_regions)
         Try
             Directory.Delete(Folder, True)
         Catch ex As IOException
