@@ -26,9 +26,9 @@ Public Class ReportTests
         Return Regex.Replace(text, "\s+", " ")
     End Function
 
-    ''' <summary>The text of a PDF as pdftotext lays it out, on one line.</summary>
+    ''' <summary>The text of a PDF as pdftotext reads it in the order it was written, on one line.</summary>
     Private Shared Function PdfText(ByVal file As String) As String
-        Dim start As New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim start As New ProcessStartInfo("pdftotext", "-raw """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using reader As Process = Process.Start(start)
             Dim text As String = reader.StandardOutput.ReadToEnd()
             reader.WaitForExit()
