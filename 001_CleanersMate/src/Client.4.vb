@@ -128,6 +128,8 @@ Partial Public Class Client
             ' current item to the new row.
             Dim dr As DataRow = CType(bs.Current, DataRowView).Row
             Dim drv As DataRowView = CType(bs.AddNew, DataRowView)
+            ' Mono's AddNew leaves the position on the row that was current, so EndEdit would miss the copy.
+            bs.Position = bs.Count - 1
             For colIndex As Integer = 0 To dr.Table.Columns.Count - 1
                 Dim dc As DataColumn = dr.Table.Columns(colIndex)
 
@@ -248,6 +250,11 @@ Partial Public Class Client
             CliTitleIDComboBox.SelectedValue = DBNull.Value
         End If
 
+        ' Mono's EndEdit writes no box to the row, so each is written here, before the row's own
+        ' changes below (a created date only on a new client: a box can show no empty date).
+        For Each b As Binding In TblClientBindingSource.CurrencyManager.Bindings
+            If blnIsNew OrElse b.Control IsNot CliCreated_dtDateTimePicker Then b.WriteValue()
+        Next
         ' A blank business name or fax is stored as DBNull, not as empty text.
         If CliBusinessNameTextBox.Text = "" Then
             Dim dr As DataRowView = TblClientBindingSource.Current
@@ -527,6 +534,9 @@ Partial Public Class Client
     ''' tblClient must be filled before the Find calls below.
     ''' </summary>
     Private Sub Client_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
+        For Each b As Binding In TblClientBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Invoice.Parse_Amount : Next
+        For Each grid As DataGridView In {TblInvoiceDataGridView, TblQuoteDataGridView, TblQuoteMasterDataGridView} : AddHandler grid.CellFormatting, AddressOf Invoice.Show_Item_Text : Next
 
         Me.TblPackageTypeTableAdapter.Fill(Me.CleanersmateDataSet.tblPackageType)
 
@@ -557,6 +567,8 @@ Partial Public Class Client
             ' An ID of 0 starts a new client with default values.
             If passClientID = 0 Then
                 TblClientBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the row that was current.
+                TblClientBindingSource.Position = TblClientBindingSource.Count - 1
                 Set_New_defaults()
             Else
                 Dim intPos As Integer
@@ -566,6 +578,11 @@ Partial Public Class Client
         End If
 
         Set_Regional()
+        ' Mono drops a relation bound before its parent was ready, and its grid keeps the columns it
+        ' found then: both are bound again now that the client is current.
+        TblInvoiceBindingSource.DataMember = "tblClienttblInvoice" : TblQuoteBindingSource.DataMember = "tblClienttblInvoice"
+        TblInvoiceDataGridView.DataSource = Nothing : TblInvoiceDataGridView.DataSource = TblInvoiceBindingSource
+        TblQuoteDataGridView.DataSource = Nothing : TblQuoteDataGridView.DataSource = TblQuoteBindingSource
         TblInvoiceBindingSource.Filter = "invInvoiceTypeID = 1"
         TblQuoteBindingSource.Filter = "invInvoiceTypeID = 2"
         ' Newest first. Copy_Invoice_Quote removes this sort before moving to a copied row.

@@ -315,6 +315,8 @@ Partial Public Class Client
         passClientID = 0
 
         TblClientBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the row that was current.
+        TblClientBindingSource.Position = TblClientBindingSource.Count - 1
         Set_New_defaults()
 
         ' Invoices and quotes live in the same table, told apart by type 1 and type 2, and are
@@ -618,6 +620,8 @@ SkipSMS:
                 ' The folder path is stored on the current record and persisted by the following
                 ' save.
                 row1.Item("CliFilesLoc") = _folderName
+                ' Mono shows no change made to the row in its bound box.
+                CliFilesLocTextBox.DataBindings(0).ReadValue()
 
                 Me.pictFilePreview.Visible = True
                 Me.pnlCreateClientFolder.Visible = False

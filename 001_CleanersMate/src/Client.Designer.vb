@@ -774,7 +774,7 @@ Partial Class Client
         Me.Label2.Size = New System.Drawing.Size(316, 1)
         Me.Label2.TabIndex = 57
         'CliNoMailCheckBox
-        Me.CliNoMailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblClientBindingSource, "cliNoMail", True))
+        Me.CliNoMailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblClientBindingSource, "cliNoMail", True))
         Me.CliNoMailCheckBox.Location = New System.Drawing.Point(694, 224)
         Me.CliNoMailCheckBox.Name = "CliNoMailCheckBox"
         Me.CliNoMailCheckBox.Size = New System.Drawing.Size(23, 24)

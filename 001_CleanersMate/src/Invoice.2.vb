@@ -64,6 +64,8 @@ Partial Public Class Invoice
         ' request starts a new record.
         If passInvoiceID = 0 Or AddNew Then
             TblInvoiceBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the row that was current.
+            TblInvoiceBindingSource.Position = TblInvoiceBindingSource.Count - 1
             Navigator_Buttons_Show(False)
             ' Defaults are applied after AddNew so they land on the new row, not the one that was
             ' current.
@@ -78,6 +80,10 @@ Partial Public Class Invoice
             ' Clearing the filter lets the source combo list every source for an existing invoice.
             PlInvoiceSourceBindingSource.Filter = ""
         End If
+        ' Mono drops a relation bound before its parent was ready, and its grid keeps the columns it
+        ' found then: both are bound again now that the invoice is current.
+        TblInvoiceDetailsBindingSource.DataMember = "tblInvoicetblInvoiceDetails"
+        TblInvoiceDetailsDataGridView.DataSource = Nothing : TblInvoiceDetailsDataGridView.DataSource = TblInvoiceDetailsBindingSource
     End Sub
 
     Public Sub Check_Appointments()

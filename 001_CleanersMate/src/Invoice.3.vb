@@ -413,6 +413,22 @@ Partial Public Class Invoice
         End If
     End Sub
     ''' <summary>
+    ''' Reads an amount shown in currency back into its bound column, as Windows' Binding does and
+    ''' Mono's doesn't.
+    ''' </summary>
+    Friend Shared Sub Parse_Amount(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType Is GetType(Decimal) AndAlso TypeOf e.Value Is String AndAlso IsNumeric(e.Value) Then e.Value = CDec(e.Value)
+    End Sub
+    ''' <summary>
+    ''' Shows a combo box column's item text for its value, as Windows' grid does and Mono's doesn't.
+    ''' </summary>
+    Friend Shared Sub Show_Item_Text(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim column = TryCast(CType(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        If column Is Nothing OrElse e.Value Is Nothing Then Exit Sub
+        Dim item = CType(column.DataSource, BindingSource).Cast(Of DataRowView).FirstOrDefault(Function(r) r(column.ValueMember).Equals(e.Value))
+        If item IsNot Nothing Then e.Value = item(column.DisplayMember) : e.FormattingApplied = True
+    End Sub
+    ''' <summary>
     ''' Rebuilds the client block only when it is empty or overWrite is True, so manual edits
     ''' survive a normal reload.
     ''' </summary>

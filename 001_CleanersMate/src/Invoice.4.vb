@@ -86,6 +86,8 @@ Partial Public Class Invoice
         Try
             strDR = CType(bs.Current, DataRowView).Row
             myViewRow = CType(bs.AddNew, DataRowView)
+            ' Mono's AddNew leaves the position on the row that was current, so EndEdit would miss the copy.
+            bs.Position = bs.Count - 1
 
             For indexRecord = 0 To strDR.Table.Columns.Count - 1
                 column = strDR.Table.Columns(indexRecord)
@@ -204,6 +206,8 @@ Partial Public Class Invoice
             ' Validate and EndEdit push pending control edits into the row. Update would send
             ' stale values without them.
             Me.Validate()
+            ' Mono's EndEdit writes no box to the row: the boxes filled in code and the one being typed in.
+            For Each b As Binding In TblInvoiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TblInvoiceBindingSource.EndEdit()
             Me.TblInvoiceTableAdapter.Update(CleanersmateDataSet.tblInvoice)
 
@@ -254,6 +258,9 @@ Partial Public Class Invoice
     ''' the client from the bound text box. Any positive value is used as given.
     ''' </summary>
     Private Sub Invoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
+        For Each b As Binding In TblInvoiceBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Parse_Amount : Next
+        AddHandler TblInvoiceDetailsDataGridView.CellFormatting, AddressOf Show_Item_Text
         'This line of code loads data into the 'CleanersmateDataSet.tblAppointment' table. You can move, or remove it, as needed.
         Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
         'This line of code loads data into the 'CleanersmateDataSet.plInvoiceSource' table. You can move, or remove it, as needed.
@@ -358,6 +365,8 @@ Partial Public Class Invoice
         If e.ClickedItem Is BindingNavigatorAddNewItem Then
             'move to new record
             Me.TblInvoiceBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the row that was current.
+            Me.TblInvoiceBindingSource.Position = Me.TblInvoiceBindingSource.Count - 1
             blnNewRecord = True
 
             Navigator_Buttons_Show(False)

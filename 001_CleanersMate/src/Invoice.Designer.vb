@@ -487,7 +487,7 @@ Partial Class Invoice
         '
         'InvPrintDeliveryCheckBox
         '
-        Me.InvPrintDeliveryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblInvoiceBindingSource, "invPrintDelivery", True))
+        Me.InvPrintDeliveryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblInvoiceBindingSource, "invPrintDelivery", True))
         Me.InvPrintDeliveryCheckBox.Location = New System.Drawing.Point(751, 546)
         Me.InvPrintDeliveryCheckBox.Name = "InvPrintDeliveryCheckBox"
         Me.InvPrintDeliveryCheckBox.Size = New System.Drawing.Size(23, 24)

@@ -155,6 +155,8 @@ Public Class InvoiceDetails
                 Return False
             End If
             'if everything is valid save the records
+            ' Mono's EndEdit writes no box to the row: the boxes filled in code and the one being typed in.
+            For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             TblInvoiceDetailsBindingSource.EndEdit()
             Me.TblInvoiceDetailsTableAdapter.Update(Me.CleanersmateDataSet.tblInvoiceDetails)
             blnRecordSaved = True
@@ -185,6 +187,8 @@ Public Class InvoiceDetails
 
     End Sub
     Private Sub InvoiceDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
+        For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Invoice.Parse_Amount : Next
 
         ' The service list is filled first so the combo has items when the detail row binds its
         ' SelectedValue.
@@ -208,6 +212,8 @@ Public Class InvoiceDetails
         If passInvoiceDetailsID = 0 Then
             'adding new record
             Me.TblInvoiceDetailsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the row that was current.
+            TblInvoiceDetailsBindingSource.Position = TblInvoiceDetailsBindingSource.Count - 1
 
             'cannot navigate to other records while adding record
             Navigator_Buttons_Show(False)
@@ -348,6 +354,8 @@ Public Class InvoiceDetails
 
             'add new row
             Me.TblInvoiceDetailsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the row that was current.
+            TblInvoiceDetailsBindingSource.Position = TblInvoiceDetailsBindingSource.Count - 1
 
             'cannot navigate to other records while adding record
             Navigator_Buttons_Show(False)

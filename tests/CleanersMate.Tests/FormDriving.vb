@@ -1,0 +1,53 @@
+''' <summary>
+''' Drives the program's modal forms as a user does: while an action runs (a button that opens a
+''' dialog), each form of a type that becomes visible is handed once to a routine that fills it in
+''' and closes it.
+''' </summary>
+Public Module FormDriving
+
+    ''' <summary>Runs action, handing each visible form of type T to handle once; gives how many were handled.</summary>
+    Public Function Handling(Of T As Form)(ByVal action As Action, ByVal handle As Action(Of T)) As Integer
+        Dim handled As New List(Of Form)
+        Dim onIdle As EventHandler =
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If TypeOf f Is T AndAlso f.Visible AndAlso Not handled.Contains(f) Then
+                        handled.Add(f)
+                        handle(DirectCast(f, T))
+                        Exit For
+                    End If
+                Next
+            End Sub
+        AddHandler Application.Idle, onIdle
+        Try
+            action()
+        Finally
+            RemoveHandler Application.Idle, onIdle
+        End Try
+        Return handled.Count
+    End Function
+
+    ''' <summary>Shows form modally over a new owner of the given name, handing it to handle once it is up.</summary>
+    Public Function Shown(Of T As Form)(ByVal form As T, ByVal ownerName As String, ByVal handle As Action(Of T)) As DialogResult
+        Dim result As DialogResult
+        Using owner As New Form With {.Name = ownerName}
+            owner.Show()
+            Assert_Handled(Handling(Of T)(Sub() result = form.ShowDialog(owner), handle))
+        End Using
+        Return result
+    End Function
+
+    Private Sub Assert_Handled(ByVal count As Integer)
+        Xunit.Assert.Equal(1, count)
+    End Sub
+
+    ''' <summary>The rows a query finds in the test database, as the database holds them.</summary>
+    Public Function Rows(ByVal data As TestData, ByVal sql As String) As DataRowCollection
+        Dim result As New DataTable
+        Using adapter As New Mono.Data.Sqlite.SqliteDataAdapter(sql, "Data Source=" & data.DatabaseFile)
+            adapter.Fill(result)
+        End Using
+        Return result.Rows
+    End Function
+
+End Module
