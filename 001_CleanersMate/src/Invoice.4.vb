@@ -480,7 +480,8 @@ Partial Public Class Invoice
                                 Windows.Forms.DialogResult.Yes Then
                 ' Removing the grid row removes its bound row. Update then writes the deletion at
                 ' once, not on the next save.
-                Me.TblInvoiceDetailsDataGridView.Rows.Remove(Me.TblInvoiceDetailsDataGridView.CurrentRow)
+                ' The grid's current row is the binding source's; Mono's grid would drop only its own row.
+                TblInvoiceDetailsBindingSource.RemoveCurrent()
                 Me.TblInvoiceDetailsTableAdapter.Update(Me.CleanersmateDataSet.tblInvoiceDetails)
                 Update_Invoice_Totals()
             End If

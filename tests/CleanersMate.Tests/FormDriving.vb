@@ -8,12 +8,19 @@ Public Module FormDriving
     ''' <summary>Runs action, handing each visible form of type T to handle once; gives how many were handled.</summary>
     Public Function Handling(Of T As Form)(ByVal action As Action, ByVal handle As Action(Of T)) As Integer
         Dim handled As New List(Of Form)
+        Dim failure As Exception = Nothing
         Dim onIdle As EventHandler =
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If TypeOf f Is T AndAlso f.Visible AndAlso Not handled.Contains(f) Then
                         handled.Add(f)
-                        handle(DirectCast(f, T))
+                        ' A failure inside a modal form closes it, and is raised once the action is over.
+                        Try
+                            handle(DirectCast(f, T))
+                        Catch ex As Exception
+                            failure = If(failure, ex)
+                            f.Close()
+                        End Try
                         Exit For
                     End If
                 Next
@@ -24,6 +31,7 @@ Public Module FormDriving
         Finally
             RemoveHandler Application.Idle, onIdle
         End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Return handled.Count
     End Function
 
