@@ -64,8 +64,9 @@ Partial Public Class Invoice
         ' request starts a new record.
         If passInvoiceID = 0 Or AddNew Then
             TblInvoiceBindingSource.AddNew()
-            ' Mono's AddNew leaves the position on the row that was current.
-            TblInvoiceBindingSource.Position = TblInvoiceBindingSource.Count - 1
+            ' Mono's AddNew leaves the position on the row that was current, and tells the lines
+            ' of no first row.
+            TblInvoiceBindingSource.Position = TblInvoiceBindingSource.Count - 1 : TblInvoiceBindingSource.ResetBindings(False)
             Navigator_Buttons_Show(False)
             ' Defaults are applied after AddNew so they land on the new row, not the one that was
             ' current.
@@ -80,9 +81,7 @@ Partial Public Class Invoice
             ' Clearing the filter lets the source combo list every source for an existing invoice.
             PlInvoiceSourceBindingSource.Filter = ""
         End If
-        ' Mono drops a relation bound before its parent was ready, and its grid keeps the columns it
-        ' found then: both are bound again now that the invoice is current.
-        TblInvoiceDetailsBindingSource.DataMember = "tblInvoicetblInvoiceDetails"
+        ' Mono's grid keeps the columns it found in the lines' list as it was first bound.
         TblInvoiceDetailsDataGridView.DataSource = Nothing : TblInvoiceDetailsDataGridView.DataSource = TblInvoiceDetailsBindingSource
     End Sub
 

@@ -314,6 +314,8 @@ Partial Public Class Invoice
                 stpbtnConvert.Visible = True
                 stpsepConvert.Visible = True
         End Select
+        ' Mono's navigator writes its count text after the RefreshItems handler: it writes the same.
+        TblInvoiceBindingNavigator.CountItemFormat = BindingNavigatorCountItem.Text
 
     End Sub
 

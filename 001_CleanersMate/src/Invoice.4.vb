@@ -261,6 +261,9 @@ Partial Public Class Invoice
         ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
         For Each b As Binding In TblInvoiceBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Parse_Amount : Next
         AddHandler TblInvoiceDetailsDataGridView.CellFormatting, AddressOf Show_Item_Text
+        ' Mono drops the lines' relation, bound before the invoices were ready; the lines would then
+        ' list the invoices themselves, and clear their filter.
+        TblInvoiceDetailsBindingSource.DataMember = "tblInvoicetblInvoiceDetails"
         'This line of code loads data into the 'CleanersmateDataSet.tblAppointment' table. You can move, or remove it, as needed.
         Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
         'This line of code loads data into the 'CleanersmateDataSet.plInvoiceSource' table. You can move, or remove it, as needed.

@@ -137,4 +137,153 @@ Public Class ClientTests
         Assert.Equal({8L, "Kitchen"}, appointments(1).ItemArray)
     End Sub
 
+    <Fact>
+    Public Sub An_invoice_made_from_the_client_is_listed_and_counted_in_its_spend()
+        Arrange_Jones()
+        Dim result As DialogResult = Shown(New Client(7, ""), "Main",
+            Sub(form)
+                Dim opened As Integer = Handling(Of Invoice)(Sub() form.NewToolStripButton.PerformClick(),
+                    Sub(invoice)
+                        Assert.Equal("Client", invoice.Owner.Name)
+                        invoice.InvInvoiceSourceIDComboBox.SelectedValue = 1
+                        invoice.InvInvoiceTermsIDComboBox.SelectedValue = 1
+                        invoice.InvInvoiceDeliveryChargeTextBox.Text = "20"
+                        invoice.InvInvoiceDeliveryChargeTextBox.Focus()
+                        invoice.InvInvoiceOurRefTextBox.Focus()
+                        invoice.btnSave.PerformClick()
+                    End Sub)
+                Assert.Equal(1, opened)
+                Assert.Equal(3, form.TblInvoiceDataGridView.RowCount)
+                Assert.Equal(FormatCurrency(120, 2), form.InvoiceTotalTextBox.Text)
+                form.btnCancel.PerformClick()
+            End Sub)
+
+        ' Closing the client writes the new spend (the client was saved before the invoice opened).
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal(120D, CDec(Rows(_data, "SELECT cliClientTotalSpend FROM tblClient WHERE cliClientID = 7")(0)(0)))
+        Assert.Equal(3, Rows(_data, "SELECT * FROM tblInvoice WHERE invClientID = 7 AND invInvoiceTypeID = 1").Count)
+    End Sub
+
+    <Fact>
+    Public Sub An_invoice_opened_from_the_client_list_is_the_one_chosen()
+        Arrange_Jones()
+        Shown(New Client(7, ""), "Main",
+            Sub(form)
+                form.TblInvoiceDataGridView.CurrentCell = form.TblInvoiceDataGridView.Rows(1).Cells(1)
+                Dim opened As Integer = Handling(Of Invoice)(Sub() form.OpenToolStripButton.PerformClick(),
+                    Sub(invoice)
+                        Assert.Equal({"1", "2", "of 2 Invoices"}, {invoice.InvInvoiceIDTextBox.Text, invoice.InvInvoiceNumberTextBox.Text, invoice.BindingNavigatorCountItem.Text})
+                        invoice.btnCancel.PerformClick()
+                    End Sub)
+                Assert.Equal(1, opened)
+                form.btnCancel.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_copied_invoice_gets_the_next_number_todays_date_and_the_lines()
+        _data.Run("UPDATE tblSettings SET tblSetInvStartNum = 1000")
+        Arrange_Jones()
+        _data.Run("INSERT INTO tblInvoiceDetails (detInvoiceID, detDetailsServiceID, detDetailsServiceDesc, detDetailsTotal) VALUES (2, 1, 'Lounge', 40), (2, 2, 'Sofa', 20)")
+        Shown(New Client(7, ""), "Main",
+            Sub(form)
+                form.CopyToolStripButton.PerformClick()
+                Assert.Equal(3, form.TblInvoiceDataGridView.RowCount)
+                form.btnCancel.PerformClick()
+            End Sub)
+
+        Dim copy As DataRow = Rows(_data, "SELECT * FROM tblInvoice WHERE invInvoiceID > 3")(0)
+        Assert.Equal({7L, 1L, 3L, "1003", 60D}, {copy("invClientID"), copy("invInvoiceTypeID"), copy("invSeqInv"), copy("invInvoiceNumber"), CDec(copy("invInvoiceTotal"))})
+        Assert.Equal(Today, CDate(copy("invInvoiceCreated_dt")).Date)
+        Assert.Equal({"Lounge", "Sofa"}, Rows(_data, "SELECT detDetailsServiceDesc FROM tblInvoiceDetails WHERE detInvoiceID = " & copy("invInvoiceID").ToString() & " ORDER BY detDetailsID").Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(2, Rows(_data, "SELECT * FROM tblInvoiceDetails WHERE detInvoiceID = 2").Count)
+    End Sub
+
+    <Fact>
+    Public Sub A_job_scheduled_from_the_client_is_booked_in_the_calendar_for_the_client()
+        Arrange_Jones()
+        gblIsEval = True
+        Try
+            Shown(New Client(7, ""), "Main",
+                Sub(form)
+                    Assert.True(form.stpbtnSchedule.Visible)
+                    Dim booked As Integer = Handling(Of frmCalendar)(Sub() form.stpbtnSchedule.PerformClick(),
+                        Sub(calendar)
+                            Handling(Of frmAppointment)(Sub() calendar.calCalendar.ShowNewAppointmentForm(), Sub(frmApp) CType(frmApp.Controls.Find("btnOk", True)(0), Button).PerformClick())
+                            calendar.Close()
+                        End Sub)
+                    Assert.Equal(1, booked)
+                    form.btnCancel.PerformClick()
+                End Sub)
+        Finally
+            gblIsEval = False
+        End Try
+
+        Dim appointment As DataRow = Rows(_data, "SELECT * FROM tblAppointment")(0)
+        Assert.Equal(7L, appointment("appClientID"))
+        Assert.Equal("000007 Jones Ltd Mr John Jones ", appointment("appSubject"))
+        Assert.Equal(0, gblAppClientID)
+    End Sub
+
+    <Fact>
+    Public Sub A_new_client_named_like_an_existing_one_can_switch_to_it()
+        Arrange_Jones()
+        Shown(New Client(0), "Main",
+            Sub(form)
+                form.CliClientLastNameTextBox.Text = "jon"
+                Assert.True(form.pagesDuplicates.Visible)
+                Assert.Equal("No Client selected", form.lblDuplicateSelected.Text)
+                form.CliClientFirstNameTextBox.Text = "Ann"
+                Assert.False(form.pagesDuplicates.Visible)
+                form.CliClientFirstNameTextBox.Text = ""
+
+                ' A click on the found client's row, then Load.
+                Dim table As DataGridView = form.grdDuplicates.Controls.OfType(Of Control).SelectMany(Function(c) c.Controls.OfType(Of DataGridView)().Concat(If(TypeOf c Is DataGridView, {DirectCast(c, DataGridView)}, {}))).First()
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {New DataGridViewCellEventArgs(1, 0)})
+                Assert.Equal("Selected Client: Jones Ltd John Jones", form.lblDuplicateSelected.Text)
+                form.btnDuplicateLoad.PerformClick()
+                Assert.Equal({"7", "Jones"}, {form.CliClientIDTextBox.Text, form.CliClientLastNameTextBox.Text})
+                Assert.False(form.pagesDuplicates.Visible)
+                form.btnCancel.PerformClick()
+            End Sub)
+
+        Assert.Single(Rows(_data, "SELECT * FROM tblClient"))
+    End Sub
+
+    <Fact>
+    Public Sub The_client_files_folder_is_made_listed_and_a_file_in_it_deleted()
+        Arrange_Jones()
+        Dim root As String = IO.Path.Combine(_data.Folder, "Files")
+        _data.Run("UPDATE tblSettings SET tblSetFilesLoc = '" & root & "'")
+        Dim folder As String = IO.Path.Combine(root, "CleanersMate Files", "000007 - Jones Ltd")
+        gblIsEval = True
+        Try
+            Shown(New Client(7, ""), "Main",
+                Sub(form)
+                    form.tabClientExtras.SelectedTab = form.pgeFiles
+                    Assert.True(form.pnlCreateClientFolder.Visible)
+                    GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.lnkFileCreateFolder, {New LinkLabelLinkClickedEventArgs(form.lnkFileCreateFolder.Links(0))})
+                    Assert.True(IO.Directory.Exists(folder))
+                    Assert.True(form.toolFiles.Visible)
+
+                    ' The tree lists the folder's files; the one focused is deleted once confirmed.
+                    IO.File.WriteAllText(IO.Path.Combine(folder, "quote.txt"), "x")
+                    IO.Directory.CreateDirectory(IO.Path.Combine(folder, "Photos"))
+                    form.tabClientExtras.SelectedTab = form.pgeQuotes
+                    form.tabClientExtras.SelectedTab = form.pgeFiles
+                    Assert.Equal({"Photos", "quote.txt"}, form.treeFiles.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                    form.treeFiles.SelectedNode = form.treeFiles.Nodes(1)
+                    form.filesDeleteButton.PerformClick()
+                    Assert.Equal({"Photos"}, form.treeFiles.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                    form.btnCancel.PerformClick()
+                End Sub)
+        Finally
+            gblIsEval = False
+        End Try
+
+        Assert.False(IO.File.Exists(IO.Path.Combine(folder, "quote.txt")))
+        Assert.Equal({"Permanently Delete this File?: Are you sure you want to delete this file from your computer?"}, _boxes.Shown)
+        Assert.Equal(root & "\CleanersMate Files\000007 - Jones Ltd", Rows(_data, "SELECT cliFilesLoc FROM tblClient WHERE cliClientID = 7")(0)(0))
+    End Sub
+
 End Class

@@ -19,6 +19,7 @@ Public Module FormDriving
                             handle(DirectCast(f, T))
                         Catch ex As Exception
                             failure = If(failure, ex)
+                            f.DialogResult = DialogResult.Abort
                             f.Close()
                         End Try
                         Exit For

@@ -43,6 +43,10 @@ Public Class InvoiceTests
     <Fact>
     Public Sub A_new_invoice_with_a_line_and_delivery_is_numbered_totalled_with_VAT_and_saved()
         _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
+        ' Another client's invoice, whose line is not this one's.
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientLastName) VALUES (8, 'Adams')")
+        _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invSeqInv) VALUES (5, 8, 1, 1)")
+        _data.Run("INSERT INTO tblInvoiceDetails (detInvoiceID, detDetailsServiceID, detDetailsTotal) VALUES (5, 3, 10)")
         Dim result As DialogResult = Shown(New Invoice(7, 0, 1), "Client",
             Sub(form)
                 Assert.Equal("Invoice", form.Text)
@@ -58,22 +62,23 @@ Public Class InvoiceTests
                         line.btnSave.PerformClick()
                     End Sub)
                 Assert.Equal(1, lines)
+                Assert.Equal({"Carpet Cleaning"}, form.TblInvoiceDetailsDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("detDetailsServiceID").FormattedValue))
                 ' VAT is charged on the lines and the delivery.
                 Assert.Equal({FormatCurrency(50), FormatCurrency(12), FormatCurrency(72), "VAT @ 20%"}, {form.InvInvoiceSubTotalTextBox.Text, form.InVatTotalTextBox.Text, form.InvInvoiceTotalTextBox.Text, form.lblTax.Text})
-                Assert.Equal("1001", form.InvInvoiceNumberTextBox.Text)
+                Assert.Equal("1002", form.InvInvoiceNumberTextBox.Text)
                 form.btnSave.PerformClick()
             End Sub)
 
         Assert.Equal(DialogResult.OK, result)
         Assert.Empty(_boxes.Shown)
-        Dim invoice As DataRow = Rows(_data, "SELECT * FROM tblInvoice")(0)
-        Assert.Equal({7L, 1L, "1001", 1L, 2L, 3L, "Thank you", "000007"}, {invoice("invClientID"), invoice("invInvoiceTypeID"), invoice("invInvoiceNumber"), invoice("invSeqInv"), invoice("invInvoiceSourceID"), invoice("invInvoiceTermsID"), invoice("invInvoiceComments"), invoice("invInvoiceTheirRef")})
+        Dim invoice As DataRow = Rows(_data, "SELECT * FROM tblInvoice WHERE invClientID = 7")(0)
+        Assert.Equal({7L, 1L, "1002", 2L, 2L, 3L, "Thank you", "000007"}, {invoice("invClientID"), invoice("invInvoiceTypeID"), invoice("invInvoiceNumber"), invoice("invSeqInv"), invoice("invInvoiceSourceID"), invoice("invInvoiceTermsID"), invoice("invInvoiceComments"), invoice("invInvoiceTheirRef")})
         Assert.Equal({10D, 50D, 12D, 72D, 20D}, {invoice("invInvoiceDeliveryCharge"), invoice("invInvoiceSubTotal"), invoice("invVatTotal"), invoice("invInvoiceTotal"), invoice("invVATValue")}.Select(Function(v) CDec(v)))
         Assert.Equal("Carpet Cleaning" & vbNewLine, invoice("invServicesSummary"))
         Assert.StartsWith("Mr John Jones" & vbNewLine & "1 High St", CStr(invoice("invInvoiceAddress")))
         Assert.True(CBool(invoice("invPrintDelivery")))
         Assert.Equal(Today, CDate(invoice("invInvoiceCreated_dt")).Date)
-        Dim saved As DataRow = Rows(_data, "SELECT * FROM tblInvoiceDetails")(0)
+        Dim saved As DataRow = Rows(_data, "SELECT * FROM tblInvoiceDetails WHERE detInvoiceID <> 5")(0)
         Assert.Equal({invoice("invInvoiceID"), 1L, "Hot water extraction carpet cleaning"}, {saved("detInvoiceID"), saved("detDetailsServiceID"), saved("detDetailsServiceDesc")})
         Assert.Equal({25D, 2D, 50D, 10D, 20D}, {saved("detDetailsServicePrice"), saved("detDetailsQuantity"), saved("detDetailsTotal"), saved("detDetailsVAT"), saved("detDetailsVATValue")}.Select(Function(v) CDec(v)))
     End Sub
