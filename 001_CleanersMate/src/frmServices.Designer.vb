@@ -119,10 +119,10 @@ Partial Class frmServices
         '
         'PlServiceBindingNavigator
         '
-        Me.PlServiceBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.PlServiceBindingNavigator.AddNewItem = Nothing
         Me.PlServiceBindingNavigator.BindingSource = Me.PlServiceBindingSource
         Me.PlServiceBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.PlServiceBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.PlServiceBindingNavigator.DeleteItem = Nothing
         Me.PlServiceBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem})
         Me.PlServiceBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.PlServiceBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

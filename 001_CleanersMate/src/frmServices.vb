@@ -8,6 +8,8 @@ Public Class frmServices
             ' Validate runs first so the price box, which binds on validation, writes its last
             ' typed value to the row before the edit is ended.
             Me.Validate()
+            ' Mono's EndEdit writes no box to the row: the one being typed in and the order proposed.
+            For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             ' Commit the pending row edit so that Update sees it as a changed row.
             Me.PlServiceBindingSource.EndEdit()
             ' Update sends the inserts, edits and deletes held in the table to the database in one
@@ -30,6 +32,8 @@ Public Class frmServices
     End Sub
 
     Private Sub frmServices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
+        For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Invoice.Parse_Amount : Next
         Me.PlServiceTableAdapter.Fill(Me.CleanersmateDataSet.plService)
 
     End Sub
@@ -62,6 +66,7 @@ Public Class frmServices
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         If MessageBox.Show("Are you sure you want to Delete this Service?", "Delete Service", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
             ' Removal only marks the row in the dataset; the database row goes on the next save.
+            ' Only this removes it: the navigator's own delete item removed a second row.
             PlServiceBindingSource.RemoveCurrent()
         End If
 
@@ -71,8 +76,15 @@ Public Class frmServices
 
     End Sub
 
+    ''' <summary>
+    ''' The row is added here, before its order is proposed: added by the navigator, after this ran,
+    ''' it left the proposed order on the row that was current.
+    ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-        ' Proposes a dropdown position one past the current row count.
-        Me.PlServiceOrderNumericUpDown.Value = Me.PlServiceBindingSource.Count + 1
+        Me.PlServiceBindingSource.AddNew()
+        ' Mono's AddNew leaves the position on the row that was current.
+        Me.PlServiceBindingSource.Position = Me.PlServiceBindingSource.Count - 1
+        ' Proposes a dropdown position one past the rows already listed.
+        Me.PlServiceOrderNumericUpDown.Value = Me.PlServiceBindingSource.Count
     End Sub
 End Class

@@ -1,0 +1,146 @@
+Imports Xunit
+Imports CleanersMate
+
+''' <summary>
+''' The invoice line form as the invoice opens it (New InvoiceDetails(invoice, line), shown
+''' modally), the service list it edits, and the small forms beside it: the invoice picker, the
+''' login and the about box.
+''' </summary>
+Public Class InvoiceDetailsTests
+    Implements IDisposable
+
+    Private ReadOnly _data As New TestData
+    Private ReadOnly _boxes As New MessageBoxes
+
+    Public Sub New()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientLastName) VALUES (7, 'Jones')")
+        _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceNumber, invInvoiceCreated_dt) VALUES " &
+                  "(1, 7, 1, '12', '2020-04-01 00:00:00'), (2, 7, 2, '5', '2020-05-01 00:00:00'), (3, 7, 2, '6', '2020-06-01 00:00:00')")
+        _data.Run("INSERT INTO tblInvoiceDetails (detDetailsID, detInvoiceID, detDetailsServiceID, detDetailsServiceDesc, detDetailsServicePrice, detDetailsQuantity, detDetailsTotal) VALUES (1, 1, 1, 'Lounge', 25, 2, 50)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _boxes.Dispose()
+        _data.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub A_line_without_a_service_is_not_saved()
+        Shown(New InvoiceDetails(1, 1), "Invoice",
+            Sub(line)
+                Assert.Equal({"Carpet Cleaning", "Lounge", FormatCurrency(50, 2)}, {line.DetDetailsServiceIDComboBox.Text, line.DetDetailsServiceDescTextBox.Text, line.DetDetailsTotalTextBox.Text})
+                line.btnClear.PerformClick()
+                Assert.Equal({"", "", 0D}, {line.DetDetailsServiceIDComboBox.Text, line.DetDetailsServiceDescTextBox.Text, line.DetDetailsQuantityNumericUpDown.Value})
+                line.btnSave.PerformClick()
+                Assert.True(line.Visible)
+                line.btnCancel.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Required Field: Please Select a Service"}, _boxes.Shown)
+        Assert.Equal("Lounge", Rows(_data, "SELECT detDetailsServiceDesc FROM tblInvoiceDetails")(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Deleting_the_last_line_tells_the_invoice_so()
+        Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) line.BindingNavigatorDeleteItem.PerformClick())
+
+        Assert.Equal(DialogResult.Yes, result)
+        Assert.Equal({"Delete Record: Are you sure you want to delete this record"}, _boxes.Shown)
+        Assert.Empty(Rows(_data, "SELECT * FROM tblInvoiceDetails"))
+    End Sub
+
+    <Fact>
+    Public Sub A_service_added_from_a_line_is_saved_and_offered_to_the_line()
+        Shown(New InvoiceDetails(1, 0), "Invoice",
+            Sub(line)
+                Dim edited As Integer = Handling(Of frmServices)(Sub() line.btnServices.PerformClick(),
+                    Sub(services)
+                        services.BindingNavigatorAddNewItem.PerformClick()
+                        services.PlServiceValueTextBox.Text = "Rug Cleaning"
+                        services.PlServiceDescriptionTextBox.Text = "Rugs washed"
+                        services.PlServicePriceTextBox.Text = "15"
+                        services.btnSave.PerformClick()
+                    End Sub)
+                Assert.Equal(1, edited)
+                Assert.Contains("Rug Cleaning", line.DetDetailsServiceIDComboBox.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("plServiceValue"))))
+                line.btnCancel.PerformClick()
+            End Sub)
+
+        Dim service As DataRow = Rows(_data, "SELECT * FROM plService WHERE plServiceValue = 'Rug Cleaning'")(0)
+        Assert.Equal({"Rugs washed", 15D, 6L}, {service("plServiceDescription"), CDec(service("plServicePrice")), service("plServiceOrder")})
+        Assert.Equal("Carpet Cleaning", Rows(_data, "SELECT plServiceValue FROM plService WHERE plServiceID = 1")(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub A_service_deleted_is_gone_once_saved()
+        Shown(New frmServices, "InvoiceDetails",
+            Sub(services)
+                services.PlServiceBindingSource.Position = 4
+                Assert.Equal("Hard Floor Cleaning", services.PlServiceValueTextBox.Text)
+                services.BindingNavigatorDeleteItem.PerformClick()
+                services.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Delete Service: Are you sure you want to Delete this Service?"}, _boxes.Shown)
+        Assert.Equal(4, Rows(_data, "SELECT * FROM plService").Count)
+        Assert.Empty(Rows(_data, "SELECT * FROM plService WHERE plServiceValue = 'Hard Floor Cleaning'"))
+    End Sub
+
+    <Fact>
+    Public Sub The_invoice_picker_offers_quotes_then_invoices_newest_first()
+        Dim result As DialogResult = Shown(New frmSelectInvoice, "frmAppointment",
+            Sub(picker)
+                Dim grid As DataGridView = picker.TblInvoiceDataGridView
+                Assert.Equal("Please Select a Quote", picker.Text)
+                Assert.Equal({3, 2}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
+                picker.rdoInvoices.Checked = True
+                Assert.Equal("Please Select an Invoice", picker.Text)
+                Assert.Equal({1}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)))
+                picker.btnSelect.PerformClick()
+            End Sub)
+
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal(1, gblSelectedInvoice)
+    End Sub
+
+    <Fact>
+    Public Sub A_second_user_logs_in_with_the_password_only()
+        _data.Run("INSERT INTO tblUsers (tblUsersID, tblUsersName, tblUsersPassword) VALUES (2, 'Sam', 'secret')")
+        Dim result As DialogResult = Shown(New frmLogin, "Main",
+            Sub(login)
+                login.TblUsersIDComboBox.SelectedValue = 2
+                GetType(ComboBox).GetMethod("OnDropDownClosed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(login.TblUsersIDComboBox, {EventArgs.Empty})
+                login.txtPassword.Text = "wrong"
+                login.btnOK.PerformClick()
+                Assert.True(login.Visible)
+                login.txtPassword.Text = "secret"
+                login.btnOK.PerformClick()
+            End Sub)
+
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal({"Incorrect Password: You have entered an incorrect password for the selected user."}, _boxes.Shown)
+        Assert.Equal(2, glbIntUser)
+    End Sub
+
+    <Fact>
+    Public Sub A_single_user_is_logged_in_without_a_password()
+        glbIntUser = 0
+        Using owner As New Form With {.Name = "Main"}, login As New frmLogin
+            owner.Show()
+            Assert.Equal(DialogResult.OK, login.ShowDialog(owner))
+        End Using
+        Assert.Equal(1, glbIntUser)
+    End Sub
+
+    <Fact>
+    Public Sub The_about_box_names_the_program_its_version_and_its_evaluation()
+        Shown(New frmAbout, "frmSettings",
+            Sub(about)
+                Assert.Equal("About CleanersMate", about.Text)
+                Assert.Equal("Version " & GetType(Client).Assembly.GetName().Version.ToString(), about.LabelVersion.Text)
+                Assert.Equal("Evaluation Version", about.labelLicense.Text)
+                about.OKButton.PerformClick()
+            End Sub)
+    End Sub
+
+End Class
