@@ -41,6 +41,9 @@ Public Class frmEmail
         Try
             ' Validate the datatable before saving
             Me.Validate()
+            ' Boxes filled in code, and the focused one, were not validated, and Mono's EndEdit
+            ' writes only validated ones.
+            For Each b As Binding In Me.TblEmailBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
             'update record
 
@@ -64,6 +67,8 @@ Public Class frmEmail
         ' An empty table also starts a new record, so the form never opens with nothing bound.
         If passNew = True Or totRecords = 0 Then
             TblEmailBindingSource.AddNew()
+            ' Mono's AddNew leaves the position where it was.
+            TblEmailBindingSource.Position = TblEmailBindingSource.Count - 1
             'hide any navigator we don't want the operator to use when adding a new record
             Navigator_Buttons_Show(False)
             Set_New_Defaults()

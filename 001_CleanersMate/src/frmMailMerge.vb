@@ -25,6 +25,12 @@ Public Class frmMailMerge
     Public Sub New(ByVal DT As Data.DataTable)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' A letter has no e-mail template: the empty box is saved as Null, as the designer's
+        ' formatting does on .NET, where Mono's binding cannot turn it into a number.
+        AddHandler MrkEmailIDTextBox.DataBindings("Text").Parse, Sub(s, e) If e.Value = "" Then e.Value = DBNull.Value
+        ' The same formatting shows the new record's flag, which Mono's binding cannot turn into a
+        ' CheckState.
+        AddHandler LastInsertCheckBox.DataBindings("CheckState").Format, Sub(s, e) e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(e.Value, CheckState.Checked, CheckState.Unchecked))
 
         passDT = DT
     End Sub
@@ -560,6 +566,8 @@ Public Class frmMailMerge
         Try
 
             Me.Validate()
+            ' Boxes filled in code were not validated, and Mono's EndEdit writes only validated ones.
+            For Each b As Binding In Me.TblMarketingBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TblMarketingBindingSource.EndEdit()
             Me.TblMarketingTableAdapter.Update(Me.CleanersmateDataSet.tblMarketing)
 
@@ -573,6 +581,9 @@ Public Class frmMailMerge
                     ' The binding source follows the tblMarketing relation, so new link rows are
                     ' added through it. The marketing ID is still set explicitly.
                     lnkRow = CType(Me.LnkClientMarketingBindingSource.AddNew, System.Data.DataRowView)
+                    ' Mono's AddNew leaves the position, and with it the edit that EndEdit ends, where
+                    ' it was.
+                    Me.LnkClientMarketingBindingSource.Position = Me.LnkClientMarketingBindingSource.Count - 1
                     lnkRow.Item("lnkCliMrkClientID") = row("ClientID")
                     lnkRow.Item("lnkCliMrkMarkID") = intMarkID
                 Next row
@@ -600,11 +611,17 @@ Public Class frmMailMerge
 
         Me.PlMarketingTypeTableAdapter.Fill(Me.CleanersmateDataSet.plMarketingType)
         Me.TblMarketingTableAdapter.Fill(Me.CleanersmateDataSet.tblMarketing)
+        ' Mono drops a relation bound before its parent was filled: it is bound again. Its grid fails
+        ' on rows added to the list while it shows its own new-row line.
+        Me.LnkClientMarketingBindingSource.DataMember = "tblMarketinglnkClientMarketing"
+        Me.LnkClientMarketingDataGridView.AllowUserToAddRows = False
 
         ' This is the same sample document the link opens.
         txtFileLoc.Text = Application.StartupPath & "\Merge\MergeLetter.doc"
 
         Me.TblMarketingBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was.
+        Me.TblMarketingBindingSource.Position = Me.TblMarketingBindingSource.Count - 1
         dtNow = Now()
         MrkDateNullDateTimePicker.Value = dtNow
         MrkMarketingTypeIDComboBox.SelectedIndex = -1

@@ -23,6 +23,12 @@ Partial Public Class frmSettings
 
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding drops the designer's formattingEnabled, so an empty picture (DBNull) would
+        ' throw instead of showing no picture, as it does on .NET.
+        For Each pic As PictureBox In New PictureBox() {TblSetLogoPictureBox, TblSetInvLogoPictureBox, TblUsersSignaturePictureBox}
+            pic.DataBindings("Image").FormattingEnabled = True
+            AddHandler pic.DataBindings("Image").BindingComplete, Sub(s, e) If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate AndAlso e.Exception IsNot Nothing Then CType(e.Binding.Control, PictureBox).Image = Nothing
+        Next
     End Sub
 
     'Form overrides dispose to clean up the component list.

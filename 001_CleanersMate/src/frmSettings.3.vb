@@ -44,10 +44,14 @@ Partial Public Class frmSettings
             ' Validate commits the edit in the focused control before EndEdit pushes it to the
             ' row.
             Validate()
+            ' Boxes filled in code, and the focused one, were not validated, and Mono's EndEdit
+            ' writes only validated ones.
+            For Each b As Binding In Me.TblSettingsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             ' Settings are written before users. An error in the settings update skips the users
             ' update, because both are in one Try.
             Me.TblSettingsBindingSource.EndEdit()
             Me.TblSettingsTableAdapter.Update(Me.CleanersmateDataSet.tblSettings)
+            For Each b As Binding In Me.TblUsersBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TblUsersBindingSource.EndEdit()
             Me.TblUsersTableAdapter.Update(Me.CleanersmateDataSet.tblUsers)
         Catch ex As Exception
@@ -111,7 +115,9 @@ Partial Public Class frmSettings
                 dcValue.DataType = System.Type.GetType("System.String")
                 dt.Columns.Add(dcValue)
                 dcID = New DataColumn("ViewID")
-                dcID.DataType = System.Type.GetType("System.Int32")
+                ' The type of tblSetCalView: Mono's combo box finds the stored view only by a value
+                ' of the same type.
+                dcID.DataType = System.Type.GetType("System.Byte")
                 dt.Columns.Add(dcID)
                 ' Day View
                 drDayView = dt.NewRow
@@ -239,8 +245,10 @@ Partial Public Class frmSettings
     End Sub
 
     Private Sub btnAddUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddUser.Click
-        ' AddNew moves the binding position to the new row, so the name box edits that row.
+        ' The binding position moves to the new row (Mono's AddNew leaves it), so the name box
+        ' edits that row.
         Me.TblUsersBindingSource.AddNew()
+        Me.TblUsersBindingSource.Position = Me.TblUsersBindingSource.Count - 1
         TblUsersNameTextBox.Select()
     End Sub
 

@@ -165,6 +165,9 @@ leaveUpload:
 
 
     Private Sub btnOpenCSV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenCSV.Click
+        ' Mono's grid fails on rows added to its list while it shows its own new-row line, and
+        ' adds a row of its own when the list is filled.
+        Me.TblClientDataGridView.AllowUserToAddRows = False
         ' tblClient is refilled first, so Check_Headers compares against its columns and new rows
         ' are added after the current clients.
         Me.TblClientTableAdapter.Fill(Me.CleanersmateDataSet.tblClient)
@@ -325,6 +328,9 @@ leaveUpload:
                     Dim srcRec As DataRow = srcTable.Rows(j)
                     ' we will add the new clients to the end of the destination data
                     Dim destRec As DataRowView = destTable.AddNew
+                    ' Mono's AddNew leaves the position, and with it the edit that EndEdit ends, where
+                    ' it was.
+                    destTable.Position = destTable.Count - 1
                     For i As Integer = 0 To srcRec.Table.Columns.Count - 1
                         ' get the relevant columns
                         Dim srcCol As DataColumn = srcRec.Table.Columns(i)

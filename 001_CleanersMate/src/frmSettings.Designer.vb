@@ -964,7 +964,7 @@ Partial Class frmSettings
         '
         'TblSetVATCheckBox
         '
-        Me.TblSetVATCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblSettingsBindingSource, "tblSetVAT", True))
+        Me.TblSetVATCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblSettingsBindingSource, "tblSetVAT", True))
         Me.TblSetVATCheckBox.Location = New System.Drawing.Point(451, 26)
         Me.TblSetVATCheckBox.Name = "TblSetVATCheckBox"
         Me.TblSetVATCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1170,7 +1170,7 @@ Partial Class frmSettings
         '
         'TblSetOECheckBox
         '
-        Me.TblSetOECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblSettingsBindingSource, "tblSetOE", True))
+        Me.TblSetOECheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblSettingsBindingSource, "tblSetOE", True))
         Me.TblSetOECheckBox.Location = New System.Drawing.Point(441, 29)
         Me.TblSetOECheckBox.Name = "TblSetOECheckBox"
         Me.TblSetOECheckBox.Size = New System.Drawing.Size(104, 24)
@@ -1294,7 +1294,7 @@ Partial Class frmSettings
         '
         'TblSetInvShowZeroCheckBox
         '
-        Me.TblSetInvShowZeroCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblSettingsBindingSource, "tblSetInvShowZero", True))
+        Me.TblSetInvShowZeroCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblSettingsBindingSource, "tblSetInvShowZero", True))
         Me.TblSetInvShowZeroCheckBox.Location = New System.Drawing.Point(304, 14)
         Me.TblSetInvShowZeroCheckBox.Name = "TblSetInvShowZeroCheckBox"
         Me.TblSetInvShowZeroCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -2621,7 +2621,7 @@ Partial Class frmSettings
         'chkCalShowUsers
         '
         Me.chkCalShowUsers.AutoSize = True
-        Me.chkCalShowUsers.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblSettingsBindingSource, "tblSetCalShowUsers", True))
+        Me.chkCalShowUsers.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblSettingsBindingSource, "tblSetCalShowUsers", True))
         Me.chkCalShowUsers.Location = New System.Drawing.Point(7, 69)
         Me.chkCalShowUsers.Name = "chkCalShowUsers"
         Me.chkCalShowUsers.Size = New System.Drawing.Size(161, 17)

@@ -1,6 +1,7 @@
 ' Stand-in for ProjectMentor's NullDateTimePicker control (ProjectMentor.Windows.Controls), which
 ' can't be had here: a DateTimePicker whose bindable Value may be empty (Nothing or DBNull), and
-' which shows blank while it is.
+' which shows blank while it is. The picker's own Format stays Custom: Mono re-creates the window
+' of a picker whose Format changes, and then paints the window gone.
 Namespace ProjectMentor.Windows.Controls
 
     Public Class NullDateTimePicker
@@ -10,6 +11,11 @@ Namespace ProjectMentor.Windows.Controls
         Private emptying As Boolean = False
         Private shownFormat As DateTimePickerFormat = DateTimePickerFormat.Long
         Private shownCustomFormat As String = Nothing
+
+        Public Sub New()
+            MyBase.Format = DateTimePickerFormat.Custom
+            MyBase.CustomFormat = Pattern()
+        End Sub
 
         ''' <summary>
         ''' The date shown, or Nothing while the picker is empty.
@@ -24,8 +30,8 @@ Namespace ProjectMentor.Windows.Controls
                 If value Is Nothing OrElse IsDBNull(value) Then
                     If Not isNull Then
                         isNull = True
-                        MyBase.Format = DateTimePickerFormat.Custom
                         MyBase.CustomFormat = " "
+                        Invalidate()
                         emptying = True
                         OnValueChanged(EventArgs.Empty)
                         emptying = False
@@ -49,7 +55,7 @@ Namespace ProjectMentor.Windows.Controls
             End Get
             Set(ByVal value As DateTimePickerFormat)
                 shownFormat = value
-                If Not isNull Then MyBase.Format = value
+                If Not isNull Then MyBase.CustomFormat = Pattern()
             End Set
         End Property
 
@@ -59,15 +65,27 @@ Namespace ProjectMentor.Windows.Controls
             End Get
             Set(ByVal value As String)
                 shownCustomFormat = value
-                If Not isNull Then MyBase.CustomFormat = value
+                If Not isNull Then MyBase.CustomFormat = Pattern()
             End Set
         End Property
 
         Private Sub Show_Date()
             isNull = False
-            MyBase.Format = shownFormat
-            MyBase.CustomFormat = shownCustomFormat
+            MyBase.CustomFormat = Pattern()
+            Invalidate()
         End Sub
+
+        ''' <summary>The pattern of the format shown, in the current culture.</summary>
+        Private Function Pattern() As String
+            With Globalization.CultureInfo.CurrentCulture.DateTimeFormat
+                Select Case shownFormat
+                    Case DateTimePickerFormat.Long : Return .LongDatePattern
+                    Case DateTimePickerFormat.Short : Return .ShortDatePattern
+                    Case DateTimePickerFormat.Time : Return .LongTimePattern
+                    Case Else : Return shownCustomFormat
+                End Select
+            End With
+        End Function
 
         ''' <summary>
         ''' A date the user picks fills an empty picker.

@@ -9,10 +9,12 @@ Imports System.Net.Sockets
 Public Class SmtpServer
     Implements IDisposable
 
-    Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
+    Private ReadOnly listener As TcpListener
     Public ReadOnly Messages As New List(Of String)
 
-    Public Sub New()
+    ''' <summary>Listens on the port given, or on any free one.</summary>
+    Public Sub New(Optional ByVal port As Integer = 0)
+        listener = New TcpListener(IPAddress.Loopback, port)
         listener.Start()
         Dim worker As New Threading.Thread(AddressOf Serve)
         worker.IsBackground = True
