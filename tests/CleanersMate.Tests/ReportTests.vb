@@ -118,4 +118,40 @@ Public Class ReportTests
             Assert.False(frm.btnEmail.Enabled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub An_invoice_mailed_from_the_client_form_is_a_PDF_of_its_client_lines_and_total()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
+        _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceAddress, invInvoiceCreated_dt, " &
+            "invInvoiceSubTotal, invVatTotal, invInvoiceDeliveryCharge, invInvoiceTotal) VALUES (50, 900, 1, 3, 'INV0050', 'Mrs Jane Smith' || char(13, 10) || '1 High Street', " &
+            "'2024-03-05 00:00:00', 62.5, 0, 5, 67.5)")
+        _data.Run("INSERT INTO tblInvoiceDetails (detInvoiceID, detDetailsServiceID, detDetailsServiceDesc, detDetailsServicePrice, detDetailsQuantity, detDetailsTotal) " &
+            "VALUES (50, 1, 'Lounge and hall', 12.5, 3, 37.5), (50, 2, 'Three piece suite', 25, 1, 25)")
+        Dim pdf As String = ReportFile("repInvoice.pdf")
+        If File.Exists(pdf) Then File.Delete(pdf)
+
+        ' The startup runs the program in evaluation, as the licensing refuses every licence.
+        utils.gblIsEval = True
+        Try
+            Using owner As New Form With {.Name = "Main"}, frm As New Client(900)
+                owner.Show()
+                frm.Show(owner)
+                Dim caption As String = ""
+                Closing_Windows(Sub() frm.EmailToolStripButton.PerformClick(), Sub(box) caption = box.Text)
+                ' Mailing stops at the MAPI call, which can't run here; the PDF is written before it.
+                Assert.Equal("Error Generating Email", caption)
+            End Using
+        Finally
+            utils.gblIsEval = False
+        End Try
+
+        Dim text As String = PdfText(pdf)
+        Assert.Contains("Mrs Jane Smith 1 High Street", text)
+        Assert.Contains("INV0050", text)
+        Assert.Matches("Carpet Cleaning 3 \D*12\.50 \D*37\.50 Lounge and hall", text)
+        Assert.Matches("Upholstery Cleaning 1 \D*25\.00 \D*25\.00 Three piece suite", text)
+        Assert.Matches("Sub Total: \D*62\.50 .*Delivery: \D*5\.00 Total: \D*67\.50", text)
+        ' Not licensed (the licensing refuses every licence), so the evaluation watermark stays.
+        Assert.Contains("EVALUATIONCOPY", text.Replace(" ", ""))
+    End Sub
 End Class
