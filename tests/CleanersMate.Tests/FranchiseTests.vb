@@ -41,21 +41,21 @@ Public Class FranchiseTests
     Public Sub The_invoices_of_a_month_are_listed_with_their_totals_and_saved_as_the_two_summaries()
         Dim invoiceFile As String = Path.Combine(_data.Folder, "invoices.csv")
         Dim franchiseFile As String = Path.Combine(_data.Folder, "franchise.csv")
-        Dim shown As New List(Of String)
+        Dim seen As New List(Of String)
         Using dialogs As New FileDialogs(invoiceFile, franchiseFile), form As New frmFranchise
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                List_March(form)
                                ' Excluding VAT first, as VAT is charged.
-                               shown.AddRange({form.lblMergeResults.Text, form.txtGrossTotal.Text, form.txtAvgTotal.Text})
+                               seen.AddRange({form.lblMergeResults.Text, form.txtGrossTotal.Text, form.txtAvgTotal.Text})
                                form.rdoRepVATShow.Checked = True
-                               shown.AddRange({form.txtGrossTotal.Text, form.txtAvgTotal.Text})
+                               seen.AddRange({form.txtGrossTotal.Text, form.txtAvgTotal.Text})
                                form.btnSaveCSV.PerformClick()
                                form.Close()
                            End Sub)
             Assert.Equal({"Saving the Invoice Summary File", "Saving the Franchise Summary File"}, dialogs.Titles)
         End Using
 
-        Assert.Equal({"2 Invoices Found", FormatCurrency(150), FormatCurrency(75), FormatCurrency(180), FormatCurrency(90)}, shown)
+        Assert.Equal({"2 Invoices Found", FormatCurrency(150), FormatCurrency(75), FormatCurrency(180), FormatCurrency(90)}, seen)
         Dim invoices As String() = File.ReadAllLines(invoiceFile)
         Assert.Equal(3, invoices.Length)
         Assert.EndsWith(",plSourceValue,invInvoiceTotal,invVatTotal,invInvoiceSubTotal,invInvoiceID,ServiceSummary", invoices(0))
@@ -70,7 +70,7 @@ Public Class FranchiseTests
     <Fact>
     Public Sub Emailing_the_summaries_needs_an_address_then_writes_both_files_for_the_mail_program()
         Using sharedFolder As New SharedFolder, form As New frmFranchise
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                List_March(form)
                                form.btnEmail.PerformClick()
                                form.TblFranchiseEmailTextBox.Text = "head.office@example.com"

@@ -57,7 +57,7 @@ Public Class MailMergeTests
             Chilkat.MailMan.UnlockForTests()
 
             Using templates As Timer = Answering(Of frmEmail)(Sub(window) window.btnSelect.PerformClick()), form As New frmMailMerge(_clients)
-                ShowWith(form, Sub()
+                Shown(form, "Main", Sub(shownForm)
                                    form.btnSelectEmail.PerformClick()
                                    form.btnSend.PerformClick()
                                End Sub)
@@ -91,7 +91,7 @@ Public Class MailMergeTests
                                            End Sub
         Dim summary As String = ""
         Using templates As Timer = Answering(steps), form As New frmMailMerge(_clients)
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                form.btnNewEmail.PerformClick()
                                summary = form.txtEmailSummary.Text
                                form.btnClose.PerformClick()
@@ -116,7 +116,7 @@ Public Class MailMergeTests
             Using sharedFolder As New SharedFolder
                 For merge As Integer = 1 To 3
                     Using form As New frmMailMerge(_clients)
-                        ShowWith(form, Sub()
+                        Shown(form, "Main", Sub(shownForm)
                                            form.txtFileLoc.Text = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Merge", "MergeLetter.doc")
                                            form.btnPrint.PerformClick()
                                            ' A merge closes the form; a refusal leaves it open.
@@ -150,7 +150,7 @@ Public Class MailMergeTests
     Public Sub The_clients_are_exported_to_CSV_and_the_merge_recorded_without_a_merge()
         Dim csv As String = Path.Combine(_data.Folder, "clients.csv")
         Using dialogs As New FileDialogs(csv), form As New frmMailMerge(_clients)
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                form.btnSaveCSV.PerformClick()
                                form.MrkNameTextBox.Text = "Door to door"
                                form.MrkMarketingTypeIDComboBox.SelectedIndex = 0

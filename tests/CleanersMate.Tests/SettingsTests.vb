@@ -33,6 +33,12 @@ Public Class SettingsTests
         Return table(0)
     End Function
 
+    ''' <summary>Brings a tab page to the front, as a click on its tab does.</summary>
+    Private Shared Sub ShowPage(ByVal page As TabPage)
+        CType(page.Parent, TabControl).SelectedTab = page
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function Clients() As DataTable
         Return utils.Create_DataTable("SELECT * FROM tblClient ORDER BY cliClientID")
     End Function
@@ -46,7 +52,7 @@ Public Class SettingsTests
         Dim files As String = Path.Combine(_data.Folder, "Files")
 
         Using dialogs As New FileDialogs(logo), form As New frmSettings
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                form.TblSetCompNameTextBox.Text = "Sparkle Cleaning"
                                form.TblSetCompAdd1TextBox.Text = "1 High Street"
                                form.TblSetCompTownTextBox.Text = "Leeds"
@@ -91,25 +97,25 @@ Public Class SettingsTests
         Assert.Equal(1S, saved.tblSetRegionID)
 
         ' Opened again, the window shows what was saved.
-        Dim shown As New List(Of Object)
+        Dim seen As New List(Of Object)
         Using form As New frmSettings
-            ShowWith(form, Sub()
-                               shown.AddRange({form.TblSetCompNameTextBox.Text, form.TblSetVATCheckBox.Checked, form.TblSetLogoPictureBox.Image IsNot Nothing, form.grpClientFilesLocation.SelectedIndex})
+            Shown(form, "Main", Sub(shownForm)
+                               seen.AddRange({form.TblSetCompNameTextBox.Text, form.TblSetVATCheckBox.Checked, form.TblSetLogoPictureBox.Image IsNot Nothing, form.grpClientFilesLocation.SelectedIndex})
                                ShowPage(form.pgeCalendar)
-                               shown.Add(form.cboCalView.Text)
+                               seen.Add(form.cboCalView.Text)
                                ShowPage(form.pgeRegion)
-                               shown.Add(form.cboRegion.Text)
+                               seen.Add(form.cboRegion.Text)
                                form.btnCancel.PerformClick()
                            End Sub)
         End Using
-        Assert.Equal(New Object() {"Sparkle Cleaning", True, True, 1, "Month View", "Ireland"}, shown)
+        Assert.Equal(New Object() {"Sparkle Cleaning", True, True, 1, "Month View", "Ireland"}, seen)
         Assert.Empty(_boxes.Shown)
     End Sub
 
     <Fact>
     Public Sub A_merge_field_button_inserts_its_tag_in_the_template_box_last_used()
         Using form As New frmSettings
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                ShowPage(form.pgeInvoiceEmail)
                                ' No template box has had the focus since the tab was chosen.
                                form.btnClientName.PerformClick()
@@ -134,7 +140,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub A_user_is_added_with_a_password_and_only_the_administrator_cannot_be_deleted()
         Using form As New frmSettings
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                ShowPage(form.pgeUsers)
                                form.btnAddUser.PerformClick()
                                form.TblUsersNameTextBox.Text = "Jane"
@@ -150,7 +156,7 @@ Public Class SettingsTests
 
         ' Each deletion is confirmed; the administrator's is refused.
         Using form As New frmSettings
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                ShowPage(form.pgeUsers)
                                form.btnDelUser.PerformClick()
                                form.TblUsersIDComboBox.SelectedIndex = 1
@@ -167,7 +173,7 @@ Public Class SettingsTests
     ''' <summary>Chooses the file on the Import Clients tab and saves its rows; returns the window's answer.</summary>
     Private Shared Function Import(ByVal csv As String) As DialogResult
         Using dialogs As New FileDialogs(csv), form As New frmSettings
-            Return ShowWith(form, Sub()
+            Return Shown(form, "Main", Sub(shownForm)
                                       ShowPage(form.pgeImport)
                                       form.btnGetFile.PerformClick()
                                       form.btnOpenCSV.PerformClick()
@@ -236,7 +242,7 @@ Public Class SettingsTests
                                              Next
                                          End Sub
                 zipping.Start()
-                ShowWith(form, Sub()
+                Shown(form, "Main", Sub(shownForm)
                                    ShowPage(form.pgeBackup)
                                    form.btnCreateBackup.PerformClick()
                                    listed.AddRange(form.lstBackups.Items.Cast(Of FileInfo).Select(Function(f) f.Name))
@@ -276,7 +282,7 @@ Public Class SettingsTests
     Public Sub The_mail_settings_on_screen_send_a_test_email_to_the_address_typed()
         Chilkat.MailMan.UnlockForTests()
         Using smtp As SmtpServer = Low_Port_Smtp_Server(), form As New frmSettings
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                ShowPage(form.pgeBulkEmail)
                                form.TblSetSMTPHostTextBox.Text = "127.0.0.1"
                                form.TblSetSMTPPortNumericUpDown.Value = smtp.Port
@@ -307,7 +313,7 @@ Public Class SettingsTests
         Try
             _data.Run("UPDATE tblSettings SET tblSettxtURL = 'http://127.0.0.1:" & port & "/send', tblSettxtURLCredit = 'http://127.0.0.1:" & port & "/credits'")
             Using form As New frmSettings
-                ShowWith(form, Sub()
+                Shown(form, "Main", Sub(shownForm)
                                    ShowPage(form.pgeTexting)
                                    form.btnSMSTest.PerformClick()
                                    form.TblSettxtUserTextBox.Text = "cleaner"
@@ -350,7 +356,7 @@ Public Class SettingsTests
                                          Next
                                      End Sub
             dialogs.Start()
-            ShowWith(form, Sub()
+            Shown(form, "Main", Sub(shownForm)
                                ShowPage(form.pgeGeneral)
                                form.btnLicense.PerformClick()
                                form.btnAbout.PerformClick()
