@@ -5,6 +5,12 @@ Public Class frmSingleLetter
 
     Public Sub New(Optional ByVal intClientID As Integer = 0, Optional ByVal InvoiceNum As String = "")
         InitializeComponent()
+        ' A letter has no e-mail template: the empty box is saved as Null, as the designer's
+        ' formatting does on .NET, where Mono's binding cannot turn it into a number.
+        AddHandler MrkEmailIDTextBox.DataBindings("Text").Parse, Sub(s, e) If e.Value = "" Then e.Value = DBNull.Value
+        ' The same formatting shows the new record's flag, which Mono's binding cannot turn into a
+        ' CheckState.
+        AddHandler LastInsertCheckBox.DataBindings("CheckState").Format, Sub(s, e) e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(e.Value, CheckState.Checked, CheckState.Unchecked))
         passClientID = intClientID
         passInvoiceNum = InvoiceNum
     End Sub
@@ -113,6 +119,8 @@ Public Class frmSingleLetter
         Dim drNewMark As DataRowView
         Try
             Me.Validate()
+            ' Boxes filled in code were not validated, and Mono's EndEdit writes only validated ones.
+            For Each b As Binding In Me.TblMarketingBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             Me.TblMarketingBindingSource.EndEdit()
             Me.TblMarketingTableAdapter.Update(Me.CleanersmateDataSet.tblMarketing)
             Dim intMarkCliID As Integer = 0
@@ -121,6 +129,8 @@ Public Class frmSingleLetter
             If intMarkCliID > 0 Then
                 'Insert blank child record and adjust after
                 drNewMark = CType(Me.LnkClientMarketingBindingSource.AddNew, DataRowView)
+                ' Mono's AddNew leaves the position, and with it the edit that EndEdit ends, where it was.
+                Me.LnkClientMarketingBindingSource.Position = Me.LnkClientMarketingBindingSource.Count - 1
                 drNewMark("lnkCliMrkClientID") = passClientID
                 drNewMark("lnkCliMrkMarkID") = intMarkCliID
                 Me.LnkClientMarketingBindingSource.EndEdit()
@@ -257,6 +267,8 @@ Public Class frmSingleLetter
         Me.PlMarketingTypeTableAdapter.Fill(Me.CleanersmateDataSet.plMarketingType)
 
         Me.TblMarketingTableAdapter.Fill(Me.CleanersmateDataSet.tblMarketing)
+        ' Mono drops a relation bound before its parent was filled: it is bound again.
+        Me.LnkClientMarketingBindingSource.DataMember = "tblMarketinglnkClientMarketing"
         Dim strPreviousDoc As String = ""
         strPreviousDoc = utils.Get_Settings_Value("tblSetSingLettLoc")
         If strPreviousDoc <> "" Then
@@ -268,6 +280,8 @@ Public Class frmSingleLetter
         ' The new tblMarketing row that the bound controls edit is added after the Fill calls,
         ' because ClearBeforeFill would otherwise clear it.
         Me.TblMarketingBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was.
+        Me.TblMarketingBindingSource.Position = Me.TblMarketingBindingSource.Count - 1
         ' The date is set after AddNew so that it goes into the new row.
         Me.MrkDateNullDateTimePicker.Value = Now
         Me.MrkMarketingTypeIDComboBox.SelectedIndex = -1

@@ -4,12 +4,12 @@ Imports CleanersMate
 
 ''' <summary>
 ''' The one-client letter of frmSingleLetter: the sample letter that ships with the program, merged
-''' with the client's details through Word.
+''' with the client's details through Word, and kept as a letter in the client's marketing.
 ''' </summary>
 Public Class SingleLetterTests
 
     <Fact>
-    Public Sub The_sample_letter_is_merged_with_the_clients_details()
+    Public Sub The_sample_letter_is_merged_with_the_clients_details_and_recorded_for_the_client()
         Dim merged As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "CleanersMate", "Merge", "MergeLetter (merged).txt")
         File.Delete(merged)
         Using data As New TestData(), boxes As New MessageBoxes()
@@ -32,6 +32,13 @@ Public Class SingleLetterTests
             Assert.Contains("1 High Street" & vbCrLf, letter)
             Assert.Contains("Our ref: C0042", letter)
             Assert.DoesNotContain("«", letter)
+
+            Dim marketing As DataTable = utils.Create_DataTable("SELECT mrkName, mrkDocument, plMarketingTypeValue FROM (tblMarketing INNER JOIN lnkClientMarketing ON lnkCliMrkMarkID = mrkMarketingID) " & _
+                                                                "INNER JOIN plMarketingType ON plMarketingTypeID = mrkMarketingTypeID WHERE lnkCliMrkClientID = " & clientID)
+            Assert.Equal(1, marketing.Rows.Count)
+            Assert.Equal("MergeLetter", marketing.Rows(0)("mrkName"))
+            Assert.EndsWith("MergeLetter.doc", CStr(marketing.Rows(0)("mrkDocument")))
+            Assert.Equal("Letter", marketing.Rows(0)("plMarketingTypeValue"))
         End Using
     End Sub
 End Class
