@@ -365,6 +365,8 @@ Partial Public Class Invoice
     Private Sub TblInvoiceBindingNavigator_ItemClicked(ByVal sender As System.Object, _
             ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) _
             Handles TblInvoiceBindingNavigator.ItemClicked
+        ' Mono's navigator leaves a row without writing its boxes to it.
+        For Each b As Binding In TblInvoiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         If e.ClickedItem Is BindingNavigatorAddNewItem Then
             'move to new record
             Me.TblInvoiceBindingSource.AddNew()

@@ -348,6 +348,8 @@ Public Class InvoiceDetails
     Private Sub TblInvoiceDetailsBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TblInvoiceDetailsBindingNavigator.ItemClicked
 
         'code executed if any button is pressed on the binding navigator bar
+        ' Mono's navigator leaves a row without writing its boxes to it.
+        For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         'if add new is pressed then
         If e.ClickedItem Is BindingNavigatorAddNewItem Then

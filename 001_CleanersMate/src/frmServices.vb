@@ -81,6 +81,8 @@ Public Class frmServices
     ''' it left the proposed order on the row that was current.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's AddNew leaves a row without writing its boxes to it.
+        For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.PlServiceBindingSource.AddNew()
         ' Mono's AddNew leaves the position on the row that was current.
         Me.PlServiceBindingSource.Position = Me.PlServiceBindingSource.Count - 1

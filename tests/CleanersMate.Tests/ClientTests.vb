@@ -56,6 +56,25 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub The_toolbars_New_saves_the_client_shown_and_starts_a_blank_one()
+        Arrange_Jones()
+        _data.Run("UPDATE tblClient SET cliNotes = 'Back door', cliFilesLoc = 'C:\Files\Jones' WHERE cliClientID = 7")
+        Shown(New Client(7, ""), "Main",
+            Sub(form)
+                form.CliMobileTextBox.Text = "07700 900123"
+                Click(form.strpbtnNew)
+                Assert.Equal({"8", "000008", "", "", "", "0"}, {form.CliClientIDTextBox.Text, form.CliClientRefTextBox.Text, form.CliClientLastNameTextBox.Text, form.CliNotesTextBox.Text, form.CliFilesLocTextBox.Text, form.TblInvoiceDataGridView.RowCount.ToString()})
+                Assert.False(form.CliNoMailCheckBox.Checked)
+                Fill_Required(form, "Brown")
+                form.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal("07700 900123", Rows(_data, "SELECT cliMobile FROM tblClient WHERE cliClientID = 7")(0)(0))
+        Dim brown As DataRow = Rows(_data, "SELECT * FROM tblClient WHERE cliClientID = 8")(0)
+        Assert.Equal({"Brown", "000008", "", ""}, {brown("cliClientLastName"), brown("cliClientRef"), brown("cliNotes").ToString(), brown("cliFilesLoc").ToString()})
+    End Sub
+
+    <Fact>
     Public Sub A_client_without_a_name_type_or_source_is_not_saved()
         Shown(New Client(0), "Main",
             Sub(form)

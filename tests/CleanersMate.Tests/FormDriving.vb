@@ -50,6 +50,12 @@ Public Module FormDriving
         Xunit.Assert.Equal(1, count)
     End Sub
 
+    ''' <summary>Clicks a tool strip item as the mouse does: its strip's ItemClicked, then its own Click.</summary>
+    Public Sub Click(ByVal item As ToolStripItem)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
+        item.PerformClick()
+    End Sub
+
     ''' <summary>The rows a query finds in the test database, as the database holds them.</summary>
     Public Function Rows(ByVal data As TestData, ByVal sql As String) As DataRowCollection
         Dim result As New DataTable

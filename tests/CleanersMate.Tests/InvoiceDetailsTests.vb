@@ -41,6 +41,25 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub A_second_line_added_from_the_line_navigator_is_saved_with_the_first()
+        Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice",
+            Sub(line)
+                line.DetDetailsServiceDescTextBox.Text = "Lounge and hall"
+                Click(line.BindingNavigatorAddNewItem)
+                Assert.Equal({"", "1", 0D}, {line.DetDetailsServiceDescTextBox.Text, line.DetInvoiceIDTextBox.Text, line.DetDetailsQuantityNumericUpDown.Value})
+                line.DetDetailsServiceIDComboBox.SelectedValue = 3
+                line.DetDetailsServicePriceTextBox.Text = "12"
+                line.DetDetailsQuantityNumericUpDown.Value = 1
+                line.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal(DialogResult.OK, result)
+        Dim lines As DataRowCollection = Rows(_data, "SELECT detDetailsServiceDesc, detDetailsServiceID, detDetailsTotal FROM tblInvoiceDetails WHERE detInvoiceID = 1 ORDER BY detDetailsID")
+        Assert.Equal("Lounge and hall", lines(0)(0))
+        Assert.Equal({3L, 12D}, {lines(1)(1), CDec(lines(1)(2))})
+    End Sub
+
+    <Fact>
     Public Sub Deleting_the_last_line_tells_the_invoice_so()
         Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) line.BindingNavigatorDeleteItem.PerformClick())
 

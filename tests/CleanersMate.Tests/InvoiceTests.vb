@@ -179,6 +179,29 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub Another_invoice_added_from_the_navigator_is_saved_and_the_first_keeps_its_changes()
+        Arrange_Invoice()
+        Shown(New Invoice(7, 1, 1), "Client",
+            Sub(form)
+                Assert.Equal("of 1 Invoices", form.BindingNavigatorCountItem.Text)
+                form.InvInvoiceCommentsTextBox.Text = "Paid by card"
+                Click(form.BindingNavigatorAddNewItem)
+                Assert.Equal({"", "7", "0"}, {form.InvInvoiceNumberTextBox.Text, form.InvClientIDTextBox.Text, form.TblInvoiceDetailsDataGridView.RowCount.ToString()})
+                Assert.False(form.BindingNavigatorMoveFirstItem.Enabled)
+                form.InvInvoiceSourceIDComboBox.SelectedValue = 2
+                form.InvInvoiceTermsIDComboBox.SelectedValue = 2
+                Click(form.TblInvoiceBindingNavigatorSaveItem)
+                Assert.Equal({"1002", "of 2 Invoices"}, {form.InvInvoiceNumberTextBox.Text, form.BindingNavigatorCountItem.Text})
+                Click(form.BindingNavigatorMoveFirstItem)
+                Assert.Equal({"1001", "Paid by card", "2"}, {form.InvInvoiceNumberTextBox.Text, form.InvInvoiceCommentsTextBox.Text, form.TblInvoiceDetailsDataGridView.RowCount.ToString()})
+                form.btnCancel.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Paid by card", "1001"}, Rows(_data, "SELECT invInvoiceComments, invInvoiceNumber FROM tblInvoice WHERE invInvoiceID = 1")(0).ItemArray)
+        Assert.Equal({7L, "1002", 2L, 2L}, Rows(_data, "SELECT invClientID, invInvoiceNumber, invInvoiceSourceID, invSeqInv FROM tblInvoice WHERE invInvoiceID <> 1")(0).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub A_quote_converted_becomes_a_numbered_invoice_with_its_lines()
         Arrange_Invoice(2)
         Shown(New Invoice(7, 1, 2), "Client",
