@@ -97,6 +97,8 @@ Public Class ClientTests
         Arrange_Jones()
         _data.Run("INSERT INTO tblMarketing (mrkMarketingID, mrkName, mrkDate, mrkMarketingTypeID) VALUES (5, 'Spring offer', '2021-03-01 00:00:00', 1), (6, 'Other', '2021-03-01 00:00:00', 1)")
         _data.Run("INSERT INTO lnkClientMarketing (lnkCliMrkClientID, lnkCliMrkMarkID) VALUES (7, 5), (8, 6)")
+        ' A client imported without a created date keeps none.
+        _data.Run("UPDATE tblClient SET cliCreated_dt = NULL WHERE cliClientID = 7")
         Shown(New Client(7, ""), "Main",
             Sub(form)
                 ' Invoices newest first, the quote on its own page, the spend of the invoices alone.
@@ -118,7 +120,7 @@ Public Class ClientTests
         Assert.IsType(Of DBNull)(saved("cliBusinessName"))
         Assert.False(CBool(saved("cliNoMail")))
         Assert.Equal(100D, CDec(saved("cliClientTotalSpend")))
-        Assert.Equal(New Date(2020, 3, 1), CDate(saved("cliCreated_dt")))
+        Assert.IsType(Of DBNull)(saved("cliCreated_dt"))
     End Sub
 
     <Fact>
@@ -242,6 +244,45 @@ Public Class ClientTests
         Assert.Equal(7L, appointment("appClientID"))
         Assert.Equal("000007 Jones Ltd Mr John Jones ", appointment("appSubject"))
         Assert.Equal(0, gblAppClientID)
+    End Sub
+
+    <Fact>
+    Public Sub An_appointment_linked_to_a_client_picked_is_saved_with_it_and_opens_that_client()
+        Arrange_Jones()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientLastName) VALUES (8, 'Adams')")
+        gblIsEval = True
+        Try
+            Using calendar As New frmCalendar
+                calendar.Show()
+                Dim apt As DevExpress.XtraScheduler.Appointment = calendar.SchedulerStorage1.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
+                apt.Start = New Date(2030, 5, 6, 9, 0, 0)
+                apt.End = apt.Start.AddHours(1)
+                ' The appointment form of the main window's calendar, which offers the client buttons.
+                Shown(New frmAppointment(calendar.calCalendar, apt, False), "Main",
+                    Sub(frmApp)
+                        Dim btnClient As Button = CType(frmApp.Controls.Find("btnClient", True)(0), Button)
+                        Handling(Of frmSelectClient)(Sub() btnClient.PerformClick(),
+                            Sub(list)
+                                list.TblClientDataGridView.CurrentCell = list.TblClientDataGridView.Rows(1).Cells(1)
+                                list.btnSelect.PerformClick()
+                            End Sub)
+                        Assert.Equal("View Client", btnClient.Text)
+                        Dim viewed As Integer = Handling(Of Client)(Sub() btnClient.PerformClick(),
+                            Sub(form)
+                                Assert.Equal({"Jones", "frmAppointment"}, {form.CliClientLastNameTextBox.Text, form.Owner.Name})
+                                Assert.False(form.stpbtnSchedule.Visible)
+                                Assert.False(form.strpbtnDelete.Enabled)
+                                form.btnCancel.PerformClick()
+                            End Sub)
+                        Assert.Equal(1, viewed)
+                        CType(frmApp.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                    End Sub)
+            End Using
+        Finally
+            gblIsEval = False
+        End Try
+
+        Assert.Equal(7L, Rows(_data, "SELECT appClientID FROM tblAppointment")(0)(0))
     End Sub
 
     <Fact>

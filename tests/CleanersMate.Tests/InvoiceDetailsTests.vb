@@ -61,7 +61,7 @@ Public Class InvoiceDetailsTests
 
     <Fact>
     Public Sub Deleting_the_last_line_tells_the_invoice_so()
-        Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) line.BindingNavigatorDeleteItem.PerformClick())
+        Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) Click(line.BindingNavigatorDeleteItem))
 
         Assert.Equal(DialogResult.Yes, result)
         Assert.Equal({"Delete Record: Are you sure you want to delete this record"}, _boxes.Shown)
@@ -74,7 +74,7 @@ Public Class InvoiceDetailsTests
             Sub(line)
                 Dim edited As Integer = Handling(Of frmServices)(Sub() line.btnServices.PerformClick(),
                     Sub(services)
-                        services.BindingNavigatorAddNewItem.PerformClick()
+                        Click(services.BindingNavigatorAddNewItem)
                         services.PlServiceValueTextBox.Text = "Rug Cleaning"
                         services.PlServiceDescriptionTextBox.Text = "Rugs washed"
                         services.PlServicePriceTextBox.Text = "15"
@@ -96,7 +96,7 @@ Public Class InvoiceDetailsTests
             Sub(services)
                 services.PlServiceBindingSource.Position = 4
                 Assert.Equal("Hard Floor Cleaning", services.PlServiceValueTextBox.Text)
-                services.BindingNavigatorDeleteItem.PerformClick()
+                Click(services.BindingNavigatorDeleteItem)
                 services.btnSave.PerformClick()
             End Sub)
 

@@ -221,7 +221,7 @@ Public Class InvoiceTests
     Public Sub A_deleted_invoice_goes_with_its_lines_and_its_appointments_are_unlinked()
         Arrange_Invoice()
         _data.Run("INSERT INTO tblAppointment (appAppointmentID, appInvoiceID, appSubject, appDescription, appStartDate, appEndDate) VALUES (1, 1, 'Carpets', 'Lounge', '2030-05-06 09:00:00', '2030-05-06 10:00:00')")
-        Dim result As DialogResult = Shown(New Invoice(7, 1, 1), "Client", Sub(form) form.BindingNavigatorDeleteItem.PerformClick())
+        Dim result As DialogResult = Shown(New Invoice(7, 1, 1), "Client", Sub(form) Click(form.BindingNavigatorDeleteItem))
 
         Assert.Equal(DialogResult.OK, result)
         Assert.Equal({"Delete Invoice: Are you sure you want to delete this Invoice"}, _boxes.Shown)
@@ -271,6 +271,37 @@ Public Class InvoiceTests
         Assert.Equal(1L, appointment("appInvoiceID"))
         Assert.StartsWith("Invoice Total: ", CStr(appointment("appDescription")))
         Assert.Equal(0, gblAppInvoiceID)
+    End Sub
+
+    <Fact>
+    Public Sub An_appointment_linked_to_a_quote_picked_opens_that_quote_and_closes_when_it_is_saved()
+        Arrange_Invoice(2)
+        Using calendar As New frmCalendar
+            calendar.Show()
+            Dim apt As DevExpress.XtraScheduler.Appointment = calendar.SchedulerStorage1.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
+            apt.Start = New Date(2030, 5, 6, 9, 0, 0)
+            apt.End = apt.Start.AddHours(1)
+            ' The appointment form of the main window's calendar, which offers the invoice buttons.
+            Dim result As DialogResult = Shown(New frmAppointment(calendar.calCalendar, apt, False), "Main",
+                Sub(frmApp)
+                    Dim btnInvoice As Button = CType(frmApp.Controls.Find("btnInvoice", True)(0), Button)
+                    Handling(Of frmSelectInvoice)(Sub() btnInvoice.PerformClick(), Sub(picker) picker.btnSelect.PerformClick())
+                    Assert.Equal("View Quote", btnInvoice.Text)
+                    Dim viewed As Integer = Handling(Of Invoice)(Sub() btnInvoice.PerformClick(),
+                        Sub(form)
+                            Assert.Equal({"501", "of 1 Quotes", "frmAppointment"}, {form.InvInvoiceNumberTextBox.Text, form.BindingNavigatorCountItem.Text, form.Owner.Name})
+                            form.InvInvoiceCommentsTextBox.Text = "Bring ladders"
+                            form.btnSave.PerformClick()
+                        End Sub)
+                    Assert.Equal(1, viewed)
+                End Sub)
+            ' The appointment closes once the quote is saved, and asks to keep its own changes.
+            Assert.Equal(DialogResult.OK, result)
+        End Using
+
+        Assert.Equal({"Untitled - Appointment: Do you want to save changes?"}, _boxes.Shown)
+        Assert.Equal("Bring ladders", Rows(_data, "SELECT invInvoiceComments FROM tblInvoice")(0)(0))
+        Assert.Equal(1L, Rows(_data, "SELECT appInvoiceID FROM tblAppointment")(0)(0))
     End Sub
 
     <Fact>
