@@ -39,16 +39,12 @@ Public Module FormDriving
     ''' <summary>Shows form modally over a new owner of the given name, handing it to handle once it is up.</summary>
     Public Function Shown(Of T As Form)(ByVal form As T, ByVal ownerName As String, ByVal handle As Action(Of T)) As DialogResult
         Dim result As DialogResult
-        Using owner As New Form With {.Name = ownerName}
+        Using owner As New Form With {.Name = ownerName}, shownForm As T = form
             owner.Show()
-            Assert_Handled(Handling(Of T)(Sub() result = form.ShowDialog(owner), handle))
+            Xunit.Assert.Equal(1, Handling(Of T)(Sub() result = form.ShowDialog(owner), handle))
         End Using
         Return result
     End Function
-
-    Private Sub Assert_Handled(ByVal count As Integer)
-        Xunit.Assert.Equal(1, count)
-    End Sub
 
     ''' <summary>Clicks a tool strip item as the mouse does: its strip's ItemClicked, then its own Click.</summary>
     Public Sub Click(ByVal item As ToolStripItem)
