@@ -91,7 +91,7 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
-    Public Sub A_service_deleted_is_gone_once_saved()
+    Public Sub A_service_deleted_is_gone_once_saved_unless_an_invoice_line_has_it()
         Shown(New frmServices, "InvoiceDetails",
             Sub(services)
                 services.PlServiceBindingSource.Position = 4
@@ -103,6 +103,18 @@ Public Class InvoiceDetailsTests
         Assert.Equal({"Delete Service: Are you sure you want to Delete this Service?"}, _boxes.Shown)
         Assert.Equal(4, Rows(_data, "SELECT * FROM plService").Count)
         Assert.Empty(Rows(_data, "SELECT * FROM plService WHERE plServiceValue = 'Hard Floor Cleaning'"))
+
+        ' The first service is on the invoice's line.
+        _boxes.Shown.Clear()
+        Shown(New frmServices, "InvoiceDetails",
+            Sub(services)
+                services.PlServiceBindingSource.Position = 0
+                Click(services.BindingNavigatorDeleteItem)
+                services.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal("Error Saving Services: You cannot save this changes as the deleted Service is attached to existing Invoices", _boxes.Shown.Last())
+        Assert.Equal(4, Rows(_data, "SELECT * FROM plService").Count)
     End Sub
 
     <Fact>

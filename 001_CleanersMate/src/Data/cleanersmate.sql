@@ -412,6 +412,14 @@ BEGIN
     DELETE FROM tblInvoiceDetails WHERE detInvoiceID = OLD.invInvoiceID;
 END;
 
+-- A service on an invoice line is not deleted (frmServices: "the deleted Service is attached to
+-- existing Invoices"), as Access refuses to delete a record with related records.
+CREATE TRIGGER plServicetblInvoiceDetails BEFORE DELETE ON plService
+WHEN EXISTS (SELECT 1 FROM tblInvoiceDetails WHERE detDetailsServiceID = OLD.plServiceID)
+BEGIN
+    SELECT RAISE(ABORT, 'The record cannot be deleted or changed because table ''tblInvoiceDetails'' includes related records.');
+END;
+
 -- The Access saved queries, as views returning the columns their DataTables and callers read.
 
 -- Client search list: the first two columns are the hidden IDs (utils.FormatListView).
