@@ -309,10 +309,14 @@ Partial Public Class Invoice
                             InvClientIDTextBox.Text = Convert.ToString(passClientID)
                             Get_Client_Data(True)
                         Else
-                            ' No client chosen, so there is nothing to show.
+                            ' No client chosen, so there is nothing to show. The result closes the
+                            ' dialog on Mono too, where Close is refused while bound boxes don't
+                            ' validate.
+                            Me.DialogResult = Windows.Forms.DialogResult.Cancel
                             Me.Close()
                         End If
                     Else
+                        Me.DialogResult = Windows.Forms.DialogResult.Cancel
                         Me.Close()
                     End If
                 End Using

@@ -174,11 +174,15 @@ Partial Public Class Main
         If Not chkIncludeArchived.Checked Then
             ' This begins with AND and is appended straight after strWHERE, so it relies on a
             ' WHERE clause having been built.
-            strAND_Archived = " AND ((plInvoiceSource.plSourceArchive)=No Or (plInvoiceSource.plSourceArchive) Is Null)"
+            strAND_Archived = " AND ((repInvoiceTotals.plSourceArchive)=No Or (repInvoiceTotals.plSourceArchive) Is Null)"
         End If
 
         If rdoRepNone.Checked Then
             strReportType = ""
+            ' With no dates every invoice is reported, and the clauses appended after this one
+            ' begin with AND.
+            strWHERE = "WHERE (repInvoiceTotals.invInvoiceID Is Not Null)"
+            strSQL2 += strWHERE
         End If
 
         If rdoRepClientType.Checked Then

@@ -565,7 +565,7 @@ Partial Public Class Main
         do_Search()
     End Sub
 
-    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Do this here so as to speed up forms load and display.
         Me.QryMainInvoiceListTableAdapter.Fill(Me.CleanersmateDataSet.qryMainInvoiceList)

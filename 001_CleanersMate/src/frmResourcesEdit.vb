@@ -46,6 +46,9 @@ Public Class frmResourcesEdit
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        ' Cancel is what a hidden dialog returns; set, it also gives the owner back its input on
+        ' Mono, which leaves the owner disabled after a dialog that is only hidden.
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 

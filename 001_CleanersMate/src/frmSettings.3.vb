@@ -213,6 +213,10 @@ Partial Public Class frmSettings
         Me.Do_Save()
         If blnSaveOK Then
             Me.DialogResult = Windows.Forms.DialogResult.Yes
+        Else
+            ' Cancel is what a hidden dialog returns; set, it also gives the owner back its input
+            ' on Mono, which leaves the owner disabled after a dialog that is only hidden.
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
         ' Hide keeps this form instance undisposed, so the caller can still read it after the form
         ' closes.
@@ -224,6 +228,8 @@ Partial Public Class frmSettings
         ' after Save.
         If blnSaveOK Then
             Me.DialogResult = Windows.Forms.DialogResult.Yes
+        Else
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
         Me.Hide()
     End Sub

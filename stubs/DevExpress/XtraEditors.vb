@@ -321,6 +321,20 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>A value set while the editor is empty fills it, even the number it showed.</summary>
+        Public Shadows Property Value As Decimal
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal newValue As Decimal)
+                If _isEmpty AndAlso newValue = MyBase.Value Then
+                    EditValue = newValue
+                Else
+                    MyBase.Value = newValue
+                End If
+            End Set
+        End Property
+
         Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
             _isEmpty = False
             ' Show the decimals the value has (a tax rate of 17.5), so that editing the text keeps them.

@@ -307,7 +307,7 @@ Namespace DevExpress.XtraPrinting.Preview
         Public Property Text As String = ""
         Friend Property Manager As PrintBarManager
 
-        Public Property StandaloneBarDockControl As XtraBars.StandaloneBarDockControl
+        Public Overrides Property StandaloneBarDockControl As XtraBars.StandaloneBarDockControl
             Get
                 Return _dockControl
             End Get
@@ -348,7 +348,6 @@ Namespace DevExpress.XtraPrinting.Preview
     Public Class PrintPreviewBarItem
         Inherits XtraBars.BarButtonItem
 
-        Public Property Caption As String = ""
         Public Property Command As PrintingSystemCommand
         Public Property Enabled As Boolean = True
     End Class
@@ -362,13 +361,11 @@ Namespace DevExpress.XtraPrinting.Preview
     Public Class PrintPreviewStaticItem
         Inherits XtraBars.BarStaticItem
 
-        Public Property Caption As String = ""
     End Class
 
     Public Class PrintPreviewSubItem
         Inherits XtraBars.BarItem
 
-        Public Property Caption As String = ""
         Public Property Command As PrintingSystemCommand
     End Class
 

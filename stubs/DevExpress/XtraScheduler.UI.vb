@@ -437,7 +437,7 @@ Namespace DevExpress.XtraScheduler.UI
 
         Private _caption As String
 
-        Public Property Caption As String
+        Public Overrides Property Caption As String
             Get
                 Return If(_caption, DefaultCaption)
             End Get
@@ -451,7 +451,7 @@ Namespace DevExpress.XtraScheduler.UI
         Protected MustOverride ReadOnly Property DefaultCaption As String
         Protected MustOverride Sub Execute(ByVal control As SchedulerControl)
 
-        Public Sub PerformClick()
+        Public Overrides Sub PerformClick()
             If SchedulerControl IsNot Nothing Then Execute(SchedulerControl)
         End Sub
     End Class

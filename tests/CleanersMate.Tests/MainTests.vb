@@ -1,0 +1,131 @@
+Imports System.IO
+Imports Xunit
+Imports CleanersMate
+
+''' <summary>
+''' The main window as the program opens it (its load logs the only user in), over three clients and
+''' their invoices: the search, Go To, the sales summary, the reports page and the mail merge page.
+''' </summary>
+Public Class MainTests
+    Implements IDisposable
+
+    Private ReadOnly _data As New TestData
+    Private ReadOnly _boxes As New MessageBoxes
+    Private ReadOnly _year As Integer = Year(Now)
+    Private ReadOnly _main As Main
+
+    Public Sub New()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientRef, cliTitleID, cliClientFirstName, cliClientLastName, cliTown, cliPostCode, cliEmail, cliClientTypeID, cliClientTotalSpend) VALUES " &
+                  "(1, '000001', 2, 'John', 'Smith', 'Leeds', 'LS1 1AA', 'john@example.com', 1, 120), " &
+                  "(2, '000002', 3, 'Jane', 'Smithson', 'York', 'YO1 2BB', '', 2, 300), " &
+                  "(3, '000003', 2, 'Bob', 'Jones', 'Leeds', 'LS2 3CC', 'bob@example.com', 1, 130)")
+        ' Two invoices in March, one in April and one in May of this year; a quote in March.
+        _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceSubTotal, invVatTotal, invInvoiceTotal) VALUES " &
+                  "(1, 1, 'INV1', 1, 4, '{0}-03-03 00:00:00', 100, 20, 120), " &
+                  "(2, 3, 'INV2', 1, 1, '{0}-03-20 00:00:00', 50, 10, 60), " &
+                  "(3, 3, 'INV3', 1, 1, '{0}-04-10 00:00:00', 60, 10, 70), " &
+                  "(4, 3, 'INV4', 1, 1, '{0}-05-02 00:00:00', 40, 0, 40), " &
+                  "(5, 2, 'QUO1', 2, 1, '{0}-03-10 00:00:00', 250, 50, 300)", _year))
+        _main = New Main
+        _main.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _main.Dispose()
+        _boxes.Dispose()
+        _data.Dispose()
+    End Sub
+
+    ''' <summary>Picks an item as the user does, which is what SelectionChangeCommitted reports.</summary>
+    Private Shared Sub Commit(ByVal combo As ComboBox, ByVal index As Integer)
+        combo.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Column(ByVal grid As DataGridView, ByVal header As String) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(header).Value)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub A_search_by_part_of_a_name_lists_the_clients_whose_name_holds_it()
+        _main.txtNameSearch.Text = "smi"
+        _main.btnSearch.PerformClick()
+
+        Dim names As List(Of String) = _main.lstSearchResults.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(3).Text).ToList()
+        Assert.Equal(New String() {"Smith", "Smithson"}, names)
+        Assert.Equal("2 Clients Found", _main.lblResults.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Go_To_an_invoice_number_opens_that_invoice_among_its_clients_invoices()
+        Dim opened As DataRowView = Nothing
+        _main.txtInvoiceGo.Text = "inv2"
+        Assert.Equal(1, Handling(Of Invoice)(Sub() _main.btnFind.PerformClick(),
+                                             Sub(form)
+                                                 opened = CType(form.TblInvoiceBindingSource.Current, DataRowView)
+                                                 Assert.Equal("INV2", form.InvInvoiceNumberTextBox.Text)
+                                                 form.btnCancel.PerformClick()
+                                             End Sub))
+        Assert.Equal("INV2", opened("invInvoiceNumber"))
+        Assert.Equal(3, opened("invClientID"))
+    End Sub
+
+    <Fact>
+    Public Sub The_sales_summary_for_a_month_lists_its_invoices_with_their_totals_and_saves_them_as_CSV()
+        _main.stpTabSales.PerformClick()
+        ' March of this year: a month picked without a year is in this year.
+        Commit(_main.cboSalesMonth, 2)
+
+        Assert.Equal(New String() {"INV1", "INV2"}, Column(_main.dgvSaleResults, "Invoice").OrderBy(Function(s) s).ToArray())
+        Assert.Equal(180D, Column(_main.dgvSaleResults, "Total").Sum(Function(s) CDec(s)))
+        Assert.Equal(30D, Column(_main.dgvSaleResults, "VAT Amt").Sum(Function(s) CDec(s)))
+
+        Dim csv As String = Path.Combine(_data.Folder, "VATSales-March.csv")
+        Using dialogs As New FileDialogs(csv)
+            _main.btnSalesSaveCSV.PerformClick()
+        End Using
+        Assert.Equal("File Saved: File Saved Successfully", _boxes.Shown.Last())
+        Dim lines() As String = File.ReadAllLines(csv)
+        Assert.Equal(3, lines.Length)
+        Assert.StartsWith("Invoice Date,Invoice Paid,Invoice,Client Ref", lines(0))
+        Assert.Contains(lines, Function(l) l.Contains("INV1") AndAlso l.Contains("000001"))
+        Assert.Contains(lines, Function(l) l.Contains("INV2") AndAlso l.Contains("000003"))
+    End Sub
+
+    <Fact>
+    Public Sub The_reports_page_totals_the_invoices_between_two_dates()
+        _main.stpTabReports.PerformClick()
+        _main.rdoRepBetween.Checked = True
+        _main.dtRepMoreThan.Value = New Date(_year, 3, 1)
+        _main.dtRepLessThan.Value = New Date(_year, 4, 30)
+        _main.btnReports.PerformClick()
+
+        ' INV1, INV2 and INV3; not the May invoice nor the quote.
+        Assert.Empty(_boxes.Shown)
+        Assert.True(_main.grpRepSummary.Visible)
+        Assert.Contains("250.00", _main.lblReportTotal.Text)
+        Assert.Equal("Total Invoices:  3", _main.lblReportInvoices.Text)
+        Assert.Contains("83.33", _main.lblReportAverage.Text)
+        Assert.True(_main.zGraph.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub The_merge_page_selects_the_clients_of_a_type_and_hands_them_to_the_mail_merge()
+        _main.stpTabMerge.PerformClick()
+        _main.cboMergeType.SelectedValue = 1
+        _main.btnMergeGet.PerformClick()
+
+        Assert.Equal(New String() {"Jones", "Smith"}, Column(_main.dgvMergeResults, "LastName").ToArray())
+        Assert.Equal("2 Clients Found", _main.lblMergeResults.Text)
+
+        Dim handed As DataTable = Nothing
+        Assert.Equal(1, Handling(Of frmMailMerge)(Sub() _main.btnMergeDoc.PerformClick(),
+                                                  Sub(form)
+                                                      handed = CType(GetType(frmMailMerge).GetField("passDT", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), DataTable)
+                                                      form.btnClose.PerformClick()
+                                                  End Sub))
+        Assert.Equal(New String() {"Jones", "Smith"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LastName"))).ToArray())
+        Assert.Equal(New String() {"bob@example.com", "john@example.com"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))).ToArray())
+    End Sub
+End Class
