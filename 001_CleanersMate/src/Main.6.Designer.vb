@@ -2703,18 +2703,17 @@ Partial Class Main
         Me.zGraph.ScrollMinX = 0.0R
         Me.zGraph.ScrollMinY = 0.0R
         Me.zGraph.ScrollMinY2 = 0.0R
-        Me.zGraph.Size = New System.Drawing.Size(986, 355)
+        Me.zGraph.Size = New System.Drawing.Size(986, 331)
         Me.zGraph.TabIndex = 0
-        Me.zGraph.Visible = False
         '
         'lblChartHere
         '
-        Me.lblChartHere.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblChartHere.Dock = System.Windows.Forms.DockStyle.Top
         Me.lblChartHere.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblChartHere.ForeColor = System.Drawing.Color.SteelBlue
         Me.lblChartHere.Location = New System.Drawing.Point(0, 0)
         Me.lblChartHere.Name = "lblChartHere"
-        Me.lblChartHere.Size = New System.Drawing.Size(986, 355)
+        Me.lblChartHere.Size = New System.Drawing.Size(986, 24)
         Me.lblChartHere.TabIndex = 1
         Me.lblChartHere.Text = "Choose your report above and click Create Report: the chart is drawn here."
         Me.lblChartHere.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -48,6 +48,20 @@ Public Class MainTests
     End Function
 
     <Fact>
+    Public Sub While_no_region_is_set_the_window_asks_for_it_once_and_keeps_the_one_chosen()
+        _data.Run("UPDATE tblSettings SET tblSetRegionID = NULL")
+        For Each expected As Integer In {1, 0}
+            Assert.Equal(expected, Handling(Of frmRegion)(Sub()
+                                                              Using main As New Main
+                                                                  main.Show()
+                                                              End Using
+                                                          End Sub, Sub(form) form.btnOK.PerformClick()))
+        Next
+        ' The first region of the list, the United Kingdom, as it stood.
+        Assert.Equal(0L, FormDriving.Rows(_data, "SELECT tblSetRegionID FROM tblSettings")(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub A_search_by_part_of_a_name_lists_the_clients_whose_name_holds_it()
         _main.txtNameSearch.Text = "smi"
         _main.btnSearch.PerformClick()
