@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.IO
 Imports DevExpress.XtraScheduler
 
 Partial Public Class Main
@@ -35,7 +34,7 @@ Partial Public Class Main
         cboMergeService.SelectedIndex = -1
         cboMergeTotalAmt.SelectedIndex = -1
 
-        ' Invoices and quotes are not in the free edition; the calendar needs Plus.
+        ' Invoices, quotes and their sales are not in the free edition; the calendar needs Plus.
         stpTabInvoices.Visible = Not gblIsFree
         stpTabQuotes.Visible = Not gblIsFree
         stpTabSales.Visible = Not gblIsFree
