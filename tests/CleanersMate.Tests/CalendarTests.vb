@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports Xunit
 Imports CleanersMate
 Imports DevExpress.XtraScheduler
@@ -119,6 +120,33 @@ Public Class CalendarTests
         Assert.Contains("Carpets for Smith", pages(0))
         Assert.Contains("Windows for Jones", pages(0))
         Assert.DoesNotContain("Oven for Brown", pages(0))
+    End Sub
+
+    <Fact>
+    Public Sub A_month_printed_from_the_calendar_is_one_page_showing_each_appointment_once()
+        Run("INSERT INTO tblAppointment (appSubject, appLocation, appStartDate, appEndDate, appAllDay, appStatus, appLabel) VALUES " &
+            "('Carpets for Smith', '1 High St', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0), " &
+            "('Oven for Brown', '3 Mill Ln', '2030-05-29 10:00:00', '2030-05-29 11:00:00', 0, 2, 0)")
+        Dim pages As New List(Of String)
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            calendar.calCalendar.ActiveViewType = SchedulerViewType.Month
+            calendar.calCalendar.GoToDate(New Date(2030, 5, 7))
+            Handling(Of frmCalendarPrint)(
+                Sub() calendar.btnCalPrint.PerformClick(),
+                Sub(frmPrint)
+                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
+                        pages.Add(page.Text)
+                    Next
+                    frmPrint.Close()
+                End Sub)
+        End Using
+
+        ' The month's page break leaves no blank page after it, and no appointment is printed twice.
+        Assert.Equal(1, pages.Count)
+        Assert.Single(Regex.Matches(pages(0), "09:00 Carpets"))
+        Assert.Single(Regex.Matches(pages(0), "10:00 Oven"))
     End Sub
 
     <Fact>
