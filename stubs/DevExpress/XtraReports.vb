@@ -1108,27 +1108,20 @@ Namespace DevExpress.XtraReports.UI
             ' The band is cut at its page breaks; each piece after a break starts a new page.
             Dim cuts As New List(Of Single)(content.Breaks)
             cuts.Add(content.Height)
-            ' The pieces are all cut before any is placed, as placing moves the bricks onto the page.
-            Dim pieces As New List(Of List(Of Brick))
-            Dim heights As New List(Of Single)
+            ' Only bricks not yet placed are cut from: placing moves a brick onto the page.
+            Dim remaining As New List(Of Brick)(content.Bricks)
             Dim top As Single = 0
             For i As Integer = 0 To cuts.Count - 1
                 Dim cut As Single = Math.Max(top, cuts(i))
                 Dim last As Boolean = (i = cuts.Count - 1)
-                Dim piece As New List(Of Brick)
-                For Each b As Brick In content.Bricks
-                    If b.Rect.Top >= top AndAlso (last OrElse b.Rect.Top < cut) Then piece.Add(b)
-                Next
+                Dim piece As List(Of Brick) = remaining.Where(Function(b) last OrElse b.Rect.Top < cut).ToList()
+                remaining = remaining.Except(piece).ToList()
                 For Each b As Brick In piece
                     b.Rect = New RectangleF(b.Rect.X, b.Rect.Y - top, b.Rect.Width, b.Rect.Height)
                 Next
-                pieces.Add(piece)
-                heights.Add(cut - top)
-                top = cut
-            Next
-            For i As Integer = 0 To pieces.Count - 1
                 If i > 0 Then composer.BreakPage()
-                composer.Place(pieces(i), heights(i))
+                composer.Place(piece, cut - top)
+                top = cut
             Next
             If band.PageBreak = PageBreak.AfterBand Then composer.BreakPage()
         End Sub
