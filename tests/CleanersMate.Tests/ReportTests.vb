@@ -37,7 +37,7 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
-    ''' Runs action, closing each preview or message box that opens meanwhile (modal, or on another
+    ''' Runs action, closing each preview or message box shown meanwhile (modal, or on another
     ''' thread) once seen has looked at it, and waits until count of them have been closed.
     ''' </summary>
     Private Shared Sub Closing_Windows(ByVal action As Action, ByVal seen As Action(Of Form), Optional ByVal count As Integer = 1)
@@ -46,7 +46,7 @@ Public Class ReportTests
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If closed.Contains(f) OrElse Not (TypeOf f Is PrintPreviewFormEx OrElse f.GetType().DeclaringType Is GetType(MessageBox)) Then Continue For
+                    If closed.Contains(f) OrElse Not f.Visible OrElse Not (TypeOf f Is PrintPreviewFormEx OrElse f.GetType().DeclaringType Is GetType(MessageBox)) Then Continue For
                     closed.Add(f)
                     f.Invoke(Sub()
                                  seen(f)
