@@ -243,6 +243,7 @@ Public Class ClientTests
         Dim appointment As DataRow = Rows(_data, "SELECT * FROM tblAppointment")(0)
         Assert.Equal(7L, appointment("appClientID"))
         Assert.Equal("000007 Jones Ltd Mr John Jones ", appointment("appSubject"))
+        Assert.Equal(Today, CDate(appointment("appStartDate")))
         Assert.Equal(0, gblAppClientID)
     End Sub
 

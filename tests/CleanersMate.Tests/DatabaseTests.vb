@@ -27,16 +27,6 @@ Public Class DatabaseTests
         Return dt
     End Function
 
-    ''' <summary>Puts rows (dates as stored: 'yyyy-MM-dd HH:mm:ss') or an older schema in place.</summary>
-    Private Sub Run(ByVal sql As String)
-        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & _data.DatabaseFile)
-            cnn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, cnn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     <Fact>
     Public Sub Settings_and_payment_terms_are_read_from_the_template()
         Assert.Equal("VAT", utils.Get_Settings_Value("tblSetTaxLabel"))
@@ -53,27 +43,27 @@ Public Class DatabaseTests
     Public Sub Next_sequence_number_follows_the_highest_invoice_or_quote()
         Assert.Equal(1, utils.GetNextSequenceNumber(1))
         Assert.Equal(1, utils.GetNextSequenceNumber(2))
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invSeqInv) VALUES (1, 1, 7)")
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invSeqQuo) VALUES (1, 2, 14)")
-        Run("INSERT INTO tblQuote (quoClientID, quoSeqQuo) VALUES (1, 9)")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invSeqInv) VALUES (1, 1, 7)")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invSeqQuo) VALUES (1, 2, 14)")
+        _data.Run("INSERT INTO tblQuote (quoClientID, quoSeqQuo) VALUES (1, 9)")
         Assert.Equal(8, utils.GetNextSequenceNumber(1))
         Assert.Equal(15, utils.GetNextSequenceNumber(2))
-        Run("UPDATE tblQuote SET quoSeqQuo = 20")
+        _data.Run("UPDATE tblQuote SET quoSeqQuo = 20")
         Assert.Equal(21, utils.GetNextSequenceNumber(2))
     End Sub
 
     <Fact>
     Public Sub Client_invoice_total_sums_that_clients_invoices_only()
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (1, 100)")
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (1, 50.5)")
-        Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (2, 30)")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (1, 100)")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (1, 50.5)")
+        _data.Run("INSERT INTO tblInvoice (invClientID, invInvoiceTotal) VALUES (2, 30)")
         Assert.Equal(150.5, utils.Get_Client_Invoice_Total(1))
         Assert.Equal(0.0, utils.Get_Client_Invoice_Total(3))
     End Sub
 
     <Fact>
     Public Sub Date_range_runs_from_midnight_to_midnight_and_reads_back_dates()
-        Run("INSERT INTO tblInvoice (invInvoiceNumber, invInvoiceCreated_dt) VALUES ('A', '2010-03-09 23:59:59'), " & _
+        _data.Run("INSERT INTO tblInvoice (invInvoiceNumber, invInvoiceCreated_dt) VALUES ('A', '2010-03-09 23:59:59'), " & _
             "('B', '2010-03-10 00:00:00'), ('C', '2010-03-11 14:00:00'), ('D', '2010-03-11 00:00:00')")
         Dim dt As DataTable = Query("SELECT invInvoiceNumber, invInvoiceCreated_dt FROM tblInvoice " & _
             "WHERE (tblInvoice.invInvoiceCreated_dt Between #" & New Date(2010, 3, 10).ToString("MM/dd/yyyy") & "# AND #03/11/2010#) " & _
@@ -87,7 +77,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub Last_insert_flag_gives_the_new_id_once()
         ' As frmSendSMS inserts a marketing row: LastInsert = -1, Access's True.
-        Run("INSERT INTO tblMarketing (mrkName, mrkMarketingTypeID, LastInsert) VALUES ('Texts', 3, -1)")
+        _data.Run("INSERT INTO tblMarketing (mrkName, mrkMarketingTypeID, LastInsert) VALUES ('Texts', 3, -1)")
         Dim id As Integer = Query("SELECT Max(mrkMarketingID) AS MaxID FROM tblMarketing").Rows(0)("MaxID")
         Assert.Equal(id, utils.Get_Table_Identity("tblMarketing", "mrkMarketingID"))
         Assert.Equal(0, utils.Get_Table_Identity("tblMarketing", "mrkMarketingID"))
@@ -103,13 +93,13 @@ Public Class DatabaseTests
     <Fact>
     Public Sub Update_routines_bring_an_older_database_up_and_then_leave_it_as_it_is()
         ' An older database: no tax fields, calendar hours, search query or client department.
-        Run("DROP VIEW qrySearchResults")
-        Run("DROP VIEW qryInvoiceReport")
+        _data.Run("DROP VIEW qrySearchResults")
+        _data.Run("DROP VIEW qryInvoiceReport")
         For Each field As String In New String() {"tblSetTaxLabel", "tblSetTaxValue", "tblSetCalWorkStart", "tblSetCalWorkEnd", "tblSetOE"}
-            Run("ALTER TABLE tblSettings DROP COLUMN " & field)
+            _data.Run("ALTER TABLE tblSettings DROP COLUMN " & field)
         Next
-        Run("ALTER TABLE tblClient DROP COLUMN cliDept")
-        Run("UPDATE tblSettings SET tblSetVersion = 1")
+        _data.Run("ALTER TABLE tblClient DROP COLUMN cliDept")
+        _data.Run("UPDATE tblSettings SET tblSetVersion = 1")
 
         For pass As Integer = 1 To 2
             Insert_Tax_Fields()
@@ -120,7 +110,7 @@ Public Class DatabaseTests
             If pass = 1 Then
                 Assert.Equal("VAT", utils.Get_Settings_Value("tblSetTaxLabel"))
                 Assert.Equal(20D, utils.Get_VAT_Value())
-                Run("UPDATE tblSettings SET tblSetTaxLabel = 'GST'")
+                _data.Run("UPDATE tblSettings SET tblSetTaxLabel = 'GST'")
             End If
         Next
 

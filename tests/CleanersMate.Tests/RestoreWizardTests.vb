@@ -36,28 +36,13 @@ Public Class RestoreWizardTests
 
     ''' <summary>
     ''' Runs the action while answering the windows it opens: the save dialog is given the file name
-    ''' and saved, each message box is closed. Returns the message boxes' captions.
+    ''' and saved, each message box is answered. Returns the message boxes' captions.
     ''' </summary>
     Private Shared Function Answering(ByVal action As Action, Optional ByVal saveAs As String = "") As List(Of String)
-        Dim captions As New List(Of String)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       For Each window As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           If Not window.Modal Then Continue For
-                                           Dim save As Button = window.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = "Save")
-                                           If save IsNot Nothing Then
-                                               window.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = saveAs
-                                               save.PerformClick()
-                                           Else
-                                               captions.Add(window.Text)
-                                               window.Close()
-                                           End If
-                                       Next
-                                   End Sub
-            timer.Start()
+        Using dialogs As New FileDialogs(saveAs), boxes As New MessageBoxes
             action()
+            Return boxes.Shown.Select(Function(shown) shown.Substring(0, shown.IndexOf(": "))).ToList()
         End Using
-        Return captions
     End Function
 
     Private Shared Function WizardButton(ByVal wizard As frmRestoreWizard, ByVal text As String) As Button

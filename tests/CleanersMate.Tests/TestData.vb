@@ -33,7 +33,7 @@ Public Class TestData
         End Get
     End Property
 
-    ''' <summary>Puts rows or settings in place with SQLite's own SQL.</summary>
+    ''' <summary>Puts rows, settings or an older schema in place with SQLite's own SQL (dates as stored: 'yyyy-MM-dd HH:mm:ss').</summary>
     Public Sub Run(ByVal sql As String)
         Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & DatabaseFile)
             cnn.Open()
