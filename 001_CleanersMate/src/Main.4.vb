@@ -384,7 +384,7 @@ Partial Public Class Main
     ''' Deletes the chosen invoice or quote with its lines, and unlinks its appointments as the
     ''' Invoice form does.
     ''' </summary>
-    Private Sub Delete_Invoice(ByVal bs As BindingSource, ByVal ta As cleanersmateDataSetTableAdapters.tblInvoiceTableAdapter, ByVal strTitle As String)
+    Private Sub Delete_Invoice(ByVal bs As BindingSource, ByVal strTitle As String)
         If bs.Current Is Nothing Then Exit Sub
         Dim row As DataRowView = CType(bs.Current, DataRowView)
 
@@ -392,9 +392,7 @@ Partial Public Class Main
                            MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim intInvoiceID As Integer = CInt(row("invInvoiceID"))
             Try
-                ta.Fill(Me.CleanersmateDataSet.tblInvoice)
-                Me.CleanersmateDataSet.tblInvoice.FindByinvInvoiceID(intInvoiceID).Delete()
-                ta.Update(Me.CleanersmateDataSet.tblInvoice)
+                Run_SQL("DELETE FROM tblInvoice WHERE invInvoiceID = ?", intInvoiceID)
                 Run_SQL("UPDATE tblAppointment SET appInvoiceID = 0, appDescription = 'INVOICE DELETED!' & [appDescription] WHERE appInvoiceID = ?", intInvoiceID)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error Deleting " & strTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -413,7 +411,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub stpbtnInvDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpbtnInvDelete.Click
-        Delete_Invoice(TblInvoiceBindingSource, TblInvoiceTableAdapter, "Invoice")
+        Delete_Invoice(TblInvoiceBindingSource, "Invoice")
     End Sub
 
     Private Sub stpbtnQuoNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpbtnQuoNew.Click
@@ -425,7 +423,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub stpbtnQuoDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpbtnQuoDelete.Click
-        Delete_Invoice(tblQuoteBindingSource, TblQuoteTableAdapter, "Quote")
+        Delete_Invoice(tblQuoteBindingSource, "Quote")
     End Sub
 
     Private Sub TblInvoiceDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TblInvoiceDataGridView.CellContentClick
