@@ -71,7 +71,6 @@ Partial Class frmLogin
         '
         'TblUsersIDComboBox
         '
-        Me.TblUsersIDComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblUsersBindingSource, "tblUsersID", True))
         Me.TblUsersIDComboBox.DataSource = Me.TblUsersBindingSource
         Me.TblUsersIDComboBox.DisplayMember = "tblUsersName"
         Me.TblUsersIDComboBox.FormattingEnabled = True

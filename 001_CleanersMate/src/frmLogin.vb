@@ -32,7 +32,7 @@ Public Class frmLogin
                 storedPassword = Convert.ToString(currentUser("tblUsersPassword"))
             End If
             If txtPassword.Text = storedPassword Then
-                glbIntUser = TblUsersIDComboBox.SelectedValue
+                glbIntUser = currentUser("tblUsersID")
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Hide()
             Else

@@ -154,6 +154,20 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub Of_several_users_the_one_shown_by_name_is_logged_in_with_Ok()
+        _data.Run("INSERT INTO tblUsers (tblUsersID, tblUsersName, tblUsersPassword) VALUES (2, 'Sam', 'secret')")
+        Dim result As DialogResult = Shown(New frmLogin, "Main",
+            Sub(login)
+                Assert.Equal("Administrator", login.TblUsersIDComboBox.Text)
+                login.btnOK.Focus()
+                login.btnOK.PerformClick()
+            End Sub)
+
+        Assert.Equal(DialogResult.OK, result)
+        Assert.Equal(1, glbIntUser)
+    End Sub
+
+    <Fact>
     Public Sub A_single_user_is_logged_in_without_a_password()
         glbIntUser = 0
         Using owner As New Form With {.Name = "Main"}, login As New frmLogin
