@@ -259,9 +259,7 @@ Partial Public Class frmSettings
     End Sub
 
     Private Sub TblUsersIDComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles TblUsersIDComboBox.DropDownClosed
-        ' Find is given the combo's SelectedIndex, not its SelectedValue, so the current user row
-        ' is the one whose tblUsersID equals the list position.
-        Me.TblUsersBindingSource.Position = Me.TblUsersBindingSource.Find("tblUsersID", TblUsersIDComboBox.SelectedIndex)
+        Me.TblUsersBindingSource.Position = Me.TblUsersBindingSource.Find("tblUsersID", TblUsersIDComboBox.SelectedValue)
         ' Only IDs above 1 can have their role changed; the default administrator, and a selection
         ' with no value, keep the role box disabled.
         If TblUsersIDComboBox.SelectedValue > 1 Then

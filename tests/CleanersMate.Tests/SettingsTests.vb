@@ -170,6 +170,20 @@ Public Class SettingsTests
         Assert.Equal({"Administrator"}, utils.Create_DataTable("SELECT tblUsersName FROM tblUsers").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
+    <Fact>
+    Public Sub A_user_picked_from_the_list_is_the_one_shown()
+        _data.Run("INSERT INTO tblUsers (tblUsersID, tblUsersName, tblUsersPosition, tblUsersRoleID) VALUES (2, 'Jane', 'Cleaner', 2)")
+        Using form As New frmSettings
+            Shown(form, "Main", Sub(shownForm)
+                               ShowPage(form.pgeUsers)
+                               form.TblUsersIDComboBox.SelectedIndex = 1
+                               GetType(ComboBox).GetMethod("OnDropDownClosed", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.TblUsersIDComboBox, {EventArgs.Empty})
+                               Assert.Equal({"Jane", "Cleaner"}, {form.TblUsersNameTextBox.Text, form.TblUsersPositionTextBox.Text})
+                               form.btnCancel.PerformClick()
+                           End Sub)
+        End Using
+    End Sub
+
     ''' <summary>Chooses the file on the Import Clients tab and saves its rows; returns the window's answer.</summary>
     Private Shared Function Import(ByVal csv As String) As DialogResult
         Using dialogs As New FileDialogs(csv), form As New frmSettings
