@@ -26,6 +26,8 @@ Public Class MainTests
                   "(3, 3, 'INV3', 1, 1, '{0}-04-10 00:00:00', 60, 10, 70), " &
                   "(4, 3, 'INV4', 1, 1, '{0}-05-02 00:00:00', 40, 0, 40), " &
                   "(5, 2, 'QUO1', 2, 1, '{0}-03-10 00:00:00', 250, 50, 300)", _year))
+        ' The region is set, so the window opens without asking for it.
+        _data.Run("UPDATE tblSettings SET tblSetRegionID = 0")
         _main = New Main
         _main.Show()
         Application.DoEvents()
@@ -46,20 +48,6 @@ Public Class MainTests
     Private Shared Function Column(ByVal grid As DataGridView, ByVal header As String) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(header).Value)).ToList()
     End Function
-
-    <Fact>
-    Public Sub While_no_region_is_set_the_window_asks_for_it_once_and_keeps_the_one_chosen()
-        _data.Run("UPDATE tblSettings SET tblSetRegionID = NULL")
-        For Each expected As Integer In {1, 0}
-            Assert.Equal(expected, Handling(Of frmRegion)(Sub()
-                                                              Using main As New Main
-                                                                  main.Show()
-                                                              End Using
-                                                          End Sub, Sub(form) form.btnOK.PerformClick()))
-        Next
-        ' The first region of the list, the United Kingdom, as it stood.
-        Assert.Equal(0L, FormDriving.Rows(_data, "SELECT tblSetRegionID FROM tblSettings")(0)(0))
-    End Sub
 
     <Fact>
     Public Sub A_search_by_part_of_a_name_lists_the_clients_whose_name_holds_it()

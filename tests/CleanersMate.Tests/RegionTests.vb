@@ -34,4 +34,17 @@ Public Class RegionTests
         Assert.Equal(1S, settings(0).tblSetRegionID)
         Assert.Equal(13.5D, settings(0).tblSetTaxValue)
     End Sub
+
+    <Fact>
+    Public Sub The_main_window_asks_for_the_region_on_its_first_start_only_and_keeps_the_one_chosen()
+        For Each expected As Integer In {1, 0}
+            Assert.Equal(expected, Handling(Of frmRegion)(Sub()
+                                                              Using main As New Main
+                                                                  main.Show()
+                                                              End Using
+                                                          End Sub, Sub(form) form.btnOK.PerformClick()))
+        Next
+        ' The first region of the list, the United Kingdom, as it stood.
+        Assert.Equal(0L, FormDriving.Rows(_data, "SELECT tblSetRegionID FROM tblSettings")(0)(0))
+    End Sub
 End Class
