@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Drawing.Imaging
-Imports System.Net
 Imports System.Net.Sockets
 Imports Ionic.Zip
 Imports Xunit
@@ -318,14 +317,10 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub The_SMS_account_is_saved_then_checked_with_the_gateway()
-        Dim free As New TcpListener(IPAddress.Loopback, 0)
-        free.Start()
-        Dim port As Integer = CType(free.LocalEndpoint, IPEndPoint).Port
-        free.Stop()
-        Dim gateway As New SmsGateway.Gateway(port, "cleaner", "secret", 10)
+        ' The stand-in on the template settings' addresses.
+        Dim gateway As New SmsGateway.Gateway(8470, "cleaner", "secret", 10)
         gateway.Start()
         Try
-            _data.Run("UPDATE tblSettings SET tblSettxtURL = 'http://127.0.0.1:" & port & "/send', tblSettxtURLCredit = 'http://127.0.0.1:" & port & "/credits'")
             Using form As New frmSettings
                 Shown(form, "Main", Sub(shownForm)
                                    ShowPage(form.pgeTexting)

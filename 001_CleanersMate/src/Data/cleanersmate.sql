@@ -551,7 +551,7 @@ INSERT INTO tblSettings (tblSetID, tblSetVAT, tblSetStartForm, tblSetInvPrefix, 
     tblSetQuoStartNum, tblSetInvShowZero, tblSetSMTPMessDelay, tblSetSMTPBlock, tblSetSMTPBlockDelay, tblSetTaxLabel,
     tblSetTaxValue, tblSetVersion, tblSetCalWorkStart, tblSetCalWorkEnd, tblSetCalView, tblSetRegionID, tblSetOE,
     tblSetCalShowUsers, tblSetQuoHideDimensions, tblSetSMTPPort, tblSetInvEmailSubject, tblSetInvEmailBody,
-    tblSetQuoEmailSubject, tblSetQuoEmailBody)
+    tblSetQuoEmailSubject, tblSetQuoEmailBody, tblSettxtURL, tblSettxtURLCredit)
 VALUES (1, 0, 0, 'INV', 1, 'QUO', 1, 0, 0, 0, 0, 'VAT', 20, 2, '1899-12-30 08:00:00', '1899-12-30 18:00:00', 0, NULL, 0,
     0, 0, 25, 'Invoice <InvoiceNum>', 'Dear <ClientName>,
 
@@ -563,7 +563,7 @@ Please find attached invoice <InvoiceNum>.
 Please find attached quote <QuoteNum>.
 
 <CurrentUser>
-<CompanyName>');
+<CompanyName>', 'http://127.0.0.1:8470/send', 'http://127.0.0.1:8470/credits');
 
 INSERT INTO plUserRole (plUserRoleId, plUserRoleValue, plUserRoleOrder) VALUES (1, 'Administrator', 1), (2, 'User', 2);
 INSERT INTO tblUsers (tblUsersID, tblUsersName, tblUsersPosition, tblUsersPassword, tblUsersRoleID)
