@@ -70,6 +70,8 @@ Partial Public Class repInvoice
         Me.calcTitle = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcNumberCaption = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcFooter = New DevExpress.XtraReports.UI.CalculatedField
+        Me.calcNumber = New DevExpress.XtraReports.UI.CalculatedField
+        Me.calcNotes = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcCompTel = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcCompFax = New DevExpress.XtraReports.UI.CalculatedField
         CType(Me.tblLinesHeader, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -247,7 +249,7 @@ Partial Public Class repInvoice
         '
         'lblNumber
         '
-        Me.lblNumber.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.invInvoiceNumber")})
+        Me.lblNumber.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.calcNumber")})
         Me.lblNumber.LocationFloat = New DevExpress.Utils.PointFloat(597.0!, 185.0!)
         Me.lblNumber.Name = "lblNumber"
         Me.lblNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
@@ -522,7 +524,7 @@ Partial Public Class repInvoice
         '
         'lblNotes
         '
-        Me.lblNotes.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.invInvoiceNotes")})
+        Me.lblNotes.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.calcNotes")})
         Me.lblNotes.CanShrink = True
         Me.lblNotes.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 28.0!)
         Me.lblNotes.Multiline = True
@@ -564,6 +566,20 @@ Partial Public Class repInvoice
         Me.calcFooter.FieldType = DevExpress.XtraReports.UI.FieldType.String
         Me.calcFooter.Name = "calcFooter"
         '
+        'calcNumber
+        '
+        Me.calcNumber.DataMember = "qryInvoiceReport"
+        Me.calcNumber.Expression = "IsNull(Iif([invInvoiceTypeID] = 2, [tblSetQuoPrefix], [tblSetInvPrefix]), '') + [invInvoiceNumber]"
+        Me.calcNumber.FieldType = DevExpress.XtraReports.UI.FieldType.String
+        Me.calcNumber.Name = "calcNumber"
+        '
+        'calcNotes
+        '
+        Me.calcNotes.DataMember = "qryInvoiceReport"
+        Me.calcNotes.Expression = "Iif([invInvoiceTypeID] = 2, [tblSetQuoNotes], [tblInvNotes])"
+        Me.calcNotes.FieldType = DevExpress.XtraReports.UI.FieldType.String
+        Me.calcNotes.Name = "calcNotes"
+        '
         'calcCompTel
         '
         Me.calcCompTel.DataMember = "qryInvoiceReport"
@@ -581,7 +597,7 @@ Partial Public Class repInvoice
         'repInvoice
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.ReportHeader, Me.Detail, Me.ReportFooter})
-        Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.calcTitle, Me.calcNumberCaption, Me.calcFooter, Me.calcCompTel, Me.calcCompFax})
+        Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.calcTitle, Me.calcNumberCaption, Me.calcFooter, Me.calcNumber, Me.calcNotes, Me.calcCompTel, Me.calcCompFax})
         Me.DataMember = "qryInvoiceReport"
         Me.Margins = New System.Drawing.Printing.Margins(50, 50, 50, 50)
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -647,6 +663,8 @@ Partial Public Class repInvoice
     Friend WithEvents calcTitle As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcNumberCaption As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcFooter As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents calcNumber As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents calcNotes As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcCompTel As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcCompFax As DevExpress.XtraReports.UI.CalculatedField
 End Class

@@ -12,4 +12,9 @@ Public Class repInvoice
         InitializeComponent()
     End Sub
 
+    Private Sub lblDelivery_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles lblDeliveryCaption.BeforePrint, lblDelivery.BeforePrint
+        ' The invoice's Hide Delivery? leaves the delivery line off.
+        e.Cancel = CBool(GetCurrentColumnValue("invPrintDelivery"))
+    End Sub
+
 End Class

@@ -77,6 +77,8 @@ Partial Public Class repTaxInvoice
         Me.calcTitle = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcNumberCaption = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcFooter = New DevExpress.XtraReports.UI.CalculatedField
+        Me.calcNumber = New DevExpress.XtraReports.UI.CalculatedField
+        Me.calcNotes = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcCompTel = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcCompFax = New DevExpress.XtraReports.UI.CalculatedField
         Me.calcTaxCaption = New DevExpress.XtraReports.UI.CalculatedField
@@ -267,7 +269,7 @@ Partial Public Class repTaxInvoice
         '
         'lblNumber
         '
-        Me.lblNumber.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.invInvoiceNumber")})
+        Me.lblNumber.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.calcNumber")})
         Me.lblNumber.LocationFloat = New DevExpress.Utils.PointFloat(597.0!, 201.0!)
         Me.lblNumber.Name = "lblNumber"
         Me.lblNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
@@ -598,7 +600,7 @@ Partial Public Class repTaxInvoice
         '
         'lblNotes
         '
-        Me.lblNotes.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.invInvoiceNotes")})
+        Me.lblNotes.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.calcNotes")})
         Me.lblNotes.CanShrink = True
         Me.lblNotes.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 28.0!)
         Me.lblNotes.Multiline = True
@@ -640,6 +642,20 @@ Partial Public Class repTaxInvoice
         Me.calcFooter.FieldType = DevExpress.XtraReports.UI.FieldType.String
         Me.calcFooter.Name = "calcFooter"
         '
+        'calcNumber
+        '
+        Me.calcNumber.DataMember = "qryInvoiceReport"
+        Me.calcNumber.Expression = "IsNull(Iif([invInvoiceTypeID] = 2, [tblSetQuoPrefix], [tblSetInvPrefix]), '') + [invInvoiceNumber]"
+        Me.calcNumber.FieldType = DevExpress.XtraReports.UI.FieldType.String
+        Me.calcNumber.Name = "calcNumber"
+        '
+        'calcNotes
+        '
+        Me.calcNotes.DataMember = "qryInvoiceReport"
+        Me.calcNotes.Expression = "Iif([invInvoiceTypeID] = 2, [tblSetQuoNotes], [tblInvNotes])"
+        Me.calcNotes.FieldType = DevExpress.XtraReports.UI.FieldType.String
+        Me.calcNotes.Name = "calcNotes"
+        '
         'calcCompTel
         '
         Me.calcCompTel.DataMember = "qryInvoiceReport"
@@ -671,7 +687,7 @@ Partial Public Class repTaxInvoice
         'repTaxInvoice
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.ReportHeader, Me.Detail, Me.ReportFooter})
-        Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.calcTitle, Me.calcNumberCaption, Me.calcFooter, Me.calcCompTel, Me.calcCompFax, Me.calcTaxCaption, Me.calcVATNumber})
+        Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.calcTitle, Me.calcNumberCaption, Me.calcFooter, Me.calcNumber, Me.calcNotes, Me.calcCompTel, Me.calcCompFax, Me.calcTaxCaption, Me.calcVATNumber})
         Me.DataMember = "qryInvoiceReport"
         Me.Margins = New System.Drawing.Printing.Margins(50, 50, 50, 50)
         Me.PaperKind = System.Drawing.Printing.PaperKind.A4
@@ -744,6 +760,8 @@ Partial Public Class repTaxInvoice
     Friend WithEvents calcTitle As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcNumberCaption As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcFooter As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents calcNumber As DevExpress.XtraReports.UI.CalculatedField
+    Friend WithEvents calcNotes As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcCompTel As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcCompFax As DevExpress.XtraReports.UI.CalculatedField
     Friend WithEvents calcTaxCaption As DevExpress.XtraReports.UI.CalculatedField

@@ -154,4 +154,26 @@ Public Class ReportTests
         ' Not licensed (the licensing refuses every licence), so the evaluation watermark stays.
         Assert.Contains("EVALUATIONCOPY", text.Replace(" ", ""))
     End Sub
+
+    <Fact>
+    Public Sub A_quote_printed_from_the_client_form_has_the_prefixed_number_and_the_settings_notes_and_hides_its_delivery()
+        _data.Run("UPDATE tblSettings SET tblSetQuoPrefix = 'SPK-', tblSetQuoNotes = 'Valid for 30 days'")
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
+        _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, " &
+            "invInvoiceSubTotal, invInvoiceDeliveryCharge, invInvoiceTotal, invInvoiceNotes, invPrintDelivery) VALUES (60, 900, 2, 3, '106', '2024-03-05 00:00:00', 40, 0, 40, 'Ring first', -1)")
+
+        Dim printed As String = ""
+        Using owner As New Form With {.Name = "Main"}, frm As New Client(900)
+            owner.Show()
+            frm.Show(owner)
+            Closing_Windows(Sub() frm.PrintQToolStripButton.PerformClick(),
+                            Sub(preview) printed = OneLine(String.Join(" ", CType(preview, PrintPreviewFormEx).PrintingSystem.Pages.Select(Function(p) p.Text))))
+        End Using
+
+        ' The invoice's internal notes stay off it, and so does the delivery line its Hide Delivery? ticks.
+        Assert.Contains("Quote No: SPK-106", printed)
+        Assert.Matches("Notes: .*Valid for 30 days", printed)
+        Assert.DoesNotContain("Ring first", printed)
+        Assert.DoesNotContain("Delivery", printed)
+    End Sub
 End Class
