@@ -2,8 +2,8 @@ Public Class frmResourcesEdit
 
     Private Sub PlResourcesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlResourcesBindingNavigatorSaveItem.Click, btnSave.Click
         Me.Validate()
-        ' The colour box is filled in code, not validated, and Mono's EndEdit writes only validated boxes.
-        ResColourTextBox.DataBindings("Text").WriteValue()
+        ' Mono's EndEdit writes no box to the row: the colour box filled in code and the name being typed in.
+        For Each b As Binding In PlResourcesBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.PlResourcesBindingSource.EndEdit()
         Me.PlResourcesTableAdapter.Update(Me.CleanersmateDataSet.plResources)
         ' The toolbar save keeps the form open; only the Save button closes it.
@@ -14,6 +14,8 @@ Public Class frmResourcesEdit
     End Sub
 
     Private Sub frmResources_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's Binding drops the designer's formattingEnabled, without which an empty colour can't be saved.
+        For Each b As Binding In PlResourcesBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : Next
         Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
         If Me.PlResourcesBindingSource.Count = 0 Then
             Me.PlResourcesBindingSource.AddNew()
@@ -54,8 +56,9 @@ Public Class frmResourcesEdit
 
     Sub Update_Colour()
         Try
-            ' Empty or non-numeric text, as on a new row, throws here and only clears the picker.
-            Dim tempOle As Integer = CInt(ResColourTextBox.Text)
+            ' The row's colour, as Mono fills the bound box only after CurrentChanged. An empty colour, as on
+            ' a new row, throws here, and DeselectAll leaves the picker showing the colour it had.
+            Dim tempOle As Integer = CInt(PlResourcesBindingSource.Current("resColour"))
             resColourEdit.EditValue = ColorTranslator.FromOle(tempOle)
         Catch eX As Exception
             resColourEdit.DeselectAll()

@@ -113,6 +113,35 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub An_employee_stepped_to_shows_its_colour_and_is_saved_renamed_and_one_added_without_a_colour_is_saved()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            Handling(Of frmResourcesEdit)(
+                Sub() calendar.btnCalEditResources.PerformClick(),
+                Sub(frmResources)
+                    FormDriving.Click(frmResources.BindingNavigatorMoveNextItem)
+                    Assert.Equal(Color.Red.ToArgb(), frmResources.resColourEdit.Color.ToArgb())
+                    ' Renamed and saved from the toolbar while the name still has the focus.
+                    frmResources.ResResourceNameTextBox.Focus()
+                    frmResources.ResResourceNameTextBox.Text = "Janet"
+                    FormDriving.Click(frmResources.PlResourcesBindingNavigatorSaveItem)
+                    FormDriving.Click(frmResources.BindingNavigatorAddNewItem)
+                    frmResources.ResResourceNameTextBox.Text = "Bob"
+                    frmResources.btnSave.PerformClick()
+                End Sub)
+        End Using
+
+        Dim saved As DataRowCollection = Rows(_data, "SELECT resResourceName, resColour FROM plResources WHERE resResourceID > 1 ORDER BY resResourceID")
+        Assert.Equal(2, saved.Count)
+        Assert.Equal("Janet", saved(0)("resResourceName"))
+        Assert.Equal(255L, saved(0)("resColour"))
+        Assert.Equal("Bob", saved(1)("resResourceName"))
+        Assert.True(IsDBNull(saved(1)("resColour")))
+    End Sub
+
+    <Fact>
     Public Sub Move_Appointments_gives_the_earlier_appointments_with_no_employee_to_the_selected_employee()
         _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
         _data.Run("INSERT INTO tblAppointment (appAppointmentID, appSubject, appStartDate, appEndDate, appAllDay, appResourceID) VALUES " &
