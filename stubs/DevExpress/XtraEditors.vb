@@ -517,7 +517,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' A box that drops down the rows of Properties.DataSource with check boxes; its EditValue is
-    ''' the checked rows' ValueMember values, joined by ", ".
+    ''' the checked rows' ValueMember values, joined by ", ", and it shows their DisplayMember texts.
     ''' </summary>
     Public Class CheckedComboBoxEdit
         Inherits TextBox
@@ -527,6 +527,7 @@ Namespace DevExpress.XtraEditors
         ' The DataSource's rows, listed again when they change.
         Private WithEvents _rows As IBindingList
         Private ReadOnly _dropDown As New ToolStripDropDown
+        Private _value As String = ""
 
         Public Sub New()
             [ReadOnly] = True
@@ -543,7 +544,7 @@ Namespace DevExpress.XtraEditors
 
         Public Property EditValue As Object
             Get
-                Return Text
+                Return _value
             End Get
             Set(ByVal value As Object)
                 Dim values As New List(Of String)
@@ -585,13 +586,15 @@ Namespace DevExpress.XtraEditors
         ' The checked values; while ItemCheck runs, the changing item counts with its new state.
         Private Sub ShowChecked(ByVal changing As System.Windows.Forms.ItemCheckEventArgs)
             Dim values As New List(Of String)
+            Dim texts As New List(Of String)
             For i As Integer = 0 To _list.Items.Count - 1
                 Dim state As CheckState = If(changing IsNot Nothing AndAlso changing.Index = i, changing.NewValue, _list.GetItemCheckState(i))
-                If state = CheckState.Checked Then values.Add(ItemValue(i))
+                If state = CheckState.Checked Then values.Add(ItemValue(i)) : texts.Add(_list.GetItemText(_list.Items(i)))
             Next
-            Dim newText As String = String.Join(", ", values)
-            If newText <> Text Then
-                Text = newText
+            Dim newValue As String = String.Join(", ", values)
+            If newValue <> _value Then
+                _value = newValue
+                Text = String.Join(", ", texts)
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                 _properties.RaiseEditValueChanged(Me, EventArgs.Empty)
                 EditValueBinding.Write(Me, EditValue)

@@ -80,6 +80,30 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub The_calendar_printed_by_employee_lists_the_employees_by_name_and_prints_their_columns()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+        Dim listed As String = ""
+        Dim pages As New List(Of String)
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            calendar.chkEmployees.Checked = True
+            Handling(Of frmCalendarPrint)(
+                Sub() calendar.btnCalPrint.PerformClick(),
+                Sub(frmPrint)
+                    listed = frmPrint.cboResources.Text
+                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
+                        pages.Add(page.Text)
+                    Next
+                    frmPrint.Close()
+                End Sub)
+        End Using
+
+        Assert.Equal("Staff 1, Jane", listed)
+        Assert.Contains("Jane", pages(0))
+    End Sub
+
+    <Fact>
     Public Sub An_employee_added_from_the_calendar_is_saved_with_its_colour_and_shown()
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
