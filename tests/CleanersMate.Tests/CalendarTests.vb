@@ -80,6 +80,30 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub The_calendar_printed_by_employee_lists_the_employees_by_name_and_prints_their_columns()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+        Dim listed As String = ""
+        Dim pages As New List(Of String)
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            calendar.chkEmployees.Checked = True
+            Handling(Of frmCalendarPrint)(
+                Sub() calendar.btnCalPrint.PerformClick(),
+                Sub(frmPrint)
+                    listed = frmPrint.cboResources.Text
+                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
+                        pages.Add(page.Text)
+                    Next
+                    frmPrint.Close()
+                End Sub)
+        End Using
+
+        Assert.Equal("Staff 1, Jane", listed)
+        Assert.Contains("Jane", pages(0))
+    End Sub
+
+    <Fact>
     Public Sub An_employee_added_from_the_calendar_is_saved_with_its_colour_and_shown()
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
@@ -110,6 +134,35 @@ Public Class CalendarTests
         Dim saved() As DataRow = ds.plResources.Select("resResourceName = 'Jane'")
         Assert.Single(saved)
         Assert.Equal(ColorTranslator.ToOle(Color.Red), CInt(saved(0)("resColour")))
+    End Sub
+
+    <Fact>
+    Public Sub An_employee_stepped_to_shows_its_colour_and_is_saved_renamed_and_one_added_without_a_colour_is_saved()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            Handling(Of frmResourcesEdit)(
+                Sub() calendar.btnCalEditResources.PerformClick(),
+                Sub(frmResources)
+                    FormDriving.Click(frmResources.BindingNavigatorMoveNextItem)
+                    Assert.Equal(Color.Red.ToArgb(), frmResources.resColourEdit.Color.ToArgb())
+                    ' Renamed and saved from the toolbar while the name still has the focus.
+                    frmResources.ResResourceNameTextBox.Focus()
+                    frmResources.ResResourceNameTextBox.Text = "Janet"
+                    FormDriving.Click(frmResources.PlResourcesBindingNavigatorSaveItem)
+                    FormDriving.Click(frmResources.BindingNavigatorAddNewItem)
+                    frmResources.ResResourceNameTextBox.Text = "Bob"
+                    frmResources.btnSave.PerformClick()
+                End Sub)
+        End Using
+
+        Dim saved As DataRowCollection = Rows(_data, "SELECT resResourceName, resColour FROM plResources WHERE resResourceID > 1 ORDER BY resResourceID")
+        Assert.Equal(2, saved.Count)
+        Assert.Equal("Janet", saved(0)("resResourceName"))
+        Assert.Equal(255L, saved(0)("resColour"))
+        Assert.Equal("Bob", saved(1)("resResourceName"))
+        Assert.True(IsDBNull(saved(1)("resColour")))
     End Sub
 
     <Fact>
