@@ -343,7 +343,7 @@ Partial Public Class Main
                 strWHERE = " AND "
             End If
             If rdoSalesBetween.Checked Then
-                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtSalesLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtSalesLessThan.Value.ToString("MM/dd/yyyy HH:mm:ss") & "#)"
                 strWHERE = " AND "
             End If
 

@@ -19,10 +19,11 @@ Public Class MainTests
                   "(1, '000001', 2, 'John', 'Smith', 'Leeds', 'LS1 1AA', 'john@example.com', 1, 120), " &
                   "(2, '000002', 3, 'Jane', 'Smithson', 'York', 'YO1 2BB', '', 2, 300), " &
                   "(3, '000003', 2, 'Bob', 'Jones', 'Leeds', 'LS2 3CC', 'bob@example.com', 1, 130)")
-        ' Two invoices in March, one in April and one in May of this year; a quote in March.
+        ' Two invoices in March (the second made on its last day, in the afternoon), one in April and
+        ' one in May of this year; a quote in March.
         _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceSubTotal, invVatTotal, invInvoiceTotal) VALUES " &
                   "(1, 1, 'INV1', 1, 4, '{0}-03-03 00:00:00', 100, 20, 120), " &
-                  "(2, 3, 'INV2', 1, 1, '{0}-03-20 00:00:00', 50, 10, 60), " &
+                  "(2, 3, 'INV2', 1, 1, '{0}-03-31 14:30:00', 50, 10, 60), " &
                   "(3, 3, 'INV3', 1, 1, '{0}-04-10 00:00:00', 60, 10, 70), " &
                   "(4, 3, 'INV4', 1, 1, '{0}-05-02 00:00:00', 40, 0, 40), " &
                   "(5, 2, 'QUO1', 2, 1, '{0}-03-10 00:00:00', 250, 50, 300)", _year))
