@@ -306,8 +306,8 @@ Partial Public Class Main
                     Else
                         strReportType = "CustomMonth"
                     End If
-                ElseIf rdoRepLess.Checked Then
-                    ' Less-than has no lower bound, so it is always grouped by month.
+                ElseIf rdoRepLess.Checked Or rdoRepNone.Checked Then
+                    ' Less-than and None have no lower bound, so they are always grouped by month.
                     strReportType = "CustomMonth"
                 End If
 

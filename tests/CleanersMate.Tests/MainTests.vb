@@ -126,6 +126,17 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub The_reports_page_with_no_dates_totals_every_invoice_by_month()
+        _main.stpTabReports.PerformClick()
+        _main.btnReports.PerformClick()
+
+        ' None, the default, has no bounds: one bar for each month of the four invoices.
+        Assert.Empty(_boxes.Shown)
+        Assert.Equal(New String() {"Mar " & _year, "Apr " & _year, "May " & _year}, _main.zGraph.GraphPane.XAxis.Scale.TextLabels)
+        Assert.Contains("290.00", _main.lblReportTotal.Text)
+    End Sub
+
+    <Fact>
     Public Sub The_merge_page_selects_the_clients_of_a_type_and_hands_them_to_the_mail_merge()
         _main.stpTabMerge.PerformClick()
         _main.cboMergeType.SelectedValue = 1
