@@ -28,8 +28,10 @@ Partial Public Class Main
             AddHandler grid.CellFormatting, AddressOf Invoice.Show_Item_Text
         Next
 
-        ' Nothing is chosen on the merge page until the user picks it.
+        ' Nothing is chosen on the merge page until the user picks it. On Mono the type list, which
+        ' can be typed in, keeps the text of its first row after its fill, so that is cleared too.
         cboMergeType.SelectedIndex = -1
+        cboMergeType.Text = ""
         cboMergeSource.SelectedIndex = -1
         cboMergeService.SelectedIndex = -1
         cboMergeTotalAmt.SelectedIndex = -1
@@ -557,16 +559,20 @@ Partial Public Class Main
     End Sub
 
     Private Sub imgMergeSourceClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMergeSourceClear.Click
+        ' Set twice: on Mono the first -1 moves a bound list to its first item.
+        cboMergeSource.SelectedIndex = -1
         cboMergeSource.SelectedIndex = -1
         Display_Merge_Selection()
     End Sub
 
     Private Sub imgMergeServiceClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMergeServiceClear.Click
         cboMergeService.SelectedIndex = -1
+        cboMergeService.SelectedIndex = -1
         Display_Merge_Selection()
     End Sub
 
     Private Sub imgMergeSpendClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgMergeSpendClear.Click
+        cboMergeTotalAmt.SelectedIndex = -1
         cboMergeTotalAmt.SelectedIndex = -1
         Display_Merge_Selection()
     End Sub

@@ -154,4 +154,18 @@ Public Class MainTests
         Assert.Equal(New String() {"Jones", "Smith"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LastName"))).ToArray())
         Assert.Equal(New String() {"bob@example.com", "john@example.com"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub The_merge_page_starts_with_no_type_chosen_and_a_clear_icon_clears_its_list_at_once()
+        _main.stpTabMerge.PerformClick()
+        Assert.Equal("", _main.cboMergeType.Text)
+
+        _main.cboMergeSource.SelectedIndex = 1
+        _main.btnMergeGet.PerformClick()
+        Assert.Contains("from Source", _main.lblMergeSelection.Text)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(_main.imgMergeSourceClear, {EventArgs.Empty})
+
+        Assert.Equal(-1, _main.cboMergeSource.SelectedIndex)
+        Assert.Equal("Current Selection: Clients", _main.lblMergeSelection.Text)
+    End Sub
 End Class
