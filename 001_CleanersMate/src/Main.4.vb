@@ -143,6 +143,14 @@ Partial Public Class Main
                 tabMain.SelectedTab = pages(intLoop)
             End If
         Next
+
+        ' The calendar is read again each time it is shown, as a client or an invoice may have
+        ' booked or changed an appointment, or an employee, since.
+        If sender Is stpMainCalendar Then
+            Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
+            Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
+            ResourcesPopupCheckedListBoxControl1.FillResources()
+        End If
     End Sub
 
     Private Sub stpMainSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpMainSettings.Click

@@ -4,7 +4,8 @@ Imports CleanersMate
 
 ''' <summary>
 ''' The main window as the program opens it (its load logs the only user in), over three clients and
-''' their invoices: the search, Go To, the sales summary, the reports page and the mail merge page.
+''' their invoices: the search, Go To, the sales summary, the reports page, the mail merge page and the
+''' calendar page.
 ''' </summary>
 Public Class MainTests
     Implements IDisposable
@@ -167,5 +168,17 @@ Public Class MainTests
 
         Assert.Equal(-1, _main.cboMergeSource.SelectedIndex)
         Assert.Equal("Current Selection: Clients", _main.lblMergeSelection.Text)
+    End Sub
+
+    <Fact>
+    Public Sub The_calendar_page_shows_the_appointments_and_employees_as_they_are_when_it_is_shown()
+        ' Booked from a client's Schedule while the window was open.
+        _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay) VALUES ('Carpets for Smith', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0)")
+        FormDriving.Click(_main.stpMainCalendar)
+
+        Dim appointments As DevExpress.XtraScheduler.AppointmentStorage = _main.SchedulerStorage1.Appointments
+        Assert.Equal(New String() {"Carpets for Smith"}, Enumerable.Range(0, appointments.Count).Select(Function(i) appointments(i).Subject).ToArray())
+        Assert.Equal(_main.SchedulerStorage1.Resources.Count, _main.ResourcesPopupCheckedListBoxControl1.Items.Count)
+        Assert.NotEmpty(_main.ResourcesPopupCheckedListBoxControl1.Items)
     End Sub
 End Class
