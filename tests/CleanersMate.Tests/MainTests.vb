@@ -171,6 +171,12 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub A_clear_icon_shows_a_mark_that_can_be_seen()
+        Dim icon As Bitmap = CType(_main.imgMergeSourceClear.Image, Bitmap)
+        Assert.Contains(Enumerable.Range(0, icon.Width).Select(Function(x) icon.GetPixel(x, 0).A), Function(alpha) alpha > 0)
+    End Sub
+
+    <Fact>
     Public Sub The_calendar_page_shows_the_appointments_and_employees_as_they_are_when_it_is_shown()
         ' Booked from a client's Schedule while the window was open.
         _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay) VALUES ('Carpets for Smith', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0)")
