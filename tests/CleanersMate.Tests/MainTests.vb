@@ -4,7 +4,8 @@ Imports CleanersMate
 
 ''' <summary>
 ''' The main window as the program opens it (its load logs the only user in), over three clients and
-''' their invoices: the search, Go To, the sales summary, the reports page and the mail merge page.
+''' their invoices: the search, Go To, the sales summary, the reports page, the mail merge page and the
+''' calendar page.
 ''' </summary>
 Public Class MainTests
     Implements IDisposable
@@ -19,10 +20,11 @@ Public Class MainTests
                   "(1, '000001', 2, 'John', 'Smith', 'Leeds', 'LS1 1AA', 'john@example.com', 1, 120), " &
                   "(2, '000002', 3, 'Jane', 'Smithson', 'York', 'YO1 2BB', '', 2, 300), " &
                   "(3, '000003', 2, 'Bob', 'Jones', 'Leeds', 'LS2 3CC', 'bob@example.com', 1, 130)")
-        ' Two invoices in March, one in April and one in May of this year; a quote in March.
+        ' Two invoices in March (the second made on its last day, in the afternoon), one in April and
+        ' one in May of this year; a quote in March.
         _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceSubTotal, invVatTotal, invInvoiceTotal) VALUES " &
                   "(1, 1, 'INV1', 1, 4, '{0}-03-03 00:00:00', 100, 20, 120), " &
-                  "(2, 3, 'INV2', 1, 1, '{0}-03-20 00:00:00', 50, 10, 60), " &
+                  "(2, 3, 'INV2', 1, 1, '{0}-03-31 14:30:00', 50, 10, 60), " &
                   "(3, 3, 'INV3', 1, 1, '{0}-04-10 00:00:00', 60, 10, 70), " &
                   "(4, 3, 'INV4', 1, 1, '{0}-05-02 00:00:00', 40, 0, 40), " &
                   "(5, 2, 'QUO1', 2, 1, '{0}-03-10 00:00:00', 250, 50, 300)", _year))
@@ -113,6 +115,17 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub The_reports_page_with_no_dates_totals_every_invoice_by_month()
+        _main.stpTabReports.PerformClick()
+        _main.btnReports.PerformClick()
+
+        ' None, the default, has no bounds: one bar for each month of the four invoices.
+        Assert.Empty(_boxes.Shown)
+        Assert.Equal(New String() {"Mar " & _year, "Apr " & _year, "May " & _year}, _main.zGraph.GraphPane.XAxis.Scale.TextLabels)
+        Assert.Contains("290.00", _main.lblReportTotal.Text)
+    End Sub
+
+    <Fact>
     Public Sub The_merge_page_selects_the_clients_of_a_type_and_hands_them_to_the_mail_merge()
         _main.stpTabMerge.PerformClick()
         _main.cboMergeType.SelectedValue = 1
@@ -129,5 +142,37 @@ Public Class MainTests
                                                   End Sub))
         Assert.Equal(New String() {"Jones", "Smith"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LastName"))).ToArray())
         Assert.Equal(New String() {"bob@example.com", "john@example.com"}, handed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Email"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub The_merge_page_starts_with_no_type_chosen_and_a_clear_icon_clears_its_list_at_once()
+        _main.stpTabMerge.PerformClick()
+        Assert.Equal("", _main.cboMergeType.Text)
+
+        _main.cboMergeSource.SelectedIndex = 1
+        _main.btnMergeGet.PerformClick()
+        Assert.Contains("from Source", _main.lblMergeSelection.Text)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(_main.imgMergeSourceClear, {EventArgs.Empty})
+
+        Assert.Equal(-1, _main.cboMergeSource.SelectedIndex)
+        Assert.Equal("Current Selection: Clients", _main.lblMergeSelection.Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_clear_icon_shows_a_mark_that_can_be_seen()
+        Dim icon As Bitmap = CType(_main.imgMergeSourceClear.Image, Bitmap)
+        Assert.Contains(Enumerable.Range(0, icon.Width).Select(Function(x) icon.GetPixel(x, 0).A), Function(alpha) alpha > 0)
+    End Sub
+
+    <Fact>
+    Public Sub The_calendar_page_shows_the_appointments_and_employees_as_they_are_when_it_is_shown()
+        ' Booked from a client's Schedule while the window was open.
+        _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay) VALUES ('Carpets for Smith', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0)")
+        FormDriving.Click(_main.stpMainCalendar)
+
+        Dim appointments As DevExpress.XtraScheduler.AppointmentStorage = _main.SchedulerStorage1.Appointments
+        Assert.Equal(New String() {"Carpets for Smith"}, Enumerable.Range(0, appointments.Count).Select(Function(i) appointments(i).Subject).ToArray())
+        Assert.Equal(_main.SchedulerStorage1.Resources.Count, _main.ResourcesPopupCheckedListBoxControl1.Items.Count)
+        Assert.NotEmpty(_main.ResourcesPopupCheckedListBoxControl1.Items)
     End Sub
 End Class
