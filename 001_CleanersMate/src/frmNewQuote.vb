@@ -4,8 +4,11 @@ Public Class frmNewQuote
     Private myResult As Windows.Forms.DialogResult = System.Windows.Forms.DialogResult.Cancel
 
     Private Sub frmNewQuote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler GridQuotes.CellFormatting, AddressOf Invoice.Show_Item_Text
         Me.TblQuoteTableAdapter.Fill(Me.CleanersmateDataSet.tblQuote)
         Me.TblPackageTypeTableAdapter.Fill(Me.CleanersmateDataSet.tblPackageType)
+        ' Mono's combo, filled after it was bound, shows the first type without selecting it.
+        TblPackageTypeComboBox.SelectedIndex = TblPackageTypeBindingSource.Position
         If passClientID > 0 Then
             ' Applied after Fill. A client ID of zero or less leaves the filter off, so quotes of
             ' every client are listed.

@@ -40,6 +40,8 @@ Partial Public Class frmQuoteMaster
                 ' A New Quote
                 newQuote = True
                 TblQuoteBindingSource.AddNew()
+                ' Mono's AddNew leaves the position on the row that was current.
+                TblQuoteBindingSource.Position = TblQuoteBindingSource.Count - 1
                 QuoClientIDTextBox.Text = CStr(passClientID)
                 ' The new row's own ID is read back so that the item filter and any lines added
                 ' later belong to this quote.

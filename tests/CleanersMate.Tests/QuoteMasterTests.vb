@@ -143,7 +143,6 @@ Public Class QuoteMasterTests
             Dim totals As New List(Of String)
             Dim list As New frmNewQuote(clientID)
             list.Show()
-            list.TblPackageTypeComboBox.SelectedValue = 1
             OnShown(Of frmQuoteMaster)(
                 Sub(quote)
                     Enter_Line(quote, "Lounge", itemID, 4.5, 3.2)
@@ -169,6 +168,7 @@ Public Class QuoteMasterTests
             Assert.Equal("1," & packageID, saved("quoPackages"))
             Assert.Equal(2, ds.tblQuoteItem.Select("qitQuoteID = " & saved("quoQuoteID").ToString()).Length)
             Assert.Equal(1, list.GridQuotes.RowCount)
+            Assert.Equal("Carpets", list.GridQuotes.Rows(0).Cells(2).FormattedValue)
             Assert.Empty(boxes.Shown)
 
             ' Deleted from the list, with its lines.
@@ -181,6 +181,24 @@ Public Class QuoteMasterTests
             Call New cleanersmateDataSetTableAdapters.tblQuoteItemTableAdapter().Fill(ds.tblQuoteItem)
             Assert.Equal(0, ds.tblQuote.Count + ds.tblQuoteItem.Count)
             list.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_second_new_quote_of_a_client_is_saved_beside_the_first()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            For Each notes As String In {"Hall and stairs", "Lounge only"}
+                Using quote As New frmQuoteMaster(1, clientID, 0)
+                    quote.Show()
+                    quote.QuoQuoteNotesRichTextBox.Text = notes
+                    quote.btnSave.PerformClick()
+                End Using
+            Next
+
+            Assert.Equal({"Hall and stairs", "Lounge only"}, Rows(data, "SELECT quoQuoteNotes FROM tblQuote ORDER BY quoQuoteID").Cast(Of DataRow).Select(Function(r) r(0)))
+            Assert.Empty(boxes.Shown)
         End Using
     End Sub
 
