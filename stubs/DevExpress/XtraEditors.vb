@@ -703,6 +703,14 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
         Public Property ToolTip As String = ""
+
+        ''' <summary>Mono's button leaves out a caption higher than its inside (its height less 8); this one shows it.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If TextRenderer.MeasureText(Text, Font).Height > ClientSize.Height - 8 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            End If
+        End Sub
     End Class
 
     Public Class PanelControl

@@ -1,9 +1,9 @@
 ' Stand-in for DevExpress.XtraGrid of the DevExpress WinForms suite, which can't be had here: the grid control,
 ' its summary items, level tree and view registrators. GridControl is a Panel that shows its MainView's rows in
 ' a DataGridView (with a footer for the view's summaries) and, when its LevelTree names a relation, the focused
-' row's detail rows in a second one below. The views (XtraGrid.Views.vb, XtraGrid.BandedGrid.vb) hold the data
-' logic; the DataGridView only shows and edits what they give. Written from the program's calls; members that
-' only set appearance are plain properties.
+' row's detail rows in a second one below; its embedded navigator is a tool strip under them. The views
+' (XtraGrid.Views.vb, XtraGrid.BandedGrid.vb) hold the data logic; the DataGridView only shows and edits what
+' they give. Written from the program's calls; members that only set appearance are plain properties.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports DevExpress.Data
@@ -38,10 +38,12 @@ Namespace DevExpress.XtraGrid
         Private _availableViews As InfoCollection
         Private ReadOnly _mainHost As New GridViewHost
         Private _detailHost As GridViewHost
+        Private _useEmbeddedNavigator As Boolean
 
         Public Sub New()
             BorderStyle = BorderStyle.FixedSingle
             Controls.Add(_mainHost)
+            Controls.Add(EmbeddedNavigator)
             AddHandler _mainHost.Table.DoubleClick, Sub(sender, e) OnDoubleClick(e)
         End Sub
 
@@ -50,9 +52,18 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property LevelTree As New GridLevelNode
         Public ReadOnly Property EmbeddedNavigator As New ControlNavigator
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-        Public Property UseEmbeddedNavigator As Boolean
         Public Property ShowOnlyPredefinedDetails As Boolean
         Public Property ToolTipController As ToolTipController
+
+        Public Property UseEmbeddedNavigator As Boolean
+            Get
+                Return _useEmbeddedNavigator
+            End Get
+            Set(ByVal value As Boolean)
+                _useEmbeddedNavigator = value
+                EmbeddedNavigator.Visible = value
+            End Set
+        End Property
 
         Public Property DataSource As Object
             Get
@@ -130,6 +141,7 @@ Namespace DevExpress.XtraGrid
             If main Is Nothing Then Return
             Dim source As BindingSource = CreateSource()
             main.Attach(_mainHost, source)
+            EmbeddedNavigator.Follow(_mainHost)
 
             BindDetail(source)
         End Sub
@@ -147,7 +159,9 @@ Namespace DevExpress.XtraGrid
             _detailHost = New GridViewHost With {.Dock = DockStyle.Bottom, .Height = Math.Max(Height \ 2, 120)}
             Controls.Add(New Splitter With {.Dock = DockStyle.Bottom})
             Controls.Add(_detailHost)
-            detail.Attach(_detailHost, New BindingSource(source, node.RelationName))
+            EmbeddedNavigator.SendToBack()
+            ' Set by its properties: Mono's BindingSource made with its data source in the constructor never follows the parent row.
+            detail.Attach(_detailHost, New BindingSource With {.DataSource = source, .DataMember = node.RelationName})
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -165,9 +179,49 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    ''' <summary>The embedded record navigator; only its text format is set.</summary>
+    ''' <summary>
+    ''' The embedded record navigator, under the grid when UseEmbeddedNavigator is set: its buttons
+    ''' move the focus of the view last entered (the main view at first), delete its focused row or
+    ''' end the row's edit, and its text tells the focused record and the count in TextStringFormat.
+    ''' </summary>
     Public Class ControlNavigator
-        Public Property TextStringFormat As String = ""
+        Inherits ToolStrip
+
+        Private ReadOnly _position As New ToolStripLabel
+        Private _host As GridViewHost
+
+        Public Sub New()
+            MyBase.New()
+            Dock = DockStyle.Bottom
+            GripStyle = ToolStripGripStyle.Hidden
+            Visible = False
+            Items.Add(New ToolStripButton("|<", Nothing, Sub(sender, e) MoveTo(Function(handle) 0)) With {.ToolTipText = "First"})
+            Items.Add(New ToolStripButton("<", Nothing, Sub(sender, e) MoveTo(Function(handle) handle - 1)) With {.ToolTipText = "Previous"})
+            Items.Add(New ToolStripButton(">", Nothing, Sub(sender, e) MoveTo(Function(handle) handle + 1)) With {.ToolTipText = "Next"})
+            Items.Add(New ToolStripButton(">|", Nothing, Sub(sender, e) MoveTo(Function(handle) Integer.MaxValue)) With {.ToolTipText = "Last"})
+            Items.Add(New ToolStripButton("-", Nothing, Sub(sender, e) _host?.DeleteFocusedRow()) With {.ToolTipText = "Delete"})
+            Items.Add(New ToolStripButton("✓", Nothing, Sub(sender, e) _host?.EndRowEdit()) With {.ToolTipText = "End Edit"})
+            Items.Add(_position)
+        End Sub
+
+        Public Property TextStringFormat As String = "Record {0} of {1}"
+
+        ''' <summary>Focuses the row that target gives for the focused one (the first, when none is), within the rows.</summary>
+        Private Sub MoveTo(ByVal target As Func(Of Integer, Integer))
+            Dim view As ColumnView = _host?.View
+            If view IsNot Nothing AndAlso view.RowCount > 0 Then view.FocusedRowHandle = Math.Max(0, Math.Min(target(Math.Max(view.FocusedRowHandle, 0)), view.RowCount - 1))
+        End Sub
+
+        ''' <summary>Works on the view this host shows from now on.</summary>
+        Friend Sub Follow(ByVal host As GridViewHost)
+            _host = host
+            ShowPosition(host)
+        End Sub
+
+        ''' <summary>Shows the focused record (0 for the new item row) and the count of the view worked on, when this host shows it.</summary>
+        Friend Sub ShowPosition(ByVal host As GridViewHost)
+            If host Is _host AndAlso host.View IsNot Nothing Then _position.Text = String.Format(TextStringFormat, Math.Max(host.View.FocusedRowHandle + 1, 0), host.View.RowCount)
+        End Sub
     End Class
 
     Public Class ViewCollection
@@ -394,7 +448,9 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.RowValidating, AddressOf Table_RowValidating
             AddHandler Table.CellClick, AddressOf Table_CellClick
             AddHandler Table.CellErrorTextNeeded, AddressOf Table_CellErrorTextNeeded
-            AddHandler Table.DataError, Sub(sender, e) e.ThrowException = False
+            ' A value the cell can't take is told, as DevExpress's grid tells an invalid value, and the cell stays in edit.
+            AddHandler Table.DataError, Sub(sender, e) If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then MessageBox.Show(e.Exception.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            AddHandler Table.Enter, Sub(sender, e) Navigator?.Follow(Me)
             AddHandler Table.Scroll, Sub(sender, e) _footer.Invalidate()
             AddHandler Table.ColumnWidthChanged, Sub(sender, e) _footer.Invalidate()
         End Sub
@@ -402,6 +458,12 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly Property View As ColumnView
             Get
                 Return _view
+            End Get
+        End Property
+
+        Private ReadOnly Property Navigator As ControlNavigator
+            Get
+                Return TryCast(Parent, GridControl)?.EmbeddedNavigator
             End Get
         End Property
 
@@ -524,6 +586,7 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>Puts the DataGridView's current cell on the view's focused row and column.</summary>
         Friend Sub SyncCurrentCell()
+            Navigator?.ShowPosition(Me)
             If _eventDepth > 0 OrElse _view Is Nothing OrElse _columns.Count = 0 Then Return
             Dim rowIndex As Integer = IndexOf(_view.FocusedRowHandle)
             If rowIndex < 0 OrElse rowIndex >= Table.RowCount Then Return
@@ -641,7 +704,9 @@ Namespace DevExpress.XtraGrid
                 editor.Bounds = bounds
                 editor.Visible = True
                 editor.CreateControl()
-                If editor.BindingContext Is Nothing Then Return ' an editor off the form shows nothing; reading it makes the binding context, so the editor binds its list here
+                ' Mono's list control binds its list when its binding context is set, not when it is first read.
+                editor.BindingContext = Table.BindingContext
+                If editor.BindingContext Is Nothing Then Return ' an editor off the form shows nothing
                 editor.BringToFront()
                 editor.Focus()
                 CObj(editor).EditValue = _view.GetRowCellValue(rowHandle, column)
@@ -652,6 +717,20 @@ Namespace DevExpress.XtraGrid
             _editor = editor
             _editorColumn = column
             _editorHandle = rowHandle
+        End Sub
+
+        ''' <summary>Drops the edit of the cell, which would otherwise go to the row after, and deletes the view's focused row.</summary>
+        Friend Sub DeleteFocusedRow()
+            Table.CancelEdit()
+            CloseEditor(False)
+            _view?.DeleteSelectedRows()
+        End Sub
+
+        ''' <summary>Posts the cell being edited and ends the view's focused row, as leaving the row does.</summary>
+        Friend Sub EndRowEdit()
+            Table.EndEdit()
+            CloseEditor(True)
+            _view?.ValidateFocusedRow()
         End Sub
 
         ''' <summary>Hides the editor; with post, a value the user changed goes to the cell first.</summary>

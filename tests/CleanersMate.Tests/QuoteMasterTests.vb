@@ -66,6 +66,45 @@ Public Class QuoteMasterTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_package_item_is_deleted_with_the_navigator_under_its_grid()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblPackageItem (plPackageItemValue, plPackageItemAmt, plPackageItemTypeID, plPackageItemStairs) VALUES ('Carpet', 2, 1, 0), ('Rug', 3, 1, 0)")
+            Using setup As New frmQuoteMasterSetup
+                setup.Show()
+                setup.grdPackageItem.FocusedRowHandle = 1
+                Assert.Equal("Rug", setup.grdPackageItem.GetRowCellValue(1, "plPackageItemValue"))
+                FormDriving.Click(setup.TblPackageItemGridControl.EmbeddedNavigator.Items.Cast(Of ToolStripItem)().Single(Function(b) b.ToolTipText = "Delete"))
+                setup.btnSave.PerformClick()
+            End Using
+
+            Assert.Equal({"Carpet"}, Rows(data, "SELECT plPackageItemValue FROM tblPackageItem").Cast(Of DataRow).Select(Function(r) r(0)))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_maintenance_plan_takes_an_item_under_it_with_its_package()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblMaintenance (tblMaintenanceName, tblPackageTypeID, tblMaintenanceDefault) VALUES ('Monthly', 1, 0)")
+            Using setup As New frmQuoteMasterSetup
+                setup.Show()
+                Dim items = setup.grdMaintItem
+                items.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemName", "Per month")
+                items.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemSplit", 12)
+                items.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemPackageID", 1)
+                items.FocusedRowHandle = 0
+                setup.btnSave.PerformClick()
+            End Using
+
+            Dim item As DataRow = Rows(data, "SELECT i.* FROM tblMaintenanceItem i JOIN tblMaintenance m ON m.tblMaintenanceID = i.tblMaintenanceItemMaintenanceID WHERE m.tblMaintenanceName = 'Monthly'").Cast(Of DataRow).Single()
+            Assert.Equal("Per month", item("tblMaintenanceItemName"))
+            Assert.Equal(12, CInt(item("tblMaintenanceItemSplit")))
+            Assert.Equal(1, CInt(item("tblMaintenanceItemPackageID")))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
     ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
@@ -198,6 +237,32 @@ Public Class QuoteMasterTests
             Next
 
             Assert.Equal({"Hall and stairs", "Lounge only"}, Rows(data, "SELECT quoQuoteNotes FROM tblQuote ORDER BY quoQuoteID").Cast(Of DataRow).Select(Function(r) r(0)))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_quote_line_takes_its_item_from_the_list_in_its_cell()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            Using quote As New frmQuoteMaster(1, clientID, 0)
+                quote.Show()
+                ' The Item cell of the new item row, clicked into: its list offers the type's items.
+                Dim table As DataGridView = quote.grdQuotes.Controls(0).Controls.OfType(Of DataGridView)().Single()
+                Dim column As DataGridViewColumn = table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = "Item")
+                table.CurrentCell = table(column.Index, 0)
+                table.BeginEdit(True)
+                Dim items As DevExpress.XtraEditors.LookUpEdit = table.Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single()
+                items.SelectedIndex = items.FindStringExact("Carpet")
+                quote.grdvwQuoteLines.SetRowCellValue(GridControl.NewItemRowHandle, "qitLength", 3)
+                quote.grdvwQuoteLines.SetRowCellValue(GridControl.NewItemRowHandle, "qitWidth", 2)
+                quote.grdvwQuoteLines.FocusedRowHandle = 0
+
+                ' 6 units at 2.00 with 15% on top.
+                Assert.Equal(itemID, quote.grdvwQuoteLines.GetRowCellValue(0, "qitPackageItemID"))
+                Assert.Equal(13.8D, CDec(quote.grdvwQuoteLines.GetRowCellValue(0, "Package" & packageID)))
+            End Using
             Assert.Empty(boxes.Shown)
         End Using
     End Sub
