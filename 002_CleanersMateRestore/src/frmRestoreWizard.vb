@@ -51,6 +51,7 @@ Public Class frmRestoreWizard
             If lstBackups.Items.Count > 0 And lstBackups.SelectedItems.Count > 0 Then
                 ' Items are FileInfo objects, so the full path is read late-bound.
                 txtFileLoc.Text = lstBackups.SelectedItem.fullname
+                txtFileLoc_Validating(txtFileLoc, New CancelEventArgs)
             End If
             Exit Sub
         Catch ex As Exception
@@ -63,6 +64,7 @@ Public Class frmRestoreWizard
     Private Sub btnSelectFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectFile.Click
         If opnFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtFileLoc.Text = opnFile.FileName
+            txtFileLoc_Validating(txtFileLoc, New CancelEventArgs)
         End If
     End Sub
 
@@ -128,8 +130,8 @@ Public Class frmRestoreWizard
     End Sub
 
     Public Sub Check_Files_Backup()
-        ' RestoreFile is set only by the Validating handler. When it is empty, the panel keeps
-        ' whatever state it had before.
+        ' RestoreFile is set by the Validating handler, which a pick from the list or with Select a
+        ' Backup also runs. When it is empty, the panel keeps whatever state it had before.
         If RestoreFile <> "" Then
             Dim FileDir As String = Path.GetDirectoryName(RestoreFile)
             Dim ZipPath As String = Path.GetFileNameWithoutExtension(RestoreFile)
@@ -297,10 +299,10 @@ Public Class frmRestoreWizard
             Using zipArchive As ZipFile = ZipFile.Read(RestoreZip)
                 For Each entry As ZipEntry In zipArchive
                     If Is_Within_Folder(BaseFolder, entry.FileName) Then
-                        ' Overwrite is True, so existing client files with the same names are
+                        ' OverwriteSilently, so existing client files with the same names are
                         ' replaced. Entries that fail the check are skipped silently, not
                         ' reported.
-                        entry.Extract(ExtractPath, True)
+                        entry.Extract(ExtractPath, ExtractExistingFileAction.OverwriteSilently)
                     End If
                 Next
             End Using

@@ -58,7 +58,7 @@ Public Class RestoreWizardTests
     End Sub
 
     <Fact>
-    Public Sub The_wizard_saves_the_current_database_then_restores_a_backup_and_its_client_files()
+    Public Sub The_wizard_saves_the_current_database_then_restores_a_backup_picked_from_the_list_and_its_client_files_over_those_there()
         ' The backup: the template with the client files kept under a folder of the test, and its zip.
         Dim filesFolder As String = Path.Combine(_data.Folder, "Files")
         Dim adapter As New cleanersmateDataSetTableAdapters.tblSettingsTableAdapter
@@ -72,6 +72,9 @@ Public Class RestoreWizardTests
             zip.AddEntry("Smith J/notes.txt", "First visit")
             zip.Save(Path.ChangeExtension(backup, ".zip"))
         End Using
+        Dim notes As String = Path.Combine(filesFolder, "CleanersMate Files", "Smith J", "notes.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(notes))
+        File.WriteAllText(notes, "Written since")
         ' The current database is the untouched template.
         Dim current As String = Path.Combine(_dataFolder, "cleanersmate.mdb")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "cleanersmate.mdb"), current)
@@ -89,7 +92,6 @@ Public Class RestoreWizardTests
             Assert.Equal(2, wizard.lstBackups.Items.Count)
             wizard.lstBackups.SelectedIndex = wizard.lstBackups.Items.Cast(Of FileInfo).ToList().FindIndex(Function(f) f.Extension = ".mdb")
             Assert.Equal(backup, wizard.txtFileLoc.Text)
-            wizard.txtFileLoc.Focus()
             Click(wizard, "Next >")
             Assert.Same(wizard.wpBackup, wizard.WizardControl1.SelectedPage)
 
@@ -104,11 +106,11 @@ Public Class RestoreWizardTests
             Assert.Equal("01-12-26.mdb", wizard.lblFileValue.Text)
             Assert.True(wizard.pnlHideFileRestore.Visible)
 
-            ' The database, then the client files of the zip beside it.
+            ' The database, then the client files of the zip beside it, over those there.
             Assert.Equal({"Database Restored"}, Answering(Sub() wizard.btnRestore.PerformClick()))
             Assert.Equal(File.ReadAllBytes(backup), File.ReadAllBytes(current))
             Assert.Equal({"Client Files Restored"}, Answering(Sub() wizard.btnRestoreZip.PerformClick()))
-            Assert.Equal("First visit", File.ReadAllText(Path.Combine(filesFolder, "CleanersMate Files", "Smith J", "notes.txt")))
+            Assert.Equal("First visit", File.ReadAllText(notes))
 
             Click(wizard, "Cancel")
             Assert.True(wizard.IsDisposed)
