@@ -2237,6 +2237,7 @@ Partial Class frmSettings
         'lstBackups
         '
         Me.lstBackups.ColumnWidth = 190
+        Me.lstBackups.DisplayMember = "Name"
         Me.lstBackups.FormattingEnabled = True
         Me.lstBackups.Location = New System.Drawing.Point(19, 200)
         Me.lstBackups.MultiColumn = True

@@ -169,6 +169,7 @@ Partial Class frmRestoreWizard
         '
         Me.lstBackups.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lstBackups.ColumnWidth = 190
+        Me.lstBackups.DisplayMember = "Name"
         Me.lstBackups.FormattingEnabled = True
         Me.lstBackups.Location = New System.Drawing.Point(3, 25)
         Me.lstBackups.MultiColumn = True
