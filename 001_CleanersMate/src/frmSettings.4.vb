@@ -207,8 +207,8 @@ leaveUpload:
             txtFileLoc.Text = opnFile.FileName
             btnOpenCSV.Enabled = True
             txtFeedback.Text = ""
-            ' Rows from any previously opened file are cleared before the new file is read.
-            objDataset1.Clear()
+            ' Any previously opened file's table, its columns too, is dropped before the new file is read.
+            objDataset1.Tables.Clear()
             Try
 
                 If utils.FileExists(txtFileLoc.Text) Then

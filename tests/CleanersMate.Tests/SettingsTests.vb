@@ -170,19 +170,21 @@ Public Class SettingsTests
         Assert.Equal({"Administrator"}, utils.Create_DataTable("SELECT tblUsersName FROM tblUsers").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 
-    ''' <summary>Chooses the file on the Import Clients tab and saves its rows; returns the window's answer.</summary>
-    Private Shared Function Import(ByVal csv As String) As DialogResult
-        Using dialogs As New FileDialogs(csv), form As New frmSettings
+    ''' <summary>Chooses each file in turn on the Import Clients tab and imports it, then saves; returns the window's answer.</summary>
+    Private Shared Function Import(ByVal ParamArray csvs() As String) As DialogResult
+        Using dialogs As New FileDialogs(csvs), form As New frmSettings
             Return Shown(form, "Main", Sub(shownForm)
                                       ShowPage(form.pgeImport)
-                                      form.btnGetFile.PerformClick()
-                                      form.btnOpenCSV.PerformClick()
-                                      ' The rows are added on a thread of their own.
-                                      Dim until As Date = Now.AddSeconds(20)
-                                      Do While form.btnOpenCSV.Enabled = False AndAlso Not form.txtFeedback.Text.Contains("Save") AndAlso
-                                               Not form.txtFeedback.Text.Contains("Not Found") AndAlso Now < until
-                                          Application.DoEvents()
-                                      Loop
+                                      For Each csv As String In csvs
+                                          form.btnGetFile.PerformClick()
+                                          form.btnOpenCSV.PerformClick()
+                                          ' The rows are added on a thread of their own.
+                                          Dim until As Date = Now.AddSeconds(20)
+                                          Do While form.btnOpenCSV.Enabled = False AndAlso Not form.txtFeedback.Text.Contains("Save") AndAlso
+                                                   Not form.txtFeedback.Text.Contains("Not Found") AndAlso Now < until
+                                              Application.DoEvents()
+                                          Loop
+                                      Next
                                       form.btnSave.PerformClick()
                                   End Sub)
         End Using
@@ -217,6 +219,18 @@ Public Class SettingsTests
 
         Assert.Empty(Clients().Rows)
         Assert.Equal("Unknown fields found", _boxes.Shown.Last().Split(":"c)(0))
+    End Sub
+
+    <Fact>
+    Public Sub A_file_opened_after_one_with_an_unknown_column_is_shown_and_imported()
+        Dim csv As String = Path.Combine(_data.Folder, "clients.csv")
+        File.WriteAllText(csv, "cliClientRef,cliClientFirstName,cliShoeSize" & vbCrLf & "C0007,Ann,5" & vbCrLf)
+        Dim sample As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Merge", "CleanersMateImport.csv")
+
+        Assert.Equal(DialogResult.Yes, Import(csv, sample))
+
+        Assert.Equal({"John"}, Clients().Rows.Cast(Of DataRow).Select(Function(r) r("cliClientFirstName")))
+        Assert.Equal("Records Found: 1 Rows Imported", _boxes.Shown.Last())
     End Sub
 
     <Fact>
