@@ -226,6 +226,9 @@ Public Class InvoiceDetails
 
             'set the position in the navigator to the correct record
             TblInvoiceDetailsBindingSource.Position = intDetailsPosition
+            ' Mono's list keeps the edit it began on the first line read, of whichever invoice: while it
+            ' stands, each box written has every bound box read the row back, losing the totals worked out.
+            TblInvoiceDetailsBindingSource.EndEdit()
 
             'calc totals of the record that is being displayed
             Calc_All_Totals()

@@ -60,6 +60,23 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub An_edited_line_keeps_the_totals_of_its_new_quantity()
+        _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
+        _data.Run("INSERT INTO tblInvoiceDetails (detDetailsID, detInvoiceID, detDetailsServiceID, detDetailsServicePrice, detDetailsQuantity, detDetailsTotal, detDetailsVAT, detDetailsVATValue) VALUES (2, 2, 1, 60, 1, 60, 12, 20)")
+        ' The line of a later invoice: Mono's list began its edit on the first invoice's line.
+        Shown(New InvoiceDetails(2, 2), "Invoice",
+            Sub(line)
+                line.DetDetailsQuantityNumericUpDown.Focus()
+                line.DetDetailsQuantityNumericUpDown.Value = 3
+                line.DetDetailsServiceDescTextBox.Focus()
+                Assert.Equal({FormatCurrency(36, 2), FormatCurrency(180, 2)}, {line.DetDetailsVATTextBox.Text, line.DetDetailsTotalTextBox.Text})
+                line.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({3D, 36D, 180D}, Rows(_data, "SELECT detDetailsQuantity, detDetailsVAT, detDetailsTotal FROM tblInvoiceDetails WHERE detDetailsID = 2")(0).ItemArray.Select(Function(v) CDec(v)))
+    End Sub
+
+    <Fact>
     Public Sub Deleting_the_last_line_tells_the_invoice_so()
         Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) Click(line.BindingNavigatorDeleteItem))
 
