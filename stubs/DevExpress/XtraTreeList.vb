@@ -51,6 +51,8 @@ Namespace DevExpress.XtraTreeList
                 parentNode.HasChildren = False
                 parentNode.Nodes.Add(node)
             End If
+            ' A tree list with nodes has one focused: the first appended, until another is clicked.
+            If SelectedNode Is Nothing Then SelectedNode = node
             Return node
         End Function
 
@@ -84,6 +86,12 @@ Namespace DevExpress.XtraTreeList
             Next
             Return best
         End Function
+
+        ''' <summary>The node clicked is focused as the button goes down, before the Click (Mono selects it after).</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If GetNodeAt(e.Location) IsNot Nothing Then SelectedNode = GetNodeAt(e.Location)
+            MyBase.OnMouseDown(e)
+        End Sub
 
         Protected Overrides Sub OnBeforeExpand(ByVal e As TreeViewCancelEventArgs)
             MyBase.OnBeforeExpand(e)

@@ -347,4 +347,34 @@ Public Class ClientTests
         Assert.Equal(root & "\CleanersMate Files\000007 - Jones Ltd", Rows(_data, "SELECT cliFilesLoc FROM tblClient WHERE cliClientID = 7")(0)(0))
     End Sub
 
+    <Fact>
+    Public Sub A_file_is_added_to_the_folder_focused_and_a_picture_clicked_is_previewed()
+        Arrange_Jones()
+        Dim folder As String = IO.Path.Combine(_data.Folder, "000007 - Jones Ltd")
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, "Photos"))
+        Using picture As New Bitmap(4, 4)
+            picture.Save(IO.Path.Combine(folder, "room.png"))
+        End Using
+        Dim added As String = IO.Path.Combine(_data.Folder, "quote.txt")
+        IO.File.WriteAllText(added, "x")
+        _data.Run("UPDATE tblClient SET cliFilesLoc = '" & folder & "' WHERE cliClientID = 7")
+        Using dialogs As New FileDialogs(added)
+            Shown(New Client(7, ""), "Main",
+                Sub(form)
+                    form.tabClientExtras.SelectedTab = form.pgeFiles
+                    ' Nothing clicked yet: the first node listed is the one focused.
+                    form.filesAddButton.PerformClick()
+                    Dim room As TreeNode = form.treeFiles.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "room.png")
+                    Dim args As New MouseEventArgs(MouseButtons.Left, 1, room.Bounds.X + 2, room.Bounds.Y + 2, 0)
+                    GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.treeFiles, {args})
+                    GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.treeFiles, {args})
+                    Assert.Equal(IO.Path.Combine(folder, "room.png"), form.pictFilePreview.ImageLocation)
+                    form.btnCancel.PerformClick()
+                End Sub)
+        End Using
+
+        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "Photos", "quote.txt")))
+        Assert.Empty(_boxes.Shown)
+    End Sub
+
 End Class
