@@ -537,6 +537,9 @@ Partial Public Class Client
         ' Mono's Binding drops the designer's formattingEnabled, and reads no amount in currency.
         For Each b As Binding In TblClientBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : AddHandler b.Parse, AddressOf Invoice.Parse_Amount : Next
         For Each grid As DataGridView In {TblInvoiceDataGridView, TblQuoteDataGridView, TblQuoteMasterDataGridView} : AddHandler grid.CellFormatting, AddressOf Invoice.Show_Item_Text : Next
+        ' Mono sizes a list's rows by the designer's ItemHeight, which Windows leaves to the font, and draws no
+        ' text taller than its row: these two get the rows Mono gives their font, as Client Type has.
+        For Each list As ComboBox In {CliTitleIDComboBox, CliSourceIDComboBox} : list.ItemHeight = list.Font.Height + 2 : Next
 
         Me.TblPackageTypeTableAdapter.Fill(Me.CleanersmateDataSet.tblPackageType)
 

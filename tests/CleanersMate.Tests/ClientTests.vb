@@ -56,6 +56,24 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub The_title_and_source_lists_show_their_items_when_opened()
+        Shown(New Client(0), "Main",
+            Sub(form)
+                For Each list As ComboBox In {form.CliTitleIDComboBox, form.CliSourceIDComboBox}
+                    list.DroppedDown = True
+                    Dim opened As Control = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(list), Control)
+                    Using shot As New Bitmap(opened.Width, opened.Height)
+                        opened.DrawToBitmap(shot, New Rectangle(Point.Empty, opened.Size))
+                        ' Inside its border, some of the open list is text.
+                        Assert.True(Enumerable.Range(2, opened.Width - 4).Any(Function(x) Enumerable.Range(2, opened.Height - 4).Any(Function(y) shot.GetPixel(x, y).GetBrightness() < 0.3)), list.Name)
+                    End Using
+                    list.DroppedDown = False
+                Next
+                form.btnCancel.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub The_toolbars_New_saves_the_client_shown_and_starts_a_blank_one()
         Arrange_Jones()
         _data.Run("UPDATE tblClient SET cliNotes = 'Back door', cliFilesLoc = 'C:\Files\Jones' WHERE cliClientID = 7")
