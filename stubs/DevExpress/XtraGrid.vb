@@ -726,12 +726,12 @@ Namespace DevExpress.XtraGrid
             _view?.DeleteSelectedRows()
         End Sub
 
-        ''' <summary>Posts the cell being edited and ends the view's focused row, as leaving the row does.</summary>
-        Friend Sub EndRowEdit()
+        ''' <summary>Posts the cell being edited and ends the view's focused row, as leaving the row does; False when the row stays invalid.</summary>
+        Friend Function EndRowEdit() As Boolean
             Table.EndEdit()
             CloseEditor(True)
-            _view?.ValidateFocusedRow()
-        End Sub
+            Return _view Is Nothing OrElse _view.ValidateFocusedRow()
+        End Function
 
         ''' <summary>Hides the editor; with post, a value the user changed goes to the cell first.</summary>
         Friend Sub CloseEditor(ByVal post As Boolean)
@@ -770,6 +770,15 @@ Namespace DevExpress.XtraGrid
                 End Try
                 Host.SyncCurrentCell()
             End Sub
+
+            ''' <summary>Enter in the new item row moves to its next cell, as DevExpress's grid does; in its last cell it ends the new row and, the row valid, goes back to the first cell for the next.</summary>
+            Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+                If e.KeyData <> Keys.Enter OrElse CurrentCell Is Nothing OrElse Host.HandleOf(CurrentCell.RowIndex) <> GridControl.NewItemRowHandle Then Return MyBase.ProcessDataGridViewKey(e)
+                Focus() ' from the cell's editor, if one is open: leaving, it posts its value
+                If CurrentCell.ColumnIndex < ColumnCount - 1 Then Return ProcessTabKey(Keys.Tab)
+                If Host.EndRowEdit() Then CurrentCell = Me(0, CurrentCell.RowIndex)
+                Return True
+            End Function
         End Class
 
         ''' <summary>The footer under the table: one line for each summary item of the tallest column.</summary>

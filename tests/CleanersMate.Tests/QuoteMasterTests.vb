@@ -268,6 +268,38 @@ Public Class QuoteMasterTests
     End Sub
 
     <Fact>
+    Public Sub A_quote_takes_its_lines_one_after_the_other_each_ended_with_Enter()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            Using quote As New frmQuoteMaster(1, clientID, 0)
+                quote.Show()
+                Dim table As DataGridView = quote.grdQuotes.Controls(0).Controls.OfType(Of DataGridView)().Single()
+                Dim processDialogKey = GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                For Each line In {New Dictionary(Of String, String) From {{"Room", "Lounge"}, {"Item", "Carpet"}, {"Length", "4.5"}, {"Width", "3.2"}},
+                                  New Dictionary(Of String, String) From {{"Room", "Hall"}, {"Item", "Carpet"}, {"Length", "5"}, {"Width", "4"}}}
+                    ' Each cell of the new item row in turn, typed into in its editor where the line has a value, then Enter.
+                    For column As Integer = 0 To table.ColumnCount - 1
+                        Dim focused As Control = table
+                        Dim header As String = table.Columns(table.CurrentCell.ColumnIndex).HeaderText
+                        If line.ContainsKey(header) Then
+                            table.BeginEdit(True)
+                            focused = If(table.EditingControl, table.Controls.OfType(Of ComboBox)().Single(Function(c) c.Visible))
+                            focused.Text = line(header)
+                        End If
+                        processDialogKey.Invoke(focused, {Keys.Enter})
+                    Next
+                Next
+                quote.btnSave.PerformClick()
+            End Using
+
+            Assert.Equal({"Lounge " & itemID & " 4.5 3.2", "Hall " & itemID & " 5 4"},
+                         Rows(data, "SELECT qitLocation, qitPackageItemID, qitLength, qitWidth FROM tblQuoteItem ORDER BY qitItemID").Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_printed_quote_leaves_out_its_hidden_lines_and_labels_its_bulk_discount()
         Using data As New TestData, boxes As New MessageBoxes
             Dim itemID, packageID As Integer
