@@ -162,6 +162,17 @@ Namespace cleanersmateDataSetTableAdapters
         Public Overloads Overridable Function Update(ByVal dataTable As cleanersmateDataSet.tblEmailDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
+        
+        '''<summary>
+        '''The template form hands a new template on, and saves it again, by its ID:
+        '''the new row takes the ID the database gave it.
+        '''</summary>
+        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles _adapter.RowUpdated
+            If e.Status = Global.System.Data.UpdateStatus.Continue AndAlso e.StatementType = Global.System.Data.StatementType.Insert Then
+                Dim identity As New Global.System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection)
+                e.Row("emlEmailID") = identity.ExecuteScalar
+            End If
+        End Sub
     End Class
     
 End Namespace
