@@ -80,10 +80,26 @@ Public Class frmEmail
     End Sub
 
  
+    ''' <summary>
+    ''' The navigator's AddNewItem is Nothing, so the row is added here, as frmEmail_Load adds one.
+    ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's AddNew leaves a row without writing its boxes to it.
+        For Each b As Binding In TblEmailBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
+        TblEmailBindingSource.AddNew()
+        ' Mono's AddNew leaves the position where it was.
+        TblEmailBindingSource.Position = TblEmailBindingSource.Count - 1
         'hide any navigator we don't want the operator to use when adding a new record
         Navigator_Buttons_Show(False)
         Set_New_Defaults()
+    End Sub
+
+    Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
+        If MessageBox.Show("Are you sure you want to Delete this Email?", "Delete Email", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+            'delete current record and save
+            TblEmailBindingSource.RemoveCurrent()
+            Save_Record()
+        End If
     End Sub
 
     Private Sub TblInvoiceBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblInvoiceBindingNavigatorSaveItem.Click

@@ -75,8 +75,10 @@ Public Class MailMergeTests
     End Sub
 
     <Fact>
-    Public Sub A_new_email_template_is_saved_with_its_merge_fields_and_chosen_for_the_merge()
-        _data.Run("INSERT INTO tblEmail (emlName, emlSubject, emlBody) VALUES ('Older', 'Older subject', 'Older body')")
+    Public Sub A_new_email_template_is_tested_saved_and_chosen_for_the_merge_and_another_deleted()
+        ' An SMTP host, so the test e-mail opens without a message from its Load.
+        _data.Run("UPDATE tblSettings SET tblSetSMTPHost = '127.0.0.1'")
+        Dim tested As String = Nothing
         Dim steps As Action(Of frmEmail) = Sub(window)
                                                window.EmlNameTextBox.Text = "Autumn offer"
                                                window.EmlSubjectTextBox.Focus()
@@ -87,22 +89,33 @@ Public Class MailMergeTests
                                                window.EmlBodyTextBox.Text = "Dear "
                                                window.EmlBodyTextBox.SelectionStart = 5
                                                window.btnClientTitle.PerformClick()
-                                               window.btnSave.PerformClick()
+                                               ' Test saves it, and so does the toolbar's Save.
+                                               Handling(Of frmSendEmail)(Sub() window.btnTestEmail.PerformClick(),
+                                                                         Sub(sendForm)
+                                                                             tested = sendForm.EmlSubjectTextBox.Text
+                                                                             sendForm.btnCancel.PerformClick()
+                                                                         End Sub)
+                                               Click(window.TblInvoiceBindingNavigatorSaveItem)
+                                               ' Another one from the toolbar, saved, then deleted.
+                                               Click(window.BindingNavigatorAddNewItem)
+                                               window.EmlNameTextBox.Text = "Scrap"
+                                               Click(window.TblInvoiceBindingNavigatorSaveItem)
+                                               Click(window.BindingNavigatorDeleteItem)
+                                               window.btnSelect.PerformClick()
                                            End Sub
         Dim summary As String = ""
-        Using templates As Timer = Answering(steps), form As New frmMailMerge(_clients)
-            Shown(form, "Main", Sub(shownForm)
-                               form.btnNewEmail.PerformClick()
-                               summary = form.txtEmailSummary.Text
-                               form.btnClose.PerformClick()
-                           End Sub)
-        End Using
+        Shown(New frmMailMerge(_clients), "Main", Sub(form)
+                                                      Handling(Of frmEmail)(Sub() form.btnNewEmail.PerformClick(), steps)
+                                                      summary = form.txtEmailSummary.Text
+                                                      form.btnClose.PerformClick()
+                                                  End Sub)
 
-        Dim saved As DataTable = utils.Create_DataTable("SELECT emlEmailID, emlName, emlSubject, emlBody, emlCreated_dt FROM tblEmail ORDER BY emlEmailID")
-        Assert.Equal({"Older", "Older subject", "Older body"}, saved.Rows(0).ItemArray.Skip(1).Take(3))
-        Assert.Equal({"Autumn offer", "Autumn offer for <ClientFirst>", "Dear <ClientTitle>"}, saved.Rows(1).ItemArray.Skip(1).Take(3))
-        Assert.Equal(Today, CDate(saved.Rows(1)("emlCreated_dt")).Date)
-        Assert.Equal(CInt(saved.Rows(1)("emlEmailID")), utils.gblSelectedEmail)
+        ' On a fresh database: the test e-mail showed the template, and the one kept has the ID chosen.
+        Assert.Equal("Autumn offer for John", tested)
+        Dim saved As DataRow = Assert.Single(utils.Create_DataTable("SELECT emlEmailID, emlName, emlSubject, emlBody, emlCreated_dt FROM tblEmail").Rows.Cast(Of DataRow))
+        Assert.Equal({"Autumn offer", "Autumn offer for <ClientFirst>", "Dear <ClientTitle>"}, saved.ItemArray.Skip(1).Take(3))
+        Assert.Equal(Today, CDate(saved("emlCreated_dt")).Date)
+        Assert.Equal(CInt(saved("emlEmailID")), utils.gblSelectedEmail)
         Assert.StartsWith("Autumn offer", summary)
     End Sub
 
