@@ -529,6 +529,8 @@ Partial Public Class cleanersmateDataSet
             MyBase.Columns.Add(Me.columntblMaintenanceDefault)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntblMaintenanceID}, true))
             Me.columntblMaintenanceID.AutoIncrement = true
+            Me.columntblMaintenanceID.AutoIncrementSeed = -1
+            Me.columntblMaintenanceID.AutoIncrementStep = -1
             Me.columntblMaintenanceID.AllowDBNull = false
             Me.columntblMaintenanceID.Unique = true
             Me.columntblMaintenanceName.MaxLength = 100

@@ -86,9 +86,14 @@ Public Class QuoteMasterTests
     <Fact>
     Public Sub A_maintenance_plan_takes_an_item_under_it_with_its_package()
         Using data As New TestData, boxes As New MessageBoxes
-            data.Run("INSERT INTO tblMaintenance (tblMaintenanceName, tblPackageTypeID, tblMaintenanceDefault) VALUES ('Monthly', 1, 0)")
             Using setup As New frmQuoteMasterSetup
                 setup.Show()
+                ' Two new plans, and an item under the second, saved together.
+                For Each plan As String In {"Weekly", "Monthly"}
+                    setup.grdMaintenance.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceName", plan)
+                    setup.grdMaintenance.FocusedRowHandle = 0
+                Next
+                setup.grdMaintenance.FocusedRowHandle = setup.TblMaintenanceBindingSource.Find("tblMaintenanceName", "Monthly")
                 Dim items = setup.grdMaintItem
                 items.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemName", "Per month")
                 items.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemSplit", 12)

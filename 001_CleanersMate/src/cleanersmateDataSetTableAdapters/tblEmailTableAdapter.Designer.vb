@@ -168,10 +168,7 @@ Namespace cleanersmateDataSetTableAdapters
         '''the new row takes the ID the database gave it.
         '''</summary>
         Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles _adapter.RowUpdated
-            If e.Status = Global.System.Data.UpdateStatus.Continue AndAlso e.StatementType = Global.System.Data.StatementType.Insert Then
-                Dim identity As New Global.System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", e.Command.Connection)
-                e.Row("emlEmailID") = identity.ExecuteScalar
-            End If
+            Read_Identity(e, "emlEmailID")
         End Sub
     End Class
     

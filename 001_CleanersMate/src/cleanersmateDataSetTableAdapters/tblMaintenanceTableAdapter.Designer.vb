@@ -156,6 +156,14 @@ Namespace cleanersmateDataSetTableAdapters
         Public Overloads Overridable Function Update(ByVal dataTable As cleanersmateDataSet.tblMaintenanceDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
+        
+        '''<summary>
+        '''The Quote Master setup saves a new maintenance plan before the items added under it:
+        '''the new row takes the ID the database gave it, and its items follow it.
+        '''</summary>
+        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles _adapter.RowUpdated
+            Read_Identity(e, "tblMaintenanceID")
+        End Sub
     End Class
     
 End Namespace
