@@ -12,6 +12,10 @@ Public Class FileDialogs
 
     Public Sub New(ByVal ParamArray names() As String)
         _names = New Queue(Of String)(names)
+        ' Mono's dialogs open in the folder they last used (~/.mono/mwf_config); in one since removed, such
+        ' as an earlier run's, they save nothing. They open in the first file's folder instead.
+        Dim config As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")
+        If config IsNot Nothing AndAlso IO.Path.IsPathRooted(names(0)) Then config.GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", IO.Path.GetDirectoryName(names(0))})
         AddHandler timer.Tick, AddressOf Answer
         timer.Start()
     End Sub
