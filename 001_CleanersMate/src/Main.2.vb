@@ -163,8 +163,9 @@ Partial Public Class Main
                 strWHERE = "WHERE (repInvoiceTotals.invYear = " & intThisYear - cboRepYear.SelectedIndex & ")"
                 strSQL2 += strWHERE
             Else
-                ' Access Between includes both end dates.
-                strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt Between #" & dtRepMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtRepLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                ' Access Between includes both end dates; invoices carry the time they were made, so the
+                ' end date runs to its last second.
+                strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt Between #" & dtRepMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtRepLessThan.Value.ToString("MM/dd/yyyy") & " 23:59:59#)"
                 strSQL2 += strWHERE
                 strReportPeriod = "where Invoice Date is Between " & dtRepMoreThan.Value.ToString("dd MM yyyy") & " and " & dtRepLessThan.Value.ToString("dd MM yyyy")
             End If

@@ -343,7 +343,9 @@ Partial Public Class Main
                 strWHERE = " AND "
             End If
             If rdoSalesBetween.Checked Then
-                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtSalesLessThan.Value.ToString("MM/dd/yyyy HH:mm:ss") & "#)"
+                ' A month or year keeps the end it set; a date picked by hand (the combos cleared) runs
+                ' to the last second of its day.
+                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtSalesLessThan.Value.ToString(If(cboSalesYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'")) & "#)"
                 strWHERE = " AND "
             End If
 

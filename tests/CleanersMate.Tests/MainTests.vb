@@ -98,19 +98,32 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub A_sales_summary_between_two_dates_picked_by_hand_lists_the_invoices_of_its_last_date()
+        _main.stpTabSales.PerformClick()
+        ' This year chosen first leaves the pickers at midnight; then the dates are picked from their calendars.
+        Commit(_main.cboSalesYear, 0)
+        _main.dtSalesMoreThan.Value = New Date(_year, 3, 1)
+        _main.dtSalesLessThan.Value = New Date(_year, 3, 31)
+        GetType(DateTimePicker).GetMethod("OnCloseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(_main.dtSalesLessThan, {EventArgs.Empty})
+        _main.btnSales.PerformClick()
+
+        Assert.Equal(New String() {"INV1", "INV2"}, Column(_main.dgvSaleResults, "Invoice").OrderBy(Function(s) s).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub The_reports_page_totals_the_invoices_between_two_dates()
         _main.stpTabReports.PerformClick()
         _main.rdoRepBetween.Checked = True
         _main.dtRepMoreThan.Value = New Date(_year, 3, 1)
-        _main.dtRepLessThan.Value = New Date(_year, 4, 30)
+        _main.dtRepLessThan.Value = New Date(_year, 3, 31)
         _main.btnReports.PerformClick()
 
-        ' INV1, INV2 and INV3; not the May invoice nor the quote.
+        ' INV1, and INV2 made on the last date in the afternoon; not the later invoices nor the quote.
         Assert.Empty(_boxes.Shown)
         Assert.True(_main.grpRepSummary.Visible)
-        Assert.Contains("250.00", _main.lblReportTotal.Text)
-        Assert.Equal("Total Invoices:  3", _main.lblReportInvoices.Text)
-        Assert.Contains("83.33", _main.lblReportAverage.Text)
+        Assert.Contains("180.00", _main.lblReportTotal.Text)
+        Assert.Equal("Total Invoices:  2", _main.lblReportInvoices.Text)
+        Assert.Contains("90.00", _main.lblReportAverage.Text)
         Assert.True(_main.zGraph.Visible)
     End Sub
 
