@@ -188,10 +188,10 @@ leaveUpload:
                             "Please check your import file, and ensure it matches the the test file provided.", "Unknown fields found", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             ' if the headers are OK and we are matching we can import the records
-            Dim addThread As New System.Threading.Thread(AddressOf Add_Records)
-            ' The records are copied on a separate thread so the form stays responsive. The timer
-            ' is stopped here and later toggled by Update_Table through UpdateTimerSet.
-            addThread.Start()
+            ' The records are copied on the form's own thread: they are added through the binding
+            ' source of the client grid, which Mono's grid can't follow from another thread. The
+            ' timer is toggled by Update_Table through UpdateTimerSet, and stopped here.
+            Add_Records()
             UpdateTimer.Stop()
             UpdateTimer.Enabled = False
         End If
@@ -391,8 +391,6 @@ leaveUpload:
                             End If
                         End If
                     Next
-                    ' Add_Records runs on a worker thread, so progress text reaches the form's
-                    ' controls only through Invoke.
                     Me.Invoke(New UpdateProgressDelegate(AddressOf UpdateProgress), "Row " & (j + 1).ToString & " Checked OK", False)
 
                     ' errRow is set only after a row has been fully copied, so the failure message

@@ -191,12 +191,6 @@ Public Class SettingsTests
                                       For Each csv As String In csvs
                                           form.btnGetFile.PerformClick()
                                           form.btnOpenCSV.PerformClick()
-                                          ' The rows are added on a thread of their own.
-                                          Dim until As Date = Now.AddSeconds(20)
-                                          Do While form.btnOpenCSV.Enabled = False AndAlso Not form.txtFeedback.Text.Contains("Save") AndAlso
-                                                   Not form.txtFeedback.Text.Contains("Not Found") AndAlso Now < until
-                                              Application.DoEvents()
-                                          Loop
                                       Next
                                       form.btnSave.PerformClick()
                                   End Sub)
@@ -244,6 +238,19 @@ Public Class SettingsTests
 
         Assert.Equal({"John"}, Clients().Rows.Cast(Of DataRow).Select(Function(r) r("cliClientFirstName")))
         Assert.Equal("Records Found: 1 Rows Imported", _boxes.Shown.Last())
+    End Sub
+
+    <Fact>
+    Public Sub Two_files_saved_in_one_window_add_all_their_clients()
+        ' More clients than the client grid shows, so each row added moves it on.
+        _data.Run("WITH RECURSIVE n(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM n WHERE i < 40) INSERT INTO tblClient (cliClientRef, cliClientFirstName) SELECT 'C' || i, 'Old' FROM n")
+        Dim first As String = Path.Combine(_data.Folder, "first.csv"), second As String = Path.Combine(_data.Folder, "second.csv")
+        File.WriteAllText(first, "cliClientRef,cliClientFirstName" & vbCrLf & "N1,Ann" & vbCrLf & "N2,Ben" & vbCrLf & "N3,Cat" & vbCrLf)
+        File.WriteAllText(second, "cliClientRef,cliClientFirstName" & vbCrLf & "N4,Dan" & vbCrLf & "N5,Eve" & vbCrLf)
+
+        Assert.Equal(DialogResult.Yes, Import(first, second))
+
+        Assert.Equal({"Ann", "Ben", "Cat", "Dan", "Eve"}, Clients().Rows.Cast(Of DataRow).Skip(40).Select(Function(r) r("cliClientFirstName")))
     End Sub
 
     <Fact>
