@@ -72,6 +72,11 @@ Public Class frmServices
 
     End Sub
 
+    Private Sub PlServiceBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PlServiceBindingNavigator.ItemClicked
+        ' Mono's navigator, and its AddNew, leave a row without writing its boxes to it.
+        For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
+    End Sub
+
     Private Sub imgHelpOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgHelpOrder.Click
 
     End Sub
@@ -81,8 +86,6 @@ Public Class frmServices
     ''' it left the proposed order on the row that was current.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-        ' Mono's AddNew leaves a row without writing its boxes to it.
-        For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
         Me.PlServiceBindingSource.AddNew()
         ' Mono's AddNew leaves the position on the row that was current.
         Me.PlServiceBindingSource.Position = Me.PlServiceBindingSource.Count - 1

@@ -108,6 +108,19 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub A_price_typed_is_kept_when_the_navigator_moves_to_another_service()
+        Shown(New frmServices, "InvoiceDetails",
+            Sub(services)
+                services.PlServicePriceTextBox.Focus()
+                services.PlServicePriceTextBox.Text = "45"
+                Click(services.BindingNavigatorMoveNextItem)
+                services.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal(45D, CDec(Rows(_data, "SELECT plServicePrice FROM plService WHERE plServiceValue = 'Carpet Cleaning'")(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub A_service_deleted_is_gone_once_saved_unless_an_invoice_line_has_it()
         Shown(New frmServices, "InvoiceDetails",
             Sub(services)
