@@ -13,6 +13,11 @@ Public Class frmResourcesEdit
         End If
     End Sub
 
+    Private Sub PlResourcesBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PlResourcesBindingNavigator.ItemClicked
+        ' Mono's navigator leaves a row without writing its boxes to it.
+        For Each b As Binding In PlResourcesBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
+    End Sub
+
     Private Sub frmResources_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono's Binding drops the designer's formattingEnabled, without which an empty colour can't be saved.
         For Each b As Binding In PlResourcesBindingSource.CurrencyManager.Bindings : b.FormattingEnabled = True : Next

@@ -166,6 +166,21 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub A_colour_picked_for_an_employee_is_kept_when_another_is_added()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName) VALUES (2, 'Eve')")
+        Shown(New frmResourcesEdit, "frmCalendar",
+            Sub(frmResources)
+                FormDriving.Click(frmResources.BindingNavigatorMoveNextItem)
+                frmResources.resColourEdit.Color = Color.Red
+                FormDriving.Click(frmResources.BindingNavigatorAddNewItem)
+                frmResources.ResResourceNameTextBox.Text = "Bob"
+                frmResources.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal(255L, Rows(_data, "SELECT resColour FROM plResources WHERE resResourceName = 'Eve'")(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub Move_Appointments_gives_the_earlier_appointments_with_no_employee_to_the_selected_employee()
         _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
         _data.Run("INSERT INTO tblAppointment (appAppointmentID, appSubject, appStartDate, appEndDate, appAllDay, appResourceID) VALUES " &
