@@ -344,6 +344,15 @@ Namespace DevExpress.XtraEditors
             OnEditValueChanged(e)
         End Sub
 
+        ''' <summary>
+        ''' The text typed next is taken, as the real editor takes it: Mono's UpDownBase, setting the text
+        ''' the box already shows, waits for a change of text that never comes and takes the next edit for its own.
+        ''' </summary>
+        Protected Overrides Sub UpdateEditText()
+            MyBase.UpdateEditText()
+            ChangingText = False
+        End Sub
+
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
             RaiseEvent EditValueChanged(Me, e)
             Properties?.RaiseEditValueChanged(Me, e)
