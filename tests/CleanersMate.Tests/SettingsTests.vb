@@ -112,6 +112,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub A_single_digit_typed_over_the_zero_a_number_box_shows_is_saved()
+        Using form As New frmSettings
+            Shown(form, "Main", Sub(shownForm)
+                               ShowPage(form.pgeBulkEmail)
+                               form.TblSetSMTPBlockDelayNumericUpDown.Focus()
+                               form.TblSetSMTPBlockDelayNumericUpDown.Text = "5"
+                               form.btnSave.Focus()
+                               form.btnSave.PerformClick()
+                           End Sub)
+        End Using
+
+        Assert.Equal(5, Settings().tblSetSMTPBlockDelay)
+    End Sub
+
+    <Fact>
     Public Sub A_merge_field_button_inserts_its_tag_in_the_template_box_last_used()
         Using form As New frmSettings
             Shown(form, "Main", Sub(shownForm)
