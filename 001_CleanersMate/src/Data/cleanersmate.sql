@@ -552,7 +552,7 @@ INSERT INTO tblSettings (tblSetID, tblSetVAT, tblSetStartForm, tblSetInvPrefix, 
     tblSetTaxValue, tblSetVersion, tblSetCalWorkStart, tblSetCalWorkEnd, tblSetCalView, tblSetRegionID, tblSetOE,
     tblSetCalShowUsers, tblSetQuoHideDimensions, tblSetSMTPPort, tblSetInvEmailSubject, tblSetInvEmailBody,
     tblSetQuoEmailSubject, tblSetQuoEmailBody, tblSettxtURL, tblSettxtURLCredit)
-VALUES (1, 0, 0, 'INV', 1, 'QUO', 1, 0, 0, 0, 0, 'VAT', 20, 2, '1899-12-30 08:00:00', '1899-12-30 18:00:00', 0, NULL, 0,
+VALUES (1, 0, 0, 'INV', 1, 'QUO', 1, 0, 0, 10, 0, 'VAT', 20, 2, '1899-12-30 08:00:00', '1899-12-30 18:00:00', 0, NULL, 0,
     0, 0, 25, 'Invoice <InvoiceNum>', 'Dear <ClientName>,
 
 Please find attached invoice <InvoiceNum>.
