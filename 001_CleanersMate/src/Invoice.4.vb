@@ -378,7 +378,6 @@ Partial Public Class Invoice
             Me.TblInvoiceBindingSource.Position = Me.TblInvoiceBindingSource.Count - 1
             blnNewRecord = True
 
-            Navigator_Buttons_Show(False)
             Set_New_defaults()
         Else
             ' Any navigator item other than Add re-enables scheduling, which is only meaningful
@@ -606,6 +605,8 @@ Partial Public Class Invoice
             Handles BindingNavigatorAddNewItem.Click
         Get_Client_Data(False)
         blnNewRecord = True
+        ' Disabled here rather than where ItemClicked adds the row: Mono raises no Click for a disabled item.
+        Navigator_Buttons_Show(False)
     End Sub
 
     Private Sub imgHelpGoTo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgHelpGoTo.Click

@@ -46,10 +46,10 @@ Public Module FormDriving
         Return result
     End Function
 
-    ''' <summary>Clicks a tool strip item as the mouse does: its strip's ItemClicked, then its own Click.</summary>
+    ''' <summary>Clicks a tool strip item as the mouse does: its strip's ItemClicked, then its own Click if it is still enabled (Mono's).</summary>
     Public Sub Click(ByVal item As ToolStripItem)
         GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
-        item.PerformClick()
+        If item.Enabled Then item.PerformClick()
     End Sub
 
     ''' <summary>The rows a query finds in the test database, as the database holds them.</summary>

@@ -179,7 +179,7 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub Another_invoice_added_from_the_navigator_is_saved_and_the_first_keeps_its_changes()
+    Public Sub Another_invoice_added_from_the_navigator_is_saved_with_the_clients_address_and_the_first_keeps_its_changes()
         Arrange_Invoice()
         Shown(New Invoice(7, 1, 1), "Client",
             Sub(form)
@@ -187,6 +187,7 @@ Public Class InvoiceTests
                 form.InvInvoiceCommentsTextBox.Text = "Paid by card"
                 Click(form.BindingNavigatorAddNewItem)
                 Assert.Equal({"", "7", "0"}, {form.InvInvoiceNumberTextBox.Text, form.InvClientIDTextBox.Text, form.TblInvoiceDetailsDataGridView.RowCount.ToString()})
+                Assert.StartsWith("Mr John Jones" & vbNewLine & "1 High St", form.rtxtClient.Text)
                 Assert.False(form.BindingNavigatorMoveFirstItem.Enabled)
                 form.InvInvoiceSourceIDComboBox.SelectedValue = 2
                 form.InvInvoiceTermsIDComboBox.SelectedValue = 2
@@ -198,7 +199,9 @@ Public Class InvoiceTests
             End Sub)
 
         Assert.Equal({"Paid by card", "1001"}, Rows(_data, "SELECT invInvoiceComments, invInvoiceNumber FROM tblInvoice WHERE invInvoiceID = 1")(0).ItemArray)
-        Assert.Equal({7L, "1002", 2L, 2L}, Rows(_data, "SELECT invClientID, invInvoiceNumber, invInvoiceSourceID, invSeqInv FROM tblInvoice WHERE invInvoiceID <> 1")(0).ItemArray)
+        Dim added As DataRow = Rows(_data, "SELECT invClientID, invInvoiceNumber, invInvoiceSourceID, invSeqInv, invInvoiceAddress FROM tblInvoice WHERE invInvoiceID <> 1")(0)
+        Assert.Equal({7L, "1002", 2L, 2L}, added.ItemArray.Take(4))
+        Assert.StartsWith("Mr John Jones" & vbNewLine & "1 High St", CStr(added("invInvoiceAddress")))
     End Sub
 
     <Fact>
