@@ -80,6 +80,8 @@ Partial Public Class Invoice
             TblInvoiceBindingSource.Position = intPosition
             ' Clearing the filter lets the source combo list every source for an existing invoice.
             PlInvoiceSourceBindingSource.Filter = ""
+            ' Mono's combo rebuilt on the wider list selects nothing: it reads the invoice's source again.
+            InvInvoiceSourceIDComboBox.DataBindings("SelectedValue").ReadValue()
         End If
         ' Mono's grid keeps the columns it found in the lines' list as it was first bound.
         TblInvoiceDetailsDataGridView.DataSource = Nothing : TblInvoiceDetailsDataGridView.DataSource = TblInvoiceDetailsBindingSource

@@ -221,6 +221,21 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub A_new_quote_converted_keeps_its_source_and_is_saved_again()
+        Shown(New Invoice(7, 0, 2), "Client",
+            Sub(form)
+                form.InvInvoiceSourceIDComboBox.SelectedValue = 3
+                form.InvInvoiceTermsIDComboBox.SelectedValue = 2
+                form.stpbtnConvert.PerformClick()
+                Assert.Equal("Website", form.InvInvoiceSourceIDComboBox.Text)
+                form.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Conversion Complete: Conversion completed, please check your invoices for this Client"}, _boxes.Shown)
+        Assert.Equal({"2:3", "1:3"}, Rows(_data, "SELECT invInvoiceTypeID || ':' || invInvoiceSourceID FROM tblInvoice ORDER BY invInvoiceID").Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
+    <Fact>
     Public Sub A_deleted_invoice_goes_with_its_lines_and_its_appointments_are_unlinked()
         Arrange_Invoice()
         _data.Run("INSERT INTO tblAppointment (appAppointmentID, appInvoiceID, appSubject, appDescription, appStartDate, appEndDate) VALUES (1, 1, 'Carpets', 'Lounge', '2030-05-06 09:00:00', '2030-05-06 10:00:00')")
