@@ -71,6 +71,7 @@ Partial Public Class repTaxInvoice
         Me.lblDelivery = New DevExpress.XtraReports.UI.XRLabel
         Me.lblTotalCaption = New DevExpress.XtraReports.UI.XRLabel
         Me.lblTotal = New DevExpress.XtraReports.UI.XRLabel
+        Me.lblComments = New DevExpress.XtraReports.UI.XRLabel
         Me.lblNotesCaption = New DevExpress.XtraReports.UI.XRLabel
         Me.lblNotes = New DevExpress.XtraReports.UI.XRLabel
         Me.lblFooter = New DevExpress.XtraReports.UI.XRLabel
@@ -493,7 +494,7 @@ Partial Public Class repTaxInvoice
         '
         'ReportFooter
         '
-        Me.ReportFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.linTotals, Me.lblSubTotalCaption, Me.lblSubTotal, Me.lblVATTotalCaption, Me.lblVATTotal, Me.lblDeliveryCaption, Me.lblDelivery, Me.lblTotalCaption, Me.lblTotal, Me.lblNotesCaption, Me.lblNotes, Me.lblFooter})
+        Me.ReportFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.linTotals, Me.lblSubTotalCaption, Me.lblSubTotal, Me.lblVATTotalCaption, Me.lblVATTotal, Me.lblDeliveryCaption, Me.lblDelivery, Me.lblTotalCaption, Me.lblTotal, Me.lblComments, Me.lblNotesCaption, Me.lblNotes, Me.lblFooter})
         Me.ReportFooter.HeightF = 140.0!
         Me.ReportFooter.Name = "ReportFooter"
         Me.ReportFooter.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
@@ -588,10 +589,22 @@ Partial Public Class repTaxInvoice
         Me.lblTotal.Text = "lblTotal"
         Me.lblTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
+        'lblComments
+        '
+        Me.lblComments.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.invInvoiceComments")})
+        Me.lblComments.CanShrink = True
+        Me.lblComments.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
+        Me.lblComments.Multiline = True
+        Me.lblComments.Name = "lblComments"
+        Me.lblComments.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblComments.SizeF = New System.Drawing.SizeF(400.0!, 18.0!)
+        Me.lblComments.Text = "lblComments"
+        Me.lblComments.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
         'lblNotesCaption
         '
         Me.lblNotesCaption.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblNotesCaption.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
+        Me.lblNotesCaption.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 30.0!)
         Me.lblNotesCaption.Name = "lblNotesCaption"
         Me.lblNotesCaption.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.lblNotesCaption.SizeF = New System.Drawing.SizeF(400.0!, 18.0!)
@@ -602,7 +615,7 @@ Partial Public Class repTaxInvoice
         '
         Me.lblNotes.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "qryInvoiceReport.calcNotes")})
         Me.lblNotes.CanShrink = True
-        Me.lblNotes.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 28.0!)
+        Me.lblNotes.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 48.0!)
         Me.lblNotes.Multiline = True
         Me.lblNotes.Name = "lblNotes"
         Me.lblNotes.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
@@ -754,6 +767,7 @@ Partial Public Class repTaxInvoice
     Friend WithEvents lblDelivery As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblTotalCaption As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblTotal As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblComments As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblNotesCaption As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblNotes As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblFooter As DevExpress.XtraReports.UI.XRLabel

@@ -150,7 +150,7 @@ Public Class ReportTests
         Assert.Contains("INV0050", text)
         Assert.Matches("Carpet Cleaning 3 \D*12\.50 \D*37\.50 Lounge and hall", text)
         Assert.Matches("Upholstery Cleaning 1 \D*25\.00 \D*25\.00 Three piece suite", text)
-        Assert.Matches("Sub Total: \D*62\.50 .*Delivery: \D*5\.00 Total: \D*67\.50", text)
+        Assert.Matches("Sub Total: \D*62\.50 .*Delivery: \D*5\.00 .*Total: \D*67\.50", text)
         ' Not licensed (the licensing refuses every licence), so the evaluation watermark stays.
         Assert.Contains("EVALUATIONCOPY", text.Replace(" ", ""))
     End Sub
@@ -160,7 +160,7 @@ Public Class ReportTests
         _data.Run("UPDATE tblSettings SET tblSetQuoPrefix = 'SPK-', tblSetQuoNotes = 'Valid for 30 days'")
         _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
         _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, " &
-            "invInvoiceSubTotal, invInvoiceDeliveryCharge, invInvoiceTotal, invInvoiceNotes, invPrintDelivery) VALUES (60, 900, 2, 3, '106', '2024-03-05 00:00:00', 40, 0, 40, 'Ring first', -1)")
+            "invInvoiceSubTotal, invInvoiceDeliveryCharge, invInvoiceTotal, invInvoiceComments, invInvoiceNotes, invPrintDelivery) VALUES (60, 900, 2, 3, '106', '2024-03-05 00:00:00', 40, 0, 40, 'Bring ladders', 'Ring first', -1)")
 
         Dim printed As String = ""
         Using owner As New Form With {.Name = "Main"}, frm As New Client(900)
@@ -170,10 +170,31 @@ Public Class ReportTests
                             Sub(preview) printed = OneLine(String.Join(" ", CType(preview, PrintPreviewFormEx).PrintingSystem.Pages.Select(Function(p) p.Text))))
         End Using
 
-        ' The invoice's internal notes stay off it, and so does the delivery line its Hide Delivery? ticks.
+        ' The invoice's comments are on it, its internal notes stay off it, and so does the delivery line its Hide Delivery? ticks.
         Assert.Contains("Quote No: SPK-106", printed)
+        Assert.Contains("Bring ladders", printed)
         Assert.Matches("Notes: .*Valid for 30 days", printed)
         Assert.DoesNotContain("Ring first", printed)
         Assert.DoesNotContain("Delivery", printed)
+    End Sub
+
+    <Fact>
+    Public Sub A_tax_invoice_printed_from_the_invoice_form_shows_its_comments_and_not_its_internal_notes()
+        _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
+        _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceSourceID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, " &
+            "invInvoiceComments, invInvoiceNotes) VALUES (70, 900, 1, 1, 3, '107', '2024-03-05 00:00:00', 'Thank you for your custom', 'Ring first')")
+
+        Dim printed As String = ""
+        Using owner As New Form With {.Name = "Client"}, frm As New Invoice(900, 70, 1)
+            owner.Show()
+            frm.Show(owner)
+            Closing_Windows(Sub() frm.stpbtnPrint.PerformClick(),
+                            Sub(preview) printed = OneLine(String.Join(" ", CType(preview, PrintPreviewFormEx).PrintingSystem.Pages.Select(Function(p) p.Text))))
+        End Using
+
+        Assert.Contains("Rate", printed)
+        Assert.Contains("Thank you for your custom", printed)
+        Assert.DoesNotContain("Ring first", printed)
     End Sub
 End Class
