@@ -689,7 +689,7 @@ Namespace DevExpress.XtraGrid
                 editor = item.CreateEditor()
                 If editor Is Nothing Then Return
                 editor.Visible = False
-                AddHandler editor.Leave, Sub(sender, e) CloseEditor(True)
+                AddHandler editor.Leave, Sub(sender, e) CloseEditor(True, False)
                 _editors(item) = editor
                 item.EditValueChangedLocked = True
                 Try
@@ -733,14 +733,15 @@ Namespace DevExpress.XtraGrid
             Return _view Is Nothing OrElse _view.ValidateFocusedRow()
         End Function
 
-        ''' <summary>Hides the editor; with post, a value the user changed goes to the cell first.</summary>
-        Friend Sub CloseEditor(ByVal post As Boolean)
+        ''' <summary>Hides the editor, giving the keyboard back to the table unless the editor is leaving for another control; with post, a value the user changed goes to the cell first.</summary>
+        Friend Sub CloseEditor(ByVal post As Boolean, Optional ByVal keyboard As Boolean = True)
             Dim editor As Control = _editor
             If editor Is Nothing Then Return
             _editor = Nothing
             Dim value As Object = CObj(editor).EditValue
             Dim unchanged As Boolean = If(value Is Nothing OrElse IsDBNull(value), _editorValue Is Nothing OrElse IsDBNull(_editorValue), value.Equals(_editorValue))
             If post AndAlso Not unchanged Then _view.PostEditorValue(_editorHandle, _editorColumn, value)
+            If keyboard AndAlso editor.ContainsFocus Then Table.Focus() ' on Mono a hidden control keeps the focus
             editor.Visible = False
         End Sub
 #End Region

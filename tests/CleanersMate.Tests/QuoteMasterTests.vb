@@ -305,6 +305,37 @@ Public Class QuoteMasterTests
     End Sub
 
     <Fact>
+    Public Sub A_stairs_line_takes_the_steps_typed_once_its_item_is_picked()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            data.Run("INSERT INTO tblPackageItem (plPackageItemValue, plPackageItemAmt, plPackageItemTypeID, plPackageItemWidth, plPackageItemLength, plPackageItemStairs) VALUES ('Stairs', 3, 1, 0.9, 0.3, -1)")
+            Shown(New frmQuoteMaster(1, clientID, 0), "frmNewQuote",
+                  Sub(quote)
+                      Dim table As DataGridView = quote.grdQuotes.Controls(0).Controls.OfType(Of DataGridView)().Single()
+                      Dim processDialogKey = GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                      table.CurrentCell = table(table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = "Item").Index, 0)
+                      table.BeginEdit(True)
+                      Dim items As DevExpress.XtraEditors.LookUpEdit = table.Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single()
+                      items.SelectedIndex = items.FindStringExact("Stairs")
+                      ' The keys typed next go to the grid, in the Steps cell; Enter to the end of the line.
+                      Assert.True(table.Focused)
+                      Assert.Equal("Steps", table.Columns(table.CurrentCell.ColumnIndex).HeaderText)
+                      table.BeginEdit(True)
+                      table.EditingControl.Text = "12"
+                      processDialogKey.Invoke(table.EditingControl, {Keys.Enter})
+                      For column As Integer = table.CurrentCell.ColumnIndex To table.ColumnCount - 1
+                          processDialogKey.Invoke(table, {Keys.Enter})
+                      Next
+                      quote.btnSave.PerformClick()
+                  End Sub)
+
+            Assert.Equal("12 0.3 0.9", String.Join(" ", Rows(data, "SELECT qitSteps, qitLength, qitWidth FROM tblQuoteItem").Cast(Of DataRow).Single().ItemArray))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_printed_quote_leaves_out_its_hidden_lines_and_labels_its_bulk_discount()
         Using data As New TestData, boxes As New MessageBoxes
             Dim itemID, packageID As Integer
