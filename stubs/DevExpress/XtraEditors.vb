@@ -181,6 +181,8 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(ByVal value As Object)
                 If value Is Nothing OrElse IsDBNull(value) Then
+                    ' Twice: on Mono the first moves the list's position to its first row, which a list of more rows then selects.
+                    SelectedIndex = -1
                     SelectedIndex = -1
                 ElseIf ValueMember <> "" Then
                     SelectedValue = value
@@ -191,7 +193,8 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub ApplyDataSource() Handles _properties.PropertiesChanged
-            DataSource = _properties.DataSource
+            ' A BindingSource's rows, not the BindingSource: the list keeps its own position, as DevExpress's does, and neither follows nor moves the controls bound to that source.
+            DataSource = If(TryCast(_properties.DataSource, BindingSource)?.List, _properties.DataSource)
             DisplayMember = _properties.DisplayMember
             ValueMember = _properties.ValueMember
         End Sub

@@ -110,6 +110,31 @@ Public Class QuoteMasterTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_maintenance_item_takes_the_package_picked_from_its_cell_whichever_was_picked_before()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblMaintenance (tblMaintenanceName, tblPackageTypeID) VALUES ('Annual Plan', 1); INSERT INTO tblPackage (tblPackageName, tblPackageOrder, tblPackageTypeID, tblPackageAmt) VALUES ('Premium', 2, 1, 10)")
+            Shown(New frmQuoteMasterSetup, "frmSettings",
+                  Sub(setup)
+                      setup.PackageTabControl.SelectedTabPage = setup.tabMaintenance
+                      Dim table As DataGridView = setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
+                      ' Each item named after the package picked from its Package cell's list, then Enter.
+                      For Each package As String In {"Premium", "Standard Clean"}
+                          setup.grdMaintItem.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemName", package)
+                          table.CurrentCell = table(table.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.HeaderText = "Package").Index, 0)
+                          table.BeginEdit(True)
+                          Dim packages As DevExpress.XtraEditors.LookUpEdit = table.Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Single()
+                          packages.SelectedIndex = packages.FindStringExact(package)
+                          GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(packages, {Keys.Enter})
+                      Next
+                      setup.btnSave.PerformClick()
+                  End Sub)
+
+            Assert.Equal({"Premium Premium", "Standard Clean Standard Clean"}, Rows(data, "SELECT i.tblMaintenanceItemName, p.tblPackageName FROM tblMaintenanceItem i JOIN tblPackage p ON p.tblPackageID = i.tblMaintenanceItemPackageID ORDER BY i.tblMaintenanceItemID").Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
     ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
