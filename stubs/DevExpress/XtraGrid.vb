@@ -161,7 +161,10 @@ Namespace DevExpress.XtraGrid
             Controls.Add(_detailHost)
             EmbeddedNavigator.SendToBack()
             ' Set by its properties: Mono's BindingSource made with its data source in the constructor never follows the parent row.
-            detail.Attach(_detailHost, New BindingSource With {.DataSource = source, .DataMember = node.RelationName})
+            Dim detailSource As New BindingSource With {.DataSource = source, .DataMember = node.RelationName}
+            ' Nor does it read its rows again when the parent list is left empty (filtered), keeping the last parent row's rows.
+            AddHandler source.ListChanged, Sub(sender, e) If e.ListChangedType = ListChangedType.Reset AndAlso source.Count = 0 Then DirectCast(detailSource, ISupportInitialize).EndInit()
+            detail.Attach(_detailHost, detailSource)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
