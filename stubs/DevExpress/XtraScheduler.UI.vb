@@ -410,7 +410,8 @@ Namespace DevExpress.XtraScheduler.UI
                 Items.Clear()
                 If _schedulerControl?.Storage Is Nothing Then Return
                 For Each res As Resource In _schedulerControl.Storage.Resources.Items
-                    Items.Add(res, res.Visible)
+                    ' Checked once added: on Mono the item added with its check is drawn before it is checked, and not again.
+                    SetItemChecked(Items.Add(res), res.Visible)
                 Next
             Finally
                 _filling = False
