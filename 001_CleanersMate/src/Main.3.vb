@@ -231,9 +231,12 @@ Partial Public Class Main
 
     ''' <summary>
     ''' A date picked by hand replaces the month or year period, so the combos are cleared to stop
-    ''' them showing a period that no longer matches.
+    ''' them showing a period that no longer matches. Mono's DateTimePicker raises no CloseUp, so a
+    ''' date that changes while its picker is the active control (picked from its calendar or typed)
+    ''' counts as picked by hand; a month or year choice sets the pickers from its combo.
     ''' </summary>
-    Private Sub SalesDates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtSalesLessThan.CloseUp, dtSalesMoreThan.CloseUp
+    Private Sub SalesDates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtSalesLessThan.CloseUp, dtSalesMoreThan.CloseUp, dtSalesLessThan.ValueChanged, dtSalesMoreThan.ValueChanged
+        If CType(sender, Control).GetContainerControl().ActiveControl IsNot sender Then Exit Sub
         cboSalesMonth.SelectedIndex = -1
         cboSalesYear.SelectedIndex = -1
     End Sub

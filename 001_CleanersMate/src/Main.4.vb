@@ -691,9 +691,11 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' A date picked by hand, or a picker put out of use, replaces the month and year chosen.
+    ''' A date picked by hand, or a picker put out of use, replaces the month and year chosen. Mono
+    ''' raises no CloseUp: a date changed while its picker is the active control is picked by hand.
     ''' </summary>
-    Private Sub RepDates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtRepLessThan.CloseUp, dtRepMoreThan.CloseUp
+    Private Sub RepDates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtRepLessThan.CloseUp, dtRepMoreThan.CloseUp, dtRepLessThan.ValueChanged, dtRepMoreThan.ValueChanged
+        If CType(sender, Control).GetContainerControl().ActiveControl IsNot sender Then Exit Sub
         cboRepMonth.SelectedIndex = -1
         cboRepYear.SelectedIndex = -1
     End Sub

@@ -190,10 +190,9 @@ Public Class frmClientStatement
             End If
 
             If rdoBetween.Checked = True Then
-                ' Between includes both ends, but the time of day is dropped from both pickers, so
-                ' the upper bound is midnight at the start of the dtLessThan date even when
-                ' Build_Month set it to 23:59:59.
-                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt Between #" & dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                ' Between includes both ends. The start is midnight; the end keeps the time that
+                ' Build_Month set for a month or year, and a date set by hand runs to its last second.
+                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt Between #" & dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtLessThan.Value.ToString(If(cboYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'")) & "#)"
                 strWhere = " AND "
                 strTitleExtra = " Invoices Between " & dtMoreThan.Value.ToString("dd MM yyyy") & " and " & dtLessThan.Value.ToString("dd MM yyyy")
             End If
@@ -309,7 +308,10 @@ Public Class frmClientStatement
     '----------------------------------------------------------------------------------------------------------------------------------------------
     'Private Sub Dates_CloseUp
     '----------------------------------------------------------------------------------------------------------------------------------------------
-    Private Sub Dates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtLessThan.CloseUp, dtMoreThan.CloseUp
+    Private Sub Dates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtLessThan.CloseUp, dtMoreThan.CloseUp, dtLessThan.ValueChanged, dtMoreThan.ValueChanged
+        ' Mono raises no CloseUp: a date changed while its picker is the active control (picked
+        ' from its calendar or typed) is set by hand; Build_Month sets them from a combo.
+        If CType(sender, Control).GetContainerControl().ActiveControl IsNot sender Then Exit Sub
         'If the user sets dates manually deselect months and years
         cboMonth.SelectedIndex = -1
         ' Manual dates clear the month and year so the title falls back to the date text from

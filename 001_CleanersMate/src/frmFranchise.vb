@@ -282,9 +282,9 @@ Public Class frmFranchise
                 strWHERE = " AND "
             End If
             If rdo3Between.Checked Then
-                ' The start bound carries no time, so it is midnight; the end bound keeps its
-                ' time, so with the 23:59:59 set by Build_Month the whole last day is included.
-                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & Me.dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy HH:mm:ss") & "#)"
+                ' The start bound carries no time, so it is midnight; the end bound is the last
+                ' second of its day, as Build_Month sets it, whether or not the date was picked by hand.
+                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & Me.dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy '23:59:59'") & "#)"
                 strWHERE = " AND "
             End If
 

@@ -52,6 +52,19 @@ Public Module FormDriving
         If item.Enabled Then item.PerformClick()
     End Sub
 
+    ''' <summary>Picks an item as the user does, from the combo that has the focus, which is what SelectionChangeCommitted reports.</summary>
+    Public Sub Commit(ByVal combo As ComboBox, ByVal index As Integer)
+        combo.Select()
+        combo.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Picks a date from a picker's calendar as the user does on Mono: in the picker that has the focus, with no CloseUp.</summary>
+    Public Sub Pick(ByVal picker As DateTimePicker, ByVal value As Date)
+        picker.Select()
+        picker.Value = value
+    End Sub
+
     ''' <summary>The rows a query finds in the test database, as the database holds them.</summary>
     Public Function Rows(ByVal data As TestData, ByVal sql As String) As DataRowCollection
         Dim result As New DataTable

@@ -68,6 +68,24 @@ Public Class FranchiseTests
     End Sub
 
     <Fact>
+    Public Sub A_range_typed_by_hand_takes_the_invoices_of_its_last_day()
+        Dim found As String = ""
+        Using form As New frmFranchise
+            Shown(form, "Main", Sub(shownForm)
+                               form.rdo3Between.Checked = True
+                               ' Typing changes the date and keeps the time of day the form opened, here
+                               ' 9:00; INV2 was made at 18:00 on the 31st.
+                               Pick(form.dtMoreThan, New Date(2026, 3, 1, 9, 0, 0))
+                               Pick(form.dtLessThan, New Date(2026, 3, 31, 9, 0, 0))
+                               form.btnMergeGet.PerformClick()
+                               found = form.lblMergeResults.Text
+                               form.Close()
+                           End Sub)
+        End Using
+        Assert.Equal("2 Invoices Found", found)
+    End Sub
+
+    <Fact>
     Public Sub Emailing_the_summaries_needs_an_address_then_writes_both_files_for_the_mail_program()
         Using sharedFolder As New SharedFolder, form As New frmFranchise
             Shown(form, "Main", Sub(shownForm)

@@ -41,12 +41,6 @@ Public Class MainTests
         _data.Dispose()
     End Sub
 
-    ''' <summary>Picks an item as the user does, which is what SelectionChangeCommitted reports.</summary>
-    Private Shared Sub Commit(ByVal combo As ComboBox, ByVal index As Integer)
-        combo.SelectedIndex = index
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Column(ByVal grid As DataGridView, ByVal header As String) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(header).Value)).ToList()
     End Function
@@ -102,9 +96,8 @@ Public Class MainTests
         _main.stpTabSales.PerformClick()
         ' This year chosen first leaves the pickers at midnight; then the dates are picked from their calendars.
         Commit(_main.cboSalesYear, 0)
-        _main.dtSalesMoreThan.Value = New Date(_year, 3, 1)
-        _main.dtSalesLessThan.Value = New Date(_year, 3, 31)
-        GetType(DateTimePicker).GetMethod("OnCloseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(_main.dtSalesLessThan, {EventArgs.Empty})
+        Pick(_main.dtSalesMoreThan, New Date(_year, 3, 1))
+        Pick(_main.dtSalesLessThan, New Date(_year, 3, 31))
         _main.btnSales.PerformClick()
 
         Assert.Equal(New String() {"INV1", "INV2"}, Column(_main.dgvSaleResults, "Invoice").OrderBy(Function(s) s).ToArray())

@@ -120,6 +120,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub A_statement_for_a_month_lists_the_invoices_made_on_its_last_day()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
+        _data.Run(String.Format("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal) VALUES " &
+            "(900, 1, 3, 'INV0101', '{0}-03-01 00:00:00', 10), (900, 1, 3, 'INV0102', '{0}-03-31 14:30:00', 20), (900, 1, 3, 'INV0103', '{0}-04-01 00:00:00', 30)", Year(Now)))
+
+        Using frm As New frmClientStatement(900, "Jane Smith")
+            frm.Show()
+            ' March, of this year as no year is chosen.
+            Commit(frm.cboMonth, 2)
+            Assert.Equal({"INV0101", "INV0102"}, frm.dgvResults.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Invoice").Value)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub An_invoice_mailed_from_the_client_form_is_a_PDF_of_its_client_lines_and_total()
         _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
         _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceAddress, invInvoiceCreated_dt, " &
