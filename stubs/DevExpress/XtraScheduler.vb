@@ -190,6 +190,7 @@ Namespace DevExpress.XtraScheduler
         Private _recurrenceInfo As RecurrenceInfo
         Private _updating As Integer
         Private _changed As Boolean
+        Private _saving As Boolean
 
         Friend Storage As AppointmentStorage
         Friend Row As DataRow
@@ -403,8 +404,9 @@ Namespace DevExpress.XtraScheduler
                 Convert.ToString(_recurrenceInfo) = Convert.ToString(other.RecurrenceInfo)
         End Function
 
-        ''' <summary>Reads the fields from the row through the storage's mappings.</summary>
+        ''' <summary>Reads the fields from the row through the storage's mappings (not while they are being written to it).</summary>
         Friend Sub Load(ByVal map As AppointmentMappingInfo, ByVal customMappings As AppointmentCustomFieldMappingCollection)
+            If _saving Then Return
             _start = CDate(ValueOr(map.Start, Date.Today))
             _end = CDate(ValueOr(map.End, _start))
             If _end < _start Then _end = _start
@@ -430,23 +432,31 @@ Namespace DevExpress.XtraScheduler
             Return Row(member)
         End Function
 
-        ''' <summary>Writes the fields to the row through the storage's mappings.</summary>
+        ''' <summary>
+        ''' Writes the fields to the row through the storage's mappings. Each column written reads the
+        ''' rows again, so the fields not yet written are kept from being read back from the row.
+        ''' </summary>
         Friend Sub Save(ByVal map As AppointmentMappingInfo, ByVal customMappings As AppointmentCustomFieldMappingCollection)
-            Write(map.Start, _start)
-            Write(map.End, _end)
-            Write(map.Subject, _subject)
-            Write(map.Location, _location)
-            Write(map.Description, _description)
-            Write(map.AllDay, _allDay)
-            Write(map.Label, _labelId)
-            Write(map.Status, _statusId)
-            Write(map.ResourceId, _resourceId)
-            Write(map.ReminderInfo, If(_hasReminder, _reminderTimeBeforeStart.ToString(), Nothing))
-            Write(map.RecurrenceInfo, If(_recurrenceInfo Is Nothing, Nothing, _recurrenceInfo.ToString()))
-            Write(map.Type, CInt(Type))
-            For Each mapping As AppointmentCustomFieldMapping In customMappings
-                Write(mapping.Member, CustomFields(mapping.Name))
-            Next
+            _saving = True
+            Try
+                Write(map.Start, _start)
+                Write(map.End, _end)
+                Write(map.Subject, _subject)
+                Write(map.Location, _location)
+                Write(map.Description, _description)
+                Write(map.AllDay, _allDay)
+                Write(map.Label, _labelId)
+                Write(map.Status, _statusId)
+                Write(map.ResourceId, _resourceId)
+                Write(map.ReminderInfo, If(_hasReminder, _reminderTimeBeforeStart.ToString(), Nothing))
+                Write(map.RecurrenceInfo, If(_recurrenceInfo Is Nothing, Nothing, _recurrenceInfo.ToString()))
+                Write(map.Type, CInt(Type))
+                For Each mapping As AppointmentCustomFieldMapping In customMappings
+                    Write(mapping.Member, CustomFields(mapping.Name))
+                Next
+            Finally
+                _saving = False
+            End Try
         End Sub
 
         Private Sub Write(ByVal member As String, ByVal value As Object)

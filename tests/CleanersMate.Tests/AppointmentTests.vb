@@ -4,7 +4,8 @@ Imports DevExpress.XtraScheduler
 
 ''' <summary>
 ''' Booking an appointment for a client: frmAppointment fills it from the client, and the scheduler
-''' storage saves it to tblAppointment with the client's link, which a storage bound to the table reads back.
+''' storage saves it to tblAppointment with the client's link, which a storage bound to the table reads back;
+''' an appointment edited in the calendar is saved with all its changes.
 ''' </summary>
 Public Class AppointmentTests
 
@@ -81,6 +82,31 @@ Public Class AppointmentTests
             Assert.Equal("1 High St, Leeds, LS1 1AA", booked.Location)
             Assert.Equal(New Date(2030, 5, 6, 9, 0, 0), booked.Start)
             Assert.Equal(New Date(2030, 5, 6, 11, 0, 0), booked.End)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub An_appointment_given_a_new_subject_and_employee_in_the_calendar_is_saved_with_both()
+        Using data As New TestData()
+            data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+            data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay, appStatus, appLabel, appResourceID) VALUES " &
+                "('Carpets', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0, 1)")
+            Using owner As New Form, calendar As New frmCalendar
+                owner.Show()
+                calendar.Show(owner)
+                Handling(Of frmAppointment)(
+                    Sub() calendar.calCalendar.ShowEditAppointmentForm(calendar.SchedulerStorage1.Appointments(0)),
+                    Sub(form)
+                        form.Controls.Find("tbSubject", True)(0).Text = "Carpets and rugs"
+                        Dim employee As ComboBox = CType(form.Controls.Find("edtResource", True)(0), ComboBox)
+                        employee.SelectedIndex = employee.FindStringExact("Jane")
+                        CType(form.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                    End Sub)
+            End Using
+
+            Dim saved As DataRow = Rows(data, "SELECT appSubject, appResourceID FROM tblAppointment")(0)
+            Assert.Equal("Carpets and rugs", saved("appSubject"))
+            Assert.Equal(2L, saved("appResourceID"))
         End Using
     End Sub
 
