@@ -825,7 +825,8 @@ Namespace DevExpress.XtraScheduler
 
         ''' <summary>
         ''' The appointments that fall in the interval, each series by its occurrences, sorted by
-        ''' start; only those of the given resources, when resources are given.
+        ''' start; only those of the given resources, when resources are given (an appointment with no
+        ''' resource belongs to every resource).
         ''' </summary>
         Public Function GetAppointments(ByVal interval As TimeInterval, Optional ByVal resources As IList(Of Resource) = Nothing) As List(Of Appointment)
             Dim result As New List(Of Appointment)
@@ -833,7 +834,7 @@ Namespace DevExpress.XtraScheduler
                 If resources IsNot Nothing Then
                     Dim wanted As Boolean = False
                     For Each res As Resource In resources
-                        If apt.ResourceId IsNot Nothing AndAlso res.Id.ToString() = apt.ResourceId.ToString() Then wanted = True
+                        If apt.ResourceId Is Nothing OrElse res.Id.ToString() = apt.ResourceId.ToString() Then wanted = True
                     Next
                     If Not wanted Then Continue For
                 End If

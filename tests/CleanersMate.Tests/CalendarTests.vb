@@ -104,6 +104,32 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub An_appointment_with_no_employee_is_printed_under_each_employee_shown()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
+        _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay, appStatus, appLabel, appResourceID) VALUES " &
+            "('Carpets for Smith', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0, NULL)")
+        Dim pages As New List(Of String)
+        Using owner As New Form, calendar As New frmCalendar
+            owner.Show()
+            calendar.Show(owner)
+            calendar.chkEmployees.Checked = True
+            calendar.calCalendar.ActiveViewType = SchedulerViewType.Day
+            calendar.calCalendar.GoToDate(New Date(2030, 5, 6))
+            Handling(Of frmCalendarPrint)(
+                Sub() calendar.btnCalPrint.PerformClick(),
+                Sub(frmPrint)
+                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
+                        pages.Add(page.Text)
+                    Next
+                    frmPrint.Close()
+                End Sub)
+        End Using
+
+        ' Staff 1's column and Jane's.
+        Assert.Equal(2, Regex.Matches(String.Join("", pages), "Carpets for Smith").Count)
+    End Sub
+
+    <Fact>
     Public Sub An_employee_added_from_the_calendar_is_saved_with_its_colour_and_shown()
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
