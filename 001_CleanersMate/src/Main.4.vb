@@ -62,6 +62,9 @@ Partial Public Class Main
         rtxCompany.Text = Get_Settings_Value("tblSetCompName") & vbCrLf & Get_Settings_Value("tblSetAddSummary") & _
                           vbCrLf & vbCrLf & "Logged in as: " & strUser
         Me.Text = "CleanersMate - " & strUser
+        ' The logo uploaded in the settings is shown beside the company; without one the designer's picture stays.
+        Dim logo As Object = Create_DataTable("SELECT tblSetLogo FROM tblSettings").Rows(0).Item("tblSetLogo")
+        If TypeOf logo Is Byte() AndAlso CType(logo, Byte()).Length > 0 Then imgLogo.Image = Drawing.Image.FromStream(New IO.MemoryStream(CType(logo, Byte())))
     End Sub
 
     Private Sub Build_Date_Lists()
@@ -160,7 +163,8 @@ Partial Public Class Main
                 Refresh_Lists()
             End If
         End Using
-        ' The company, region and tax may have changed.
+        ' The company, region, tax and client types may have changed.
+        Me.PlClientTypeTableAdapter.Fill(Me.CleanersmateDataSet.plClientType)
         Get_User_Data()
         Set_Regional()
         lblReportVATTotal.Visible = Check_VAT()

@@ -181,4 +181,26 @@ Public Class MainTests
         Assert.Equal(_main.SchedulerStorage1.Resources.Count, _main.ResourcesPopupCheckedListBoxControl1.Items.Count)
         Assert.NotEmpty(_main.ResourcesPopupCheckedListBoxControl1.Items)
     End Sub
+
+    <Fact>
+    Public Sub A_logo_uploaded_and_a_client_type_renamed_in_the_settings_show_on_the_main_window_once_they_close()
+        Dim logo As String = Path.Combine(_data.Folder, "logo.png")
+        Using image As New Bitmap(40, 20)
+            image.Save(logo, Imaging.ImageFormat.Png)
+        End Using
+
+        Using dialogs As New FileDialogs(logo)
+            Handling(Of frmSettings)(Sub() _main.stpMainSettings.PerformClick(),
+                                     Sub(form)
+                                         form.tabSettings.SelectedTab = form.pgeLogo
+                                         form.btnUpload.PerformClick()
+                                         ' The picklist manager saves its lists as they are edited.
+                                         _data.Run("UPDATE plClientType SET plClientTypeValue = 'Letting Agent' WHERE plClientTypeID = 3")
+                                         form.btnSave.PerformClick()
+                                     End Sub)
+        End Using
+
+        Assert.Equal(New Size(40, 20), _main.imgLogo.Image.Size)
+        Assert.Contains("Letting Agent", _main.cboTypeSearch.Items.Cast(Of Object).Select(Function(item) _main.cboTypeSearch.GetItemText(item)))
+    End Sub
 End Class
