@@ -163,8 +163,11 @@ Partial Public Class Main
                 Refresh_Lists()
             End If
         End Using
-        ' The company, region, tax and client types may have changed.
+        ' The company, region, tax and client types may have changed. The merge page's type list
+        ' keeps the text of its first row after the fill on Mono, so it is cleared as at the start.
         Me.PlClientTypeTableAdapter.Fill(Me.CleanersmateDataSet.plClientType)
+        cboMergeType.SelectedIndex = -1
+        cboMergeType.Text = ""
         Get_User_Data()
         Set_Regional()
         lblReportVATTotal.Visible = Check_VAT()

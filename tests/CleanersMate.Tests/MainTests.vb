@@ -202,5 +202,7 @@ Public Class MainTests
 
         Assert.Equal(New Size(40, 20), _main.imgLogo.Image.Size)
         Assert.Contains("Letting Agent", _main.cboTypeSearch.Items.Cast(Of Object).Select(Function(item) _main.cboTypeSearch.GetItemText(item)))
+        ' The merge page's type list, filled again, still chooses no type.
+        Assert.Equal("", _main.cboMergeType.Text)
     End Sub
 End Class
