@@ -78,6 +78,10 @@ Partial Public Class Invoice
             ' Find returns -1 when the ID is not in the filtered list.
             intPosition = TblInvoiceBindingSource.Find("invInvoiceID", passInvoiceID)
             TblInvoiceBindingSource.Position = intPosition
+            ' Mono's list keeps the edit it began on the first invoice read, of whichever client: while it
+            ' stands, each box written has every bound box read the row back, losing what was typed or
+            ' worked out in the others.
+            TblInvoiceBindingSource.EndEdit()
             ' Clearing the filter lets the source combo list every source for an existing invoice.
             PlInvoiceSourceBindingSource.Filter = ""
             ' Mono's combo rebuilt on the wider list selects nothing: it reads the invoice's source again.

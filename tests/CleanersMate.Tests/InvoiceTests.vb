@@ -179,6 +179,44 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub What_is_typed_and_ticked_in_an_invoice_is_saved_from_its_navigator()
+        Arrange_Invoice()
+        ' Another client's invoice is read first: Mono's list begins its edit on that one.
+        _data.Run("UPDATE tblInvoice SET invInvoiceID = 2; UPDATE tblInvoiceDetails SET detInvoiceID = 2; INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID) VALUES (1, 8, 1)")
+        Shown(New Invoice(7, 2, 1), "Main",
+            Sub(form)
+                form.InvPrintDeliveryCheckBox.Checked = True
+                form.InvInvoiceOurRefTextBox.Focus()
+                form.InvInvoiceOurRefTextBox.Text = "NAVREF"
+                Click(form.TblInvoiceBindingNavigatorSaveItem)
+                Assert.Equal("NAVREF", form.InvInvoiceOurRefTextBox.Text)
+                form.btnCancel.PerformClick()
+            End Sub)
+
+        Dim invoice As DataRow = Rows(_data, "SELECT invInvoiceOurRef, invPrintDelivery FROM tblInvoice WHERE invInvoiceID = 2")(0)
+        Assert.Equal({"NAVREF", True}, {invoice(0), CBool(invoice(1))})
+    End Sub
+
+    <Fact>
+    Public Sub A_changed_delivery_charge_is_saved_with_the_totals_shown()
+        Arrange_Invoice()
+        ' Another client's invoice is read first: Mono's list begins its edit on that one.
+        _data.Run("UPDATE tblInvoice SET invInvoiceID = 2; UPDATE tblInvoiceDetails SET detInvoiceID = 2; INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID) VALUES (1, 8, 1)")
+        Shown(New Invoice(7, 2, 1), "Main",
+            Sub(form)
+                form.InvInvoiceDeliveryChargeTextBox.Focus()
+                form.InvInvoiceDeliveryChargeTextBox.Text = "6"
+                form.InvPrintDeliveryCheckBox.Focus()
+                form.InvPrintDeliveryCheckBox.Checked = True
+                Assert.Equal({FormatCurrency(0), FormatCurrency(86)}, {form.InVatTotalTextBox.Text, form.InvInvoiceTotalTextBox.Text})
+                form.btnSave.Focus()
+                form.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({6D, 80D, 0D, 0D, 86D}, Rows(_data, "SELECT invInvoiceDeliveryCharge, invInvoiceSubTotal, invVATValue, invVatTotal, invInvoiceTotal FROM tblInvoice WHERE invInvoiceID = 2")(0).ItemArray.Select(Function(v) CDec(v)))
+    End Sub
+
+    <Fact>
     Public Sub Another_invoice_added_from_the_navigator_is_saved_with_the_clients_address_and_the_first_keeps_its_changes()
         Arrange_Invoice()
         Shown(New Invoice(7, 1, 1), "Client",
