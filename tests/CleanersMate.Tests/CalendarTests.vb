@@ -22,27 +22,31 @@ Public Class CalendarTests
         Return ds.tblAppointment
     End Function
 
+    ''' <summary>Prints the calendar as it shows, and gives the text of each page of the preview.</summary>
+    Private Shared Function Printed_Pages(ByVal calendar As frmCalendar) As List(Of String)
+        Dim pages As New List(Of String)
+        Assert.Equal(1, Handling(Of frmCalendarPrint)(
+            Sub() calendar.btnCalPrint.PerformClick(),
+            Sub(frmPrint)
+                pages.AddRange(frmPrint.prvReport.PrintingSystem.Pages.Cast(Of DevExpress.XtraPrinting.Page)().Select(Function(page) page.Text))
+                frmPrint.Close()
+            End Sub))
+        Return pages
+    End Function
+
     <Fact>
     Public Sub A_week_printed_from_the_calendar_holds_its_two_appointments()
         _data.Run("INSERT INTO tblAppointment (appSubject, appLocation, appStartDate, appEndDate, appAllDay, appStatus, appLabel) VALUES " &
             "('Carpets for Smith', '1 High St', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0), " &
             "('Windows for Jones', '2 Low Rd', '2030-05-09 14:00:00', '2030-05-09 15:00:00', 0, 2, 0), " &
             "('Oven for Brown', '3 Mill Ln', '2030-05-20 10:00:00', '2030-05-20 11:00:00', 0, 2, 0)")
-        Dim pages As New List(Of String)
+        Dim pages As List(Of String)
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
             calendar.Show(owner)
             calendar.calCalendar.ActiveViewType = SchedulerViewType.Week
             calendar.calCalendar.GoToDate(New Date(2030, 5, 7))
-            Dim printed As Integer = Handling(Of frmCalendarPrint)(
-                Sub() calendar.btnCalPrint.PerformClick(),
-                Sub(frmPrint)
-                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
-                        pages.Add(page.Text)
-                    Next
-                    frmPrint.Close()
-                End Sub)
-            Assert.Equal(1, printed)
+            pages = Printed_Pages(calendar)
         End Using
 
         ' One week, one page, with both of its appointments and not the one of a later week.
@@ -57,20 +61,13 @@ Public Class CalendarTests
         _data.Run("INSERT INTO tblAppointment (appSubject, appLocation, appStartDate, appEndDate, appAllDay, appStatus, appLabel) VALUES " &
             "('Carpets for Smith', '1 High St', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0), " &
             "('Oven for Brown', '3 Mill Ln', '2030-05-29 10:00:00', '2030-05-29 11:00:00', 0, 2, 0)")
-        Dim pages As New List(Of String)
+        Dim pages As List(Of String)
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
             calendar.Show(owner)
             calendar.calCalendar.ActiveViewType = SchedulerViewType.Month
             calendar.calCalendar.GoToDate(New Date(2030, 5, 7))
-            Handling(Of frmCalendarPrint)(
-                Sub() calendar.btnCalPrint.PerformClick(),
-                Sub(frmPrint)
-                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
-                        pages.Add(page.Text)
-                    Next
-                    frmPrint.Close()
-                End Sub)
+            pages = Printed_Pages(calendar)
         End Using
 
         ' The month's page break leaves no blank page after it, and no appointment is printed twice.
@@ -108,21 +105,14 @@ Public Class CalendarTests
         _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
         _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay, appStatus, appLabel, appResourceID) VALUES " &
             "('Carpets for Smith', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0, 2, 0, NULL)")
-        Dim pages As New List(Of String)
+        Dim pages As List(Of String)
         Using owner As New Form, calendar As New frmCalendar
             owner.Show()
             calendar.Show(owner)
             calendar.chkEmployees.Checked = True
             calendar.calCalendar.ActiveViewType = SchedulerViewType.Day
             calendar.calCalendar.GoToDate(New Date(2030, 5, 6))
-            Handling(Of frmCalendarPrint)(
-                Sub() calendar.btnCalPrint.PerformClick(),
-                Sub(frmPrint)
-                    For Each page As DevExpress.XtraPrinting.Page In frmPrint.prvReport.PrintingSystem.Pages
-                        pages.Add(page.Text)
-                    Next
-                    frmPrint.Close()
-                End Sub)
+            pages = Printed_Pages(calendar)
         End Using
 
         ' Staff 1's column and Jane's.

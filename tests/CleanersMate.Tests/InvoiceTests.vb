@@ -32,6 +32,12 @@ Public Class InvoiceTests
                   "(1, 1, 1, 'Lounge carpet', 25, 2, 50, 10, 20), (2, 1, 2, 'Sofa', 30, 1, 30, 6, 20)")
     End Sub
 
+    ''' <summary>The invoice of Arrange_Invoice as invoice 2, after another client's invoice 1: Mono's list begins its edit on that one.</summary>
+    Private Sub Arrange_Invoice_After_Another()
+        Arrange_Invoice()
+        _data.Run("UPDATE tblInvoice SET invInvoiceID = 2; UPDATE tblInvoiceDetails SET detInvoiceID = 2; INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID) VALUES (1, 8, 1)")
+    End Sub
+
     ''' <summary>Picks a service in the line form as the user does (the pick fills the price and quantity), then sets them.</summary>
     Private Shared Sub Enter_Line(ByVal line As InvoiceDetails, ByVal serviceIndex As Integer, ByVal price As String, ByVal quantity As Integer)
         line.DetDetailsServiceIDComboBox.SelectedIndex = serviceIndex
@@ -180,9 +186,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub What_is_typed_and_ticked_in_an_invoice_is_saved_from_its_navigator()
-        Arrange_Invoice()
-        ' Another client's invoice is read first: Mono's list begins its edit on that one.
-        _data.Run("UPDATE tblInvoice SET invInvoiceID = 2; UPDATE tblInvoiceDetails SET detInvoiceID = 2; INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID) VALUES (1, 8, 1)")
+        Arrange_Invoice_After_Another()
         Shown(New Invoice(7, 2, 1), "Main",
             Sub(form)
                 form.InvPrintDeliveryCheckBox.Checked = True
@@ -199,9 +203,7 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub A_changed_delivery_charge_is_saved_with_the_totals_shown()
-        Arrange_Invoice()
-        ' Another client's invoice is read first: Mono's list begins its edit on that one.
-        _data.Run("UPDATE tblInvoice SET invInvoiceID = 2; UPDATE tblInvoiceDetails SET detInvoiceID = 2; INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID) VALUES (1, 8, 1)")
+        Arrange_Invoice_After_Another()
         Shown(New Invoice(7, 2, 1), "Main",
             Sub(form)
                 form.InvInvoiceDeliveryChargeTextBox.Focus()
