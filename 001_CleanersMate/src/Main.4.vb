@@ -147,12 +147,8 @@ Partial Public Class Main
             End If
         Next
 
-        ' The calendar is read again each time it is shown, as a client or an invoice may have
-        ' booked or changed an appointment, or an employee, since.
         If sender Is stpMainCalendar Then
-            Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
-            Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
-            ResourcesPopupCheckedListBoxControl1.FillResources()
+            Refresh_Calendar()
         End If
     End Sub
 
@@ -163,11 +159,23 @@ Partial Public Class Main
                 Refresh_Lists()
             End If
         End Using
-        ' The company, region, tax and client types may have changed. The merge page's type list
-        ' keeps the text of its first row after the fill on Mono, so it is cleared as at the start.
+        ' The company, region, tax, client types, employees and appointments may have changed. The
+        ' type lists lose their choice while the types are read again (on Mono the search list picks
+        ' its first row on the way, which would search by it), so no search runs and each list is
+        ' given back its type; the merge list, which keeps its first row's text, is cleared if none.
+        Dim objSearchType As Object = cboTypeSearch.SelectedValue
+        Dim objMergeType As Object = cboMergeType.SelectedValue
+        RemoveHandler cboTypeSearch.SelectedIndexChanged, AddressOf cboTypeSearch_SelectedIndexChanged
         Me.PlClientTypeTableAdapter.Fill(Me.CleanersmateDataSet.plClientType)
-        cboMergeType.SelectedIndex = -1
-        cboMergeType.Text = ""
+        If objSearchType IsNot Nothing Then cboTypeSearch.SelectedValue = objSearchType
+        AddHandler cboTypeSearch.SelectedIndexChanged, AddressOf cboTypeSearch_SelectedIndexChanged
+        If objMergeType IsNot Nothing Then
+            cboMergeType.SelectedValue = objMergeType
+        Else
+            cboMergeType.SelectedIndex = -1
+            cboMergeType.Text = ""
+        End If
+        Refresh_Calendar()
         Get_User_Data()
         Set_Regional()
         lblReportVATTotal.Visible = Check_VAT()
@@ -185,6 +193,16 @@ Partial Public Class Main
     Private Sub Refresh_Lists()
         Me.TblClientTableAdapter.Fill(Me.CleanersmateDataSet.tblClient)
         Me.QryMainInvoiceListTableAdapter.Fill(Me.CleanersmateDataSet.qryMainInvoiceList)
+    End Sub
+
+    ''' <summary>
+    ''' The calendar is read again each time it is shown, and after the settings, as a client, an
+    ''' invoice or the settings may have booked, moved or changed an appointment, or an employee, since.
+    ''' </summary>
+    Private Sub Refresh_Calendar()
+        Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
+        Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
+        ResourcesPopupCheckedListBoxControl1.FillResources()
     End Sub
 #End Region
 

@@ -205,4 +205,46 @@ Public Class MainTests
         ' The merge page's type list, filled again, still chooses no type.
         Assert.Equal("", _main.cboMergeType.Text)
     End Sub
+
+    <Fact>
+    Public Sub Appointments_moved_to_an_employee_in_the_settings_are_under_that_employee_once_they_close()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName) VALUES (2, 'Tom')")
+        _data.Run("INSERT INTO tblAppointment (appSubject, appStartDate, appEndDate, appAllDay) VALUES ('Windows', '2030-05-06 09:00:00', '2030-05-06 11:00:00', 0)")
+
+        ' The settings' Calendar tab is shown in the evaluation.
+        gblIsEval = True
+        Try
+            Handling(Of frmSettings)(Sub() _main.stpMainSettings.PerformClick(),
+                                     Sub(form)
+                                         form.tabSettings.SelectedTab = form.pgeCalendar
+                                         form.ResResourceNameComboBox.SelectedValue = 2
+                                         form.datCalendarUpdate.Value = New Date(2031, 1, 1)
+                                         form.btnCalUpdate.PerformClick()
+                                         form.btnCancel.PerformClick()
+                                     End Sub)
+        Finally
+            gblIsEval = False
+        End Try
+
+        Dim appointments As DevExpress.XtraScheduler.AppointmentStorage = _main.SchedulerStorage1.Appointments
+        Assert.Equal(1, appointments.Count)
+        Assert.Equal(2, CInt(appointments(0).ResourceId))
+    End Sub
+
+    <Fact>
+    Public Sub Closing_the_settings_runs_no_search_and_keeps_the_merge_type_chosen_under_its_new_name()
+        _main.cboMergeType.SelectedValue = 3
+        _main.btnClear.PerformClick()
+
+        Handling(Of frmSettings)(Sub() _main.stpMainSettings.PerformClick(),
+                                 Sub(form)
+                                     _data.Run("UPDATE plClientType SET plClientTypeValue = 'Letting Agent' WHERE plClientTypeID = 3")
+                                     form.btnCancel.PerformClick()
+                                 End Sub)
+
+        Assert.Equal(0, _main.lstSearchResults.Items.Count)
+        Assert.Equal(-1, _main.cboTypeSearch.SelectedIndex)
+        Assert.Equal("Letting Agent", _main.cboMergeType.Text)
+        Assert.Equal(3, CInt(_main.cboMergeType.SelectedValue))
+    End Sub
 End Class
