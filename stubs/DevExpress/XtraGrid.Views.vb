@@ -466,8 +466,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim e As New ValidateRowEventArgs(_focused, row)
             RaiseEvent ValidateRow(Me, e)
             If e.Valid AndAlso _columnErrors.Count = 0 Then
-                EndRowEdit(row)
-                Return True
+                Try
+                    EndRowEdit(row)
+                    Return True
+                Catch ex As DataException ' a row its data refuses is invalid too, with the exception's message
+                    _modified = True
+                    e.ErrorText = ex.Message
+                End Try
             End If
             Dim errorText As String = If(e.ErrorText <> "", e.ErrorText, String.Join(Environment.NewLine, _columnErrors.Values))
             Dim invalid As New InvalidRowExceptionEventArgs(errorText, _focused, row)
@@ -484,12 +489,12 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub EndRowEdit(ByVal row As Object)
             _modified = False
-            If row Is _newRow Then
+            Dim index As Integer = If(row Is _newRow, _source.IndexOf(row), -1)
+            TryCast(row, IEditableObject)?.EndEdit() ' before EndNew: a row its data refuses stays new
+            If index >= 0 Then
                 _newRow = Nothing
-                Dim index As Integer = _source.IndexOf(row)
-                If index >= 0 Then CType(_source, ICancelAddNew).EndNew(index)
+                CType(_source, ICancelAddNew).EndNew(index)
             End If
-            TryCast(row, IEditableObject)?.EndEdit()
             RebuildRows()
         End Sub
 

@@ -135,6 +135,31 @@ Public Class QuoteMasterTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_maintenance_item_with_no_name_ended_with_Enter_is_kept_for_its_name()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblMaintenance (tblMaintenanceName, tblPackageTypeID) VALUES ('Annual Plan', 1)")
+            Shown(New frmQuoteMasterSetup, "frmSettings",
+                  Sub(setup)
+                      setup.PackageTabControl.SelectedTabPage = setup.tabMaintenance
+                      Dim table As DataGridView = setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
+                      Dim processDialogKey = GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                      ' A package and no name, Enter in the last cell: the dataset refuses the row, which stays new for its name.
+                      setup.grdMaintItem.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemPackageID", 1)
+                      table.CurrentCell = table(table.ColumnCount - 1, 0)
+                      processDialogKey.Invoke(table, {Keys.Enter})
+                      Assert.True(setup.Visible)
+                      Assert.Equal(GridControl.NewItemRowHandle, setup.grdMaintItem.FocusedRowHandle)
+                      setup.grdMaintItem.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemName", "Per month")
+                      processDialogKey.Invoke(table, {Keys.Enter})
+                      setup.btnSave.PerformClick()
+                  End Sub)
+
+            Assert.Equal("Per month 1", String.Join(" ", Rows(data, "SELECT tblMaintenanceItemName, tblMaintenanceItemPackageID FROM tblMaintenanceItem").Cast(Of DataRow).Single().ItemArray))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
     ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
