@@ -155,6 +155,9 @@ Public Class InvoiceDetails
                 Return False
             End If
             'if everything is valid save the records
+            ' Mono's number box takes no value from an edit that follows code setting the text it
+            ' already shows, so the quantity takes the text it shows, within its range as it keeps it.
+            If IsNumeric(DetDetailsQuantityNumericUpDown.Text) Then DetDetailsQuantityNumericUpDown.Value = Math.Min(Math.Max(CDec(DetDetailsQuantityNumericUpDown.Text), DetDetailsQuantityNumericUpDown.Minimum), DetDetailsQuantityNumericUpDown.Maximum)
             ' Mono's EndEdit writes no box to the row: the boxes filled in code and the one being typed in.
             For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             TblInvoiceDetailsBindingSource.EndEdit()
@@ -351,7 +354,9 @@ Public Class InvoiceDetails
     Private Sub TblInvoiceDetailsBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TblInvoiceDetailsBindingNavigator.ItemClicked
 
         'code executed if any button is pressed on the binding navigator bar
-        ' Mono's navigator leaves a row without writing its boxes to it.
+        ' Mono's navigator leaves a row without writing its boxes to it; the quantity takes the text
+        ' it shows first, as in Save_Details.
+        If IsNumeric(DetDetailsQuantityNumericUpDown.Text) Then DetDetailsQuantityNumericUpDown.Value = Math.Min(Math.Max(CDec(DetDetailsQuantityNumericUpDown.Text), DetDetailsQuantityNumericUpDown.Minimum), DetDetailsQuantityNumericUpDown.Maximum)
         For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         'if add new is pressed then

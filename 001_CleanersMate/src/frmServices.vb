@@ -8,6 +8,9 @@ Public Class frmServices
             ' Validate runs first so the price box, which binds on validation, writes its last
             ' typed value to the row before the edit is ended.
             Me.Validate()
+            ' Mono's number box takes no value from an edit that follows code setting the text it
+            ' already shows, so the order takes the text it shows, within its range as it keeps it.
+            If IsNumeric(PlServiceOrderNumericUpDown.Text) Then PlServiceOrderNumericUpDown.Value = Math.Min(Math.Max(CDec(PlServiceOrderNumericUpDown.Text), PlServiceOrderNumericUpDown.Minimum), PlServiceOrderNumericUpDown.Maximum)
             ' Mono's EndEdit writes no box to the row: the one being typed in and the order proposed.
             For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             ' Commit the pending row edit so that Update sees it as a changed row.
@@ -73,7 +76,9 @@ Public Class frmServices
     End Sub
 
     Private Sub PlServiceBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PlServiceBindingNavigator.ItemClicked
-        ' Mono's navigator, and its AddNew, leave a row without writing its boxes to it.
+        ' Mono's navigator, and its AddNew, leave a row without writing its boxes to it; the order
+        ' takes the text it shows first, as in Do_Save.
+        If IsNumeric(PlServiceOrderNumericUpDown.Text) Then PlServiceOrderNumericUpDown.Value = Math.Min(Math.Max(CDec(PlServiceOrderNumericUpDown.Text), PlServiceOrderNumericUpDown.Minimum), PlServiceOrderNumericUpDown.Maximum)
         For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
     End Sub
 

@@ -77,6 +77,21 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub A_single_digit_typed_in_the_quantity_after_it_was_left_is_saved()
+        Shown(New InvoiceDetails(1, 1), "Invoice",
+            Sub(line)
+                line.DetDetailsQuantityNumericUpDown.Focus()
+                line.DetDetailsQuantityNumericUpDown.Text = "5"
+                line.DetDetailsServiceDescTextBox.Focus()
+                line.DetDetailsQuantityNumericUpDown.Focus()
+                line.DetDetailsQuantityNumericUpDown.Text = "6"
+                line.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({6D, 150D}, Rows(_data, "SELECT detDetailsQuantity, detDetailsTotal FROM tblInvoiceDetails WHERE detDetailsID = 1")(0).ItemArray.Select(Function(v) CDec(v)))
+    End Sub
+
+    <Fact>
     Public Sub Deleting_the_last_line_tells_the_invoice_so()
         Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice", Sub(line) Click(line.BindingNavigatorDeleteItem))
 
@@ -118,6 +133,21 @@ Public Class InvoiceDetailsTests
             End Sub)
 
         Assert.Equal(45D, CDec(Rows(_data, "SELECT plServicePrice FROM plService WHERE plServiceValue = 'Carpet Cleaning'")(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub A_single_digit_typed_in_the_order_after_it_was_left_is_saved()
+        Shown(New frmServices, "InvoiceDetails",
+            Sub(services)
+                services.PlServiceOrderNumericUpDown.Focus()
+                services.PlServiceOrderNumericUpDown.Text = "7"
+                services.PlServicePriceTextBox.Focus()
+                services.PlServiceOrderNumericUpDown.Focus()
+                services.PlServiceOrderNumericUpDown.Text = "8"
+                services.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal(8L, Rows(_data, "SELECT plServiceOrder FROM plService WHERE plServiceID = 1")(0)(0))
     End Sub
 
     <Fact>
