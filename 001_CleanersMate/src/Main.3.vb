@@ -182,6 +182,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub imgSalesMonthClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgSalesMonthClear.Click
+        ' The clear image takes no focus: the month list takes it, so that a picker left active does
+        ' not take the dates the year sets for dates picked by hand.
+        cboSalesMonth.Select()
         cboSalesMonth.SelectedIndex = -1
         Build_Sales_Month()
     End Sub
@@ -212,17 +215,18 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Any range that no longer has both ends can't match a whole month or year, so the month and
-    ''' year selection is dropped.
+    ''' year selection is dropped. A dialog over the window, which Mono shows by disabling the
+    ''' window and so its pickers, leaves them as they are.
     ''' </summary>
     Private Sub dtSalesLessThan_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtSalesLessThan.EnabledChanged
-        If dtSalesLessThan.Enabled = False Then
+        If dtSalesLessThan.Enabled = False And Me.Enabled Then
             cboSalesMonth.SelectedIndex = -1
             cboSalesYear.SelectedIndex = -1
         End If
     End Sub
 
     Private Sub dtSalesMoreThan_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtSalesMoreThan.EnabledChanged
-        If dtSalesMoreThan.Enabled = False Then
+        If dtSalesMoreThan.Enabled = False And Me.Enabled Then
             cboSalesMonth.SelectedIndex = -1
             cboSalesYear.SelectedIndex = -1
         End If

@@ -711,13 +711,17 @@ Partial Public Class Main
     End Sub
 
     Private Sub imgRepMonthClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imgRepMonthClear.Click
+        ' The clear image takes no focus: the month list takes it, so that a picker left active does
+        ' not take the dates the year sets for dates picked by hand.
+        cboRepMonth.Select()
         cboRepMonth.SelectedIndex = -1
         Build_Report_Month()
     End Sub
 
     ''' <summary>
     ''' A date picked by hand, or a picker put out of use, replaces the month and year chosen. Mono
-    ''' raises no CloseUp: a date changed while its picker is the active control is picked by hand.
+    ''' raises no CloseUp: a date changed while its picker is the active control is picked by hand;
+    ''' and it disables the window, and so its pickers, under a dialog, which puts neither out of use.
     ''' </summary>
     Private Sub RepDates_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtRepLessThan.CloseUp, dtRepMoreThan.CloseUp, dtRepLessThan.ValueChanged, dtRepMoreThan.ValueChanged
         If CType(sender, Control).GetContainerControl().ActiveControl IsNot sender Then Exit Sub
@@ -726,7 +730,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub RepDates_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtRepLessThan.EnabledChanged, dtRepMoreThan.EnabledChanged
-        If Not CType(sender, DateTimePicker).Enabled Then
+        If Not CType(sender, DateTimePicker).Enabled And Me.Enabled Then
             cboRepMonth.SelectedIndex = -1
             cboRepYear.SelectedIndex = -1
         End If

@@ -119,6 +119,9 @@ Public Class frmClientStatement
     '----------------------------------------------------------------------------------------------------------------------------------------------
     Private Sub imgMonthClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles imgMonthClear.Click
         ' With a year still selected, this widens the range to the whole year.
+        ' The clear image takes no focus: the month list takes it, so that a picker left active does
+        ' not take the dates the year sets for dates picked by hand.
+        cboMonth.Select()
         cboMonth.SelectedIndex = -1
         Build_Month()
         Display_Selection()
@@ -288,8 +291,8 @@ Public Class frmClientStatement
     '----------------------------------------------------------------------------------------------------------------------------------------------
     Private Sub dtMoreThan_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dtMoreThan.EnabledChanged
         ' A month or year choice only survives while both pickers are enabled, that is, with
-        ' Between.
-        If dtMoreThan.Enabled = False Then
+        ' Between. Mono disables the form, and so its pickers, under a dialog, such as the preview.
+        If dtMoreThan.Enabled = False And Me.Enabled Then
             cboMonth.SelectedIndex = -1
             cboYear.SelectedIndex = -1
         End If
@@ -299,7 +302,7 @@ Public Class frmClientStatement
     'Private Sub dtLessThan_EnabledChanged
     '----------------------------------------------------------------------------------------------------------------------------------------------
     Private Sub dtLessThan_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dtLessThan.EnabledChanged
-        If dtLessThan.Enabled = False Then
+        If dtLessThan.Enabled = False And Me.Enabled Then
             cboMonth.SelectedIndex = -1
             cboYear.SelectedIndex = -1
         End If

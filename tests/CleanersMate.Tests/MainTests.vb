@@ -104,6 +104,43 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub A_year_chosen_on_Sales_and_a_month_on_Reports_stay_chosen_over_a_dialog_and_the_CSV_holds_that_year_alone()
+        _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceTotal) VALUES (6, 1, 'INV6', 1, 4, '{0}-01-01 10:00:00', 10)", _year + 1))
+        _main.stpTabReports.PerformClick()
+        Commit(_main.cboRepMonth, 2)
+        _main.stpTabSales.PerformClick()
+        Commit(_main.cboSalesYear, 0)
+
+        ' The file dialog is modal over the window.
+        Dim csv As String = Path.Combine(_data.Folder, "VATSales-Year.csv")
+        Using dialogs As New FileDialogs(csv)
+            _main.btnSalesSaveCSV.PerformClick()
+        End Using
+
+        Assert.Equal(0, _main.cboSalesYear.SelectedIndex)
+        Assert.Equal(2, _main.cboRepMonth.SelectedIndex)
+        Assert.Equal(5, File.ReadAllLines(csv).Length)
+        Assert.DoesNotContain("INV6", File.ReadAllText(csv))
+    End Sub
+
+    <Fact>
+    Public Sub A_month_cleared_on_Sales_or_Reports_while_a_picker_has_the_focus_leaves_its_year()
+        Dim onClick As Reflection.MethodInfo = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        ' March of this year; then the start picker's calendar is opened and closed with no pick.
+        _main.stpTabSales.PerformClick()
+        Commit(_main.cboSalesMonth, 2)
+        _main.dtSalesMoreThan.Select()
+        onClick.Invoke(_main.imgSalesMonthClear, {EventArgs.Empty})
+        _main.stpTabReports.PerformClick()
+        Commit(_main.cboRepMonth, 2)
+        _main.dtRepMoreThan.Select()
+        onClick.Invoke(_main.imgRepMonthClear, {EventArgs.Empty})
+
+        Assert.Equal(0, _main.cboSalesYear.SelectedIndex)
+        Assert.Equal(0, _main.cboRepYear.SelectedIndex)
+    End Sub
+
+    <Fact>
     Public Sub The_reports_page_totals_the_invoices_between_two_dates()
         _main.stpTabReports.PerformClick()
         _main.rdoRepBetween.Checked = True

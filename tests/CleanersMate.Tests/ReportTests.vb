@@ -134,6 +134,33 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub A_statement_year_stays_chosen_over_its_print_preview()
+        _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
+        _data.Run(String.Format("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal) VALUES (900, 1, 3, 'INV0101', '{0}-03-01 00:00:00', 10)", Year(Now)))
+
+        Using frm As New frmClientStatement(900, "Jane Smith")
+            frm.Show()
+            Commit(frm.cboYear, 0)
+            ' The preview is modal over the statement.
+            Closing_Windows(Sub() frm.btnPrint.PerformClick(), Sub(preview) Return)
+            Assert.Equal(0, frm.cboYear.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_statement_month_cleared_while_a_picker_has_the_focus_leaves_its_year()
+        Using frm As New frmClientStatement(900, "Jane Smith")
+            frm.Show()
+            ' March of this year; then the start picker's calendar is opened and closed with no pick.
+            Commit(frm.cboMonth, 2)
+            frm.dtMoreThan.Select()
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.imgMonthClear, {EventArgs.Empty})
+            Assert.Equal(0, frm.cboYear.SelectedIndex)
+            Assert.Equal("Client Statement: Jane Smith - Invoices for " & Year(Now), frm.txtTitle.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub An_invoice_mailed_from_the_client_form_is_a_PDF_of_its_client_lines_and_total()
         _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName, cliEmail) VALUES (900, 'Jane', 'Smith', 'jane@example.test')")
         _data.Run("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceAddress, invInvoiceCreated_dt, " &
