@@ -64,6 +64,8 @@ Partial Public Class cleanersmateDataSet
             MyBase.Columns.Add(Me.columnresImage)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnresResourceID}, true))
             Me.columnresResourceID.AutoIncrement = true
+            Me.columnresResourceID.AutoIncrementSeed = -1
+            Me.columnresResourceID.AutoIncrementStep = -1
             Me.columnresResourceID.AllowDBNull = false
             Me.columnresResourceID.Unique = true
             Me.columnresResourceName.MaxLength = 50

@@ -197,6 +197,26 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub Two_employees_saved_one_after_the_other_after_the_highest_was_deleted_are_both_saved()
+        _data.Run("INSERT INTO plResources (resResourceID, resResourceName) VALUES (2, 'Gone')")
+        _data.Run("DELETE FROM plResources WHERE resResourceID = 2")
+        Shown(New frmResourcesEdit, "frmCalendar",
+            Sub(frmResources)
+                FormDriving.Click(frmResources.BindingNavigatorAddNewItem)
+                frmResources.ResResourceNameTextBox.Text = "Jane"
+                FormDriving.Click(frmResources.PlResourcesBindingNavigatorSaveItem)
+                FormDriving.Click(frmResources.BindingNavigatorAddNewItem)
+                frmResources.ResResourceNameTextBox.Text = "Tom"
+                frmResources.btnSave.PerformClick()
+            End Sub)
+
+        Dim saved As DataRowCollection = Rows(_data, "SELECT resResourceName FROM plResources WHERE resResourceID > 1 ORDER BY resResourceID")
+        Assert.Equal(2, saved.Count)
+        Assert.Equal("Jane", saved(0)(0))
+        Assert.Equal("Tom", saved(1)(0))
+    End Sub
+
+    <Fact>
     Public Sub Move_Appointments_gives_the_earlier_appointments_with_no_employee_to_the_selected_employee()
         _data.Run("INSERT INTO plResources (resResourceID, resResourceName, resColour) VALUES (2, 'Jane', 255)")
         _data.Run("INSERT INTO tblAppointment (appAppointmentID, appSubject, appStartDate, appEndDate, appAllDay, appResourceID) VALUES " &

@@ -154,6 +154,14 @@ Namespace cleanersmateDataSetTableAdapters
         Public Overloads Overridable Function Update(ByVal dataTable As cleanersmateDataSet.plResourcesDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
+        
+        '''<summary>
+        '''Edit Employees saves a new employee and keeps it open for the next save:
+        '''the new row takes the ID the database gave it, which that next save looks for.
+        '''</summary>
+        Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.System.Data.OleDb.OleDbRowUpdatedEventArgs) Handles _adapter.RowUpdated
+            Read_Identity(e, "resResourceID")
+        End Sub
     End Class
     
 End Namespace
