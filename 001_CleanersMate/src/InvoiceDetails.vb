@@ -157,7 +157,7 @@ Public Class InvoiceDetails
             'if everything is valid save the records
             ' Mono's number box takes no value from an edit that follows code setting the text it
             ' already shows, so the quantity takes the text it shows, within its range as it keeps it.
-            If IsNumeric(DetDetailsQuantityNumericUpDown.Text) Then DetDetailsQuantityNumericUpDown.Value = Math.Min(Math.Max(CDec(DetDetailsQuantityNumericUpDown.Text), DetDetailsQuantityNumericUpDown.Minimum), DetDetailsQuantityNumericUpDown.Maximum)
+            Take_Shown_Number(DetDetailsQuantityNumericUpDown)
             ' Mono's EndEdit writes no box to the row: the boxes filled in code and the one being typed in.
             For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             TblInvoiceDetailsBindingSource.EndEdit()
@@ -356,7 +356,7 @@ Public Class InvoiceDetails
         'code executed if any button is pressed on the binding navigator bar
         ' Mono's navigator leaves a row without writing its boxes to it; the quantity takes the text
         ' it shows first, as in Save_Details.
-        If IsNumeric(DetDetailsQuantityNumericUpDown.Text) Then DetDetailsQuantityNumericUpDown.Value = Math.Min(Math.Max(CDec(DetDetailsQuantityNumericUpDown.Text), DetDetailsQuantityNumericUpDown.Minimum), DetDetailsQuantityNumericUpDown.Maximum)
+        Take_Shown_Number(DetDetailsQuantityNumericUpDown)
         For Each b As Binding In TblInvoiceDetailsBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
 
         'if add new is pressed then

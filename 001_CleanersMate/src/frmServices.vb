@@ -10,7 +10,7 @@ Public Class frmServices
             Me.Validate()
             ' Mono's number box takes no value from an edit that follows code setting the text it
             ' already shows, so the order takes the text it shows, within its range as it keeps it.
-            If IsNumeric(PlServiceOrderNumericUpDown.Text) Then PlServiceOrderNumericUpDown.Value = Math.Min(Math.Max(CDec(PlServiceOrderNumericUpDown.Text), PlServiceOrderNumericUpDown.Minimum), PlServiceOrderNumericUpDown.Maximum)
+            Take_Shown_Number(PlServiceOrderNumericUpDown)
             ' Mono's EndEdit writes no box to the row: the one being typed in and the order proposed.
             For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
             ' Commit the pending row edit so that Update sees it as a changed row.
@@ -78,7 +78,7 @@ Public Class frmServices
     Private Sub PlServiceBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles PlServiceBindingNavigator.ItemClicked
         ' Mono's navigator, and its AddNew, leave a row without writing its boxes to it; the order
         ' takes the text it shows first, as in Do_Save.
-        If IsNumeric(PlServiceOrderNumericUpDown.Text) Then PlServiceOrderNumericUpDown.Value = Math.Min(Math.Max(CDec(PlServiceOrderNumericUpDown.Text), PlServiceOrderNumericUpDown.Minimum), PlServiceOrderNumericUpDown.Maximum)
+        Take_Shown_Number(PlServiceOrderNumericUpDown)
         For Each b As Binding In PlServiceBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
     End Sub
 

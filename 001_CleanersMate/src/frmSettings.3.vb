@@ -44,11 +44,9 @@ Partial Public Class frmSettings
             ' Validate commits the edit in the focused control before EndEdit pushes it to the
             ' row.
             Validate()
-            ' Mono's number boxes take no value from an edit that follows code setting the text
-            ' they already show, so each takes the text it shows, within its range as it keeps it.
+            ' Each number box takes the number it shows (Mono's, see Take_Shown_Number).
             For Each b As Binding In Me.TblSettingsBindingSource.CurrencyManager.Bindings
-                Dim box As NumericUpDown = TryCast(b.Control, NumericUpDown)
-                If box IsNot Nothing AndAlso IsNumeric(box.Text) Then box.Value = Math.Min(Math.Max(CDec(box.Text), box.Minimum), box.Maximum)
+                If TypeOf b.Control Is NumericUpDown Then Take_Shown_Number(CType(b.Control, NumericUpDown))
             Next
             ' Boxes filled in code, and the focused one, were not validated, and Mono's EndEdit
             ' writes only validated ones.

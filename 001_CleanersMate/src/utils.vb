@@ -925,4 +925,12 @@ L0:
         Return returnValue
     End Function
 
+    ''' <summary>
+    ''' Mono's number box takes no value from an edit that follows code setting the text it already
+    ''' shows, so before its binding is written it takes the number it shows, within its range.
+    ''' </summary>
+    Public Sub Take_Shown_Number(ByVal box As NumericUpDown)
+        If IsNumeric(box.Text) Then box.Value = Math.Min(Math.Max(CDec(box.Text), box.Minimum), box.Maximum)
+    End Sub
+
 End Module
