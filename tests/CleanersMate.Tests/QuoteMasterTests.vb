@@ -117,7 +117,7 @@ Public Class QuoteMasterTests
             Shown(New frmQuoteMasterSetup, "frmSettings",
                   Sub(setup)
                       setup.PackageTabControl.SelectedTabPage = setup.tabMaintenance
-                      Dim table As DataGridView = setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
+                      Dim table As DataGridView = Maintenance_Items_Table(setup)
                       ' Each item named after the package picked from its Package cell's list, then Enter.
                       For Each package As String In {"Premium", "Standard Clean"}
                           setup.grdMaintItem.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemName", package)
@@ -142,7 +142,7 @@ Public Class QuoteMasterTests
             Shown(New frmQuoteMasterSetup, "frmSettings",
                   Sub(setup)
                       setup.PackageTabControl.SelectedTabPage = setup.tabMaintenance
-                      Dim table As DataGridView = setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
+                      Dim table As DataGridView = Maintenance_Items_Table(setup)
                       Dim processDialogKey = GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                       ' A package and no name, Enter in the last cell: the dataset refuses the row, which stays new for its name.
                       setup.grdMaintItem.SetRowCellValue(GridControl.NewItemRowHandle, "tblMaintenanceItemPackageID", 1)
@@ -164,6 +164,11 @@ Public Class QuoteMasterTests
     ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
     ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
     ''' </summary>
+    ''' <summary>The maintenance items grid's table, the one with a Package column.</summary>
+    Private Shared Function Maintenance_Items_Table(ByVal setup As frmQuoteMasterSetup) As DataGridView
+        Return setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
+    End Function
+
     Private Shared Function Arrange_Carpets(ByRef itemID As Integer, ByRef packageID As Integer) As Integer
         Dim ds As New cleanersmateDataSet
         Dim clients As New cleanersmateDataSetTableAdapters.tblClientTableAdapter
