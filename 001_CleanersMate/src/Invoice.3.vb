@@ -379,8 +379,9 @@ Partial Public Class Invoice
         End If
 
         ' VAT is charged on items plus delivery. Example: items 100, delivery 20, VAT 20 gives 120
-        ' * 0.20 = 24 VAT and a total of 144.
-        dblSubTotal = dblInvoiceTotal + InvInvoiceDeliveryChargeTextBox.Text
+        ' * 0.20 = 24 VAT and a total of 144. A box that holds no amount counts no delivery.
+        dblSubTotal = dblInvoiceTotal
+        If IsNumeric(InvInvoiceDeliveryChargeTextBox.Text) Then dblSubTotal += InvInvoiceDeliveryChargeTextBox.Text
 
         'Now calculate VAT total
         '------------------------------

@@ -219,6 +219,26 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub A_delivery_charge_typed_into_the_emptied_box_is_counted_and_saved()
+        _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
+        Arrange_Invoice()
+        Shown(New Invoice(7, 1, 1), "Client",
+            Sub(form)
+                form.InvInvoiceDeliveryChargeTextBox.Focus()
+                form.InvInvoiceDeliveryChargeTextBox.Text = ""
+                ' 5 is typed: KeyPress comes before the key reaches the emptied box.
+                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.InvInvoiceDeliveryChargeTextBox, {New KeyPressEventArgs("5"c)})
+                Assert.Equal(FormatCurrency(96), form.InvInvoiceTotalTextBox.Text)
+                form.InvInvoiceDeliveryChargeTextBox.Text = "5"
+                form.btnSave.Focus()
+                Assert.Equal(FormatCurrency(102), form.InvInvoiceTotalTextBox.Text)
+                form.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Equal({5D, 80D, 17D, 102D}, Rows(_data, "SELECT invInvoiceDeliveryCharge, invInvoiceSubTotal, invVatTotal, invInvoiceTotal FROM tblInvoice")(0).ItemArray.Select(Function(v) CDec(v)))
+    End Sub
+
+    <Fact>
     Public Sub Another_invoice_added_from_the_navigator_is_saved_with_the_clients_address_and_the_first_keeps_its_changes()
         Arrange_Invoice()
         Shown(New Invoice(7, 1, 1), "Client",
