@@ -64,8 +64,8 @@ Namespace DevExpress.XtraGrid.Views.Base
     ''' pass ActiveFilterString, in list order; GridControl.NewItemRowHandle is the row being added.
     ''' A new row is begun (and InitNewRow raised) when a value is set in the new item row, and it
     ''' joins the rows when the focus leaves it and ValidateRow has found no error. Edits of the
-    ''' focused row stay pending until the focus moves, or the BindingSource ends the edit: the
-    ''' focused row is the BindingSource's current row.
+    ''' focused row stay pending until the focus moves, the list is reset, or the BindingSource ends
+    ''' the edit: the focused row is the BindingSource's current row.
     ''' </summary>
     Public Class ColumnView
         Inherits BaseView
@@ -74,7 +74,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _host As GridViewHost
         Private _source As BindingSource
         Private _properties As PropertyDescriptorCollection
-        Private ReadOnly _rows As New List(Of Integer)
+        Private ReadOnly _rows As New List(Of Object)
         Private _newRow As Object
         Private _addingNew As Boolean
         Private _focused As Integer = XtraGrid.GridControl.InvalidRowHandle
@@ -154,6 +154,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _modified = False
                 End If
             End If
+            ' A reset takes the rows again: a pending edit is ended first, as leaving its row does.
+            If e.ListChangedType = ListChangedType.Reset AndAlso _modified Then ValidateFocusedRow()
             RebuildRows()
         End Sub
 
@@ -165,14 +167,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                     Dim row As Object = _source(i)
                     If row Is _newRow Then Continue For
                     If _filter IsNot Nothing AndAlso Not GridExpression.IsTrue(_filter.Evaluate(Function(field) FieldValue(row, field))) Then Continue For
-                    _rows.Add(i)
+                    _rows.Add(row)
                 Next
             End If
             Dim target As Integer = _focused
             If _focused <> XtraGrid.GridControl.NewItemRowHandle Then
                 Dim found As Integer = -1
                 For handle As Integer = 0 To _rows.Count - 1
-                    If _focusedRow IsNot Nothing AndAlso _source(_rows(handle)) Is _focusedRow Then found = handle
+                    If _focusedRow IsNot Nothing AndAlso _rows(handle) Is _focusedRow Then found = handle
                 Next
                 If found >= 0 Then
                     target = found
@@ -202,7 +204,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Function GetRow(ByVal rowHandle As Integer) As Object
             If rowHandle = XtraGrid.GridControl.NewItemRowHandle Then Return _newRow
-            If rowHandle >= 0 AndAlso rowHandle < _rows.Count Then Return _source(_rows(rowHandle))
+            If rowHandle >= 0 AndAlso rowHandle < _rows.Count Then Return _rows(rowHandle)
             Return Nothing
         End Function
 
@@ -289,7 +291,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _focusedRow = GetRow(rowHandle)
             _modified = False
             _columnErrors.Clear()
-            If rowHandle >= 0 AndAlso _source.Position <> _rows(rowHandle) Then _source.Position = _rows(rowHandle)
+            If rowHandle >= 0 AndAlso _source.Current IsNot _rows(rowHandle) Then _source.Position = _source.IndexOf(_rows(rowHandle))
             _host?.SyncCurrentCell()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(previous, rowHandle))
         End Sub
@@ -428,7 +430,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>The handle of the row at this index of the data source, or InvalidRowHandle.</summary>
         Public Function GetRowHandle(ByVal listSourceRowIndex As Integer) As Integer
             If _newRow IsNot Nothing AndAlso listSourceRowIndex = _source.IndexOf(_newRow) Then Return XtraGrid.GridControl.NewItemRowHandle
-            Dim handle As Integer = _rows.IndexOf(listSourceRowIndex)
+            Dim handle As Integer = If(listSourceRowIndex >= 0 AndAlso listSourceRowIndex < _source.Count, _rows.IndexOf(_source(listSourceRowIndex)), -1)
             Return If(handle < 0, XtraGrid.GridControl.InvalidRowHandle, handle)
         End Function
 #End Region

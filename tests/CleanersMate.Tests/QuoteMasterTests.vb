@@ -160,15 +160,34 @@ Public Class QuoteMasterTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
-    ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
-    ''' </summary>
+    <Fact>
+    Public Sub An_item_renamed_in_the_bottom_row_is_saved_after_another_type_was_picked()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblPackageItem (plPackageItemValue, plPackageItemTypeID) VALUES ('Lounge', 1), ('Kitchen 2', 1)")
+            Shown(New frmQuoteMasterSetup, "frmSettings",
+                  Sub(setup)
+                      Assert.Equal("Carpets", setup.grdPackageType.GetRowCellValue(setup.grdPackageType.FocusedRowHandle, "plPackageTypeValue"))
+                      ' The bottom row renamed and ended with Return: the focus stays on it, with the edit pending.
+                      setup.grdPackageItem.FocusedRowHandle = 1
+                      setup.grdPackageItem.SetRowCellValue(1, "plPackageItemValue", "Kitchen")
+                      setup.grdPackageType.FocusedRowHandle = 1
+                      setup.grdPackageType.FocusedRowHandle = 0
+                      setup.btnSave.PerformClick()
+                  End Sub)
+
+            Assert.Equal({"Lounge", "Kitchen"}, Rows(data, "SELECT plPackageItemValue FROM tblPackageItem ORDER BY plPackageItemID").Cast(Of DataRow).Select(Function(r) r(0)))
+        End Using
+    End Sub
+
     ''' <summary>The maintenance items grid's table, the one with a Package column.</summary>
     Private Shared Function Maintenance_Items_Table(ByVal setup As frmQuoteMasterSetup) As DataGridView
         Return setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
     End Function
 
+    ''' <summary>
+    ''' A client, a carpet item at 2.00 a unit, a second default package of carpets at 15% on top and a
+    ''' bulk discount of 10% from 30 to 100 units; gives the client's, the item's and the package's IDs.
+    ''' </summary>
     Private Shared Function Arrange_Carpets(ByRef itemID As Integer, ByRef packageID As Integer) As Integer
         Dim ds As New cleanersmateDataSet
         Dim clients As New cleanersmateDataSetTableAdapters.tblClientTableAdapter
