@@ -44,10 +44,7 @@ Partial Public Class Main
         stpMainFranchise.Visible = gblIsFranchise Or gblIsEval
         lblReportVATTotal.Visible = Check_VAT()
 
-        ' The calendar's working hours, view and employees as the Calendar Settings keep them.
-        calCalendar.WorkTime = New TimeOfDayInterval(CDate(Get_Settings_Value("tblSetCalWorkStart")).TimeOfDay, CDate(Get_Settings_Value("tblSetCalWorkEnd")).TimeOfDay)
-        calCalendar.ActiveViewType = Get_Settings_Int_Value("tblSetCalView")
-        chkEmployees.Checked = (Get_Settings_Int_Value("tblSetCalShowUsers") <> 0)
+        Set_Calendar_Settings()
 
         stpTabSearch.Checked = True
         tabMain.SelectedTab = pgeSearch
@@ -159,10 +156,11 @@ Partial Public Class Main
                 Refresh_Lists()
             End If
         End Using
-        ' The company, region, tax, client types, employees and appointments may have changed. The
-        ' type lists lose their choice while the types are read again (on Mono the search list picks
-        ' its first row on the way, which would search by it), so no search runs and each list is
-        ' given back its type; the merge list, which keeps its first row's text, is cleared if none.
+        ' The company, region, tax, client types, employees, appointments and calendar settings may
+        ' have changed. The type lists lose their choice while the types are read again (on Mono the
+        ' search list picks its first row on the way, which would search by it), so no search runs and
+        ' each list is given back its type; the merge list, which keeps its first row's text, is
+        ' cleared if none.
         Dim objSearchType As Object = cboTypeSearch.SelectedValue
         Dim objMergeType As Object = cboMergeType.SelectedValue
         RemoveHandler cboTypeSearch.SelectedIndexChanged, AddressOf cboTypeSearch_SelectedIndexChanged
@@ -176,6 +174,7 @@ Partial Public Class Main
             cboMergeType.Text = ""
         End If
         Refresh_Calendar()
+        Set_Calendar_Settings()
         Get_User_Data()
         Set_Regional()
         lblReportVATTotal.Visible = Check_VAT()
@@ -203,6 +202,15 @@ Partial Public Class Main
         Me.PlResourcesTableAdapter.Fill(Me.CleanersmateDataSet.plResources)
         Me.TblAppointmentTableAdapter.Fill(Me.CleanersmateDataSet.tblAppointment)
         ResourcesPopupCheckedListBoxControl1.FillResources()
+    End Sub
+
+    ''' <summary>
+    ''' The calendar's working hours, view and employees as the Calendar Settings keep them.
+    ''' </summary>
+    Private Sub Set_Calendar_Settings()
+        calCalendar.WorkTime = New TimeOfDayInterval(CDate(Get_Settings_Value("tblSetCalWorkStart")).TimeOfDay, CDate(Get_Settings_Value("tblSetCalWorkEnd")).TimeOfDay)
+        calCalendar.ActiveViewType = Get_Settings_Int_Value("tblSetCalView")
+        chkEmployees.Checked = (Get_Settings_Int_Value("tblSetCalShowUsers") <> 0)
     End Sub
 #End Region
 

@@ -269,6 +269,25 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Working_hours_changed_in_the_settings_are_the_calendars_once_they_close()
+        gblIsEval = True
+        Try
+            Handling(Of frmSettings)(Sub() _main.stpMainSettings.PerformClick(),
+                                     Sub(form)
+                                         form.tabSettings.SelectedTab = form.pgeCalendar
+                                         form.timWorkStart.Focus()
+                                         form.timWorkStart.EditValue = New Date(1899, 12, 30, 9, 0, 0)
+                                         form.btnSave.Focus()
+                                         form.btnSave.PerformClick()
+                                     End Sub)
+        Finally
+            gblIsEval = False
+        End Try
+
+        Assert.Equal(New TimeSpan(9, 0, 0), _main.calCalendar.WorkTime.Start)
+    End Sub
+
+    <Fact>
     Public Sub Closing_the_settings_runs_no_search_and_keeps_the_merge_type_chosen_under_its_new_name()
         _main.cboMergeType.SelectedValue = 3
         _main.btnClear.PerformClick()
