@@ -154,8 +154,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _modified = False
                 End If
             End If
-            ' A reset takes the rows again: a pending edit is ended first, as leaving its row does.
-            If e.ListChangedType = ListChangedType.Reset AndAlso _modified Then ValidateFocusedRow()
+            ' A reset, or a new list under the source, takes the rows again: a pending edit is ended first, as leaving its row does.
+            If (e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged) AndAlso _modified Then ValidateFocusedRow()
             RebuildRows()
         End Sub
 
@@ -291,7 +291,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             _focusedRow = GetRow(rowHandle)
             _modified = False
             _columnErrors.Clear()
-            If rowHandle >= 0 AndAlso _source.Current IsNot _rows(rowHandle) Then _source.Position = _source.IndexOf(_rows(rowHandle))
+            If rowHandle >= 0 AndAlso _source.Position <> _source.IndexOf(_rows(rowHandle)) Then _source.Position = _source.IndexOf(_rows(rowHandle))
             _host?.SyncCurrentCell()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(previous, rowHandle))
         End Sub

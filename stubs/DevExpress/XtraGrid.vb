@@ -454,6 +454,8 @@ Namespace DevExpress.XtraGrid
             ' A value the cell can't take is told, as DevExpress's grid tells an invalid value, and the cell stays in edit.
             AddHandler Table.DataError, Sub(sender, e) If (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then MessageBox.Show(e.Exception.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             AddHandler Table.Enter, Sub(sender, e) Navigator?.Follow(Me)
+            ' Leaving the grid ends the focused row's edit, as leaving the row does: Windows' DataGridView validates its row then, Mono's doesn't.
+            AddHandler Table.Leave, Sub(sender, e) EndRowEdit()
             AddHandler Table.Scroll, Sub(sender, e) _footer.Invalidate()
             AddHandler Table.ColumnWidthChanged, Sub(sender, e) _footer.Invalidate()
         End Sub

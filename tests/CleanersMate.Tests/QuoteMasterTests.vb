@@ -179,6 +179,30 @@ Public Class QuoteMasterTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub A_maintenance_item_edited_is_saved_and_its_plans_are_shown_after_another_type_was_picked()
+        Using data As New TestData, boxes As New MessageBoxes
+            data.Run("INSERT INTO tblMaintenance (tblMaintenanceName, tblPackageTypeID) VALUES ('Annual', 1), ('Quarterly Plan', 1)")
+            data.Run("INSERT INTO tblMaintenanceItem (tblMaintenanceItemMaintenanceID, tblMaintenanceItemName, tblMaintenanceItemSplit, tblMaintenanceItemPackageID) SELECT tblMaintenanceID, 'Monthly', 12, 1 FROM tblMaintenance WHERE tblMaintenanceName = 'Annual'")
+            data.Run("INSERT INTO tblMaintenanceItem (tblMaintenanceItemMaintenanceID, tblMaintenanceItemName, tblMaintenanceItemPercent, tblMaintenanceItemPackageID) SELECT tblMaintenanceID, 'Deluxe less', 10, 1 FROM tblMaintenance WHERE tblMaintenanceName = 'Quarterly Plan'")
+            Shown(New frmQuoteMasterSetup, "frmSettings",
+                  Sub(setup)
+                      setup.PackageTabControl.SelectedTabPage = setup.tabMaintenance
+                      ' The item's percent changed and ended with Return: the focus stays on it, with the edit pending.
+                      setup.grdMaintenance.FocusedRowHandle = 1
+                      setup.grdMaintItem.FocusedRowHandle = 0
+                      setup.grdMaintItem.SetRowCellValue(0, "tblMaintenanceItemPercent", 15)
+                      setup.grdPackageType.FocusedRowHandle = 1
+                      setup.grdPackageType.FocusedRowHandle = 0
+                      Assert.Equal("Quarterly Plan", setup.grdMaintenance.GetRowCellValue(1, "tblMaintenanceName"))
+                      setup.btnSave.PerformClick()
+                  End Sub)
+
+            Assert.Equal("Quarterly Plan Deluxe less 15", String.Join(" ", Rows(data, "SELECT m.tblMaintenanceName, i.tblMaintenanceItemName, i.tblMaintenanceItemPercent FROM tblMaintenanceItem i JOIN tblMaintenance m ON m.tblMaintenanceID = i.tblMaintenanceItemMaintenanceID WHERE i.tblMaintenanceItemPercent IS NOT NULL").Cast(Of DataRow).Single().ItemArray))
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
     ''' <summary>The maintenance items grid's table, the one with a Package column.</summary>
     Private Shared Function Maintenance_Items_Table(ByVal setup As frmQuoteMasterSetup) As DataGridView
         Return setup.TblMaintenanceGridControl.Controls.OfType(Of Control)().SelectMany(Function(host) host.Controls.OfType(Of DataGridView)()).Single(Function(t) t.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) c.HeaderText = "Package"))
