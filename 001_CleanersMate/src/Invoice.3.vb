@@ -379,9 +379,14 @@ Partial Public Class Invoice
         End If
 
         ' VAT is charged on items plus delivery. Example: items 100, delivery 20, VAT 20 gives 120
-        ' * 0.20 = 24 VAT and a total of 144. A box that holds no amount counts no delivery.
+        ' * 0.20 = 24 VAT and a total of 144. While the box holds no amount, the delivery charge the
+        ' invoice keeps (its row's, which the box shows again once it is left or saved) is counted.
         dblSubTotal = dblInvoiceTotal
-        If IsNumeric(InvInvoiceDeliveryChargeTextBox.Text) Then dblSubTotal += InvInvoiceDeliveryChargeTextBox.Text
+        If IsNumeric(InvInvoiceDeliveryChargeTextBox.Text) Then
+            dblSubTotal += InvInvoiceDeliveryChargeTextBox.Text
+        Else
+            dblSubTotal += CheckDBNull(TblInvoiceBindingSource.Current("invInvoiceDeliveryCharge"), enumObjectType.DblType)
+        End If
 
         'Now calculate VAT total
         '------------------------------

@@ -222,13 +222,14 @@ Public Class InvoiceTests
     Public Sub A_delivery_charge_typed_into_the_emptied_box_is_counted_and_saved()
         _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
         Arrange_Invoice()
+        _data.Run("UPDATE tblInvoice SET invInvoiceDeliveryCharge = 10")
         Shown(New Invoice(7, 1, 1), "Client",
             Sub(form)
                 form.InvInvoiceDeliveryChargeTextBox.Focus()
                 form.InvInvoiceDeliveryChargeTextBox.Text = ""
-                ' 5 is typed: KeyPress comes before the key reaches the emptied box.
+                ' 5 is typed: KeyPress comes before the key reaches the emptied box, which counts the invoice's 10.00 meanwhile.
                 GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.InvInvoiceDeliveryChargeTextBox, {New KeyPressEventArgs("5"c)})
-                Assert.Equal(FormatCurrency(96), form.InvInvoiceTotalTextBox.Text)
+                Assert.Equal(FormatCurrency(108), form.InvInvoiceTotalTextBox.Text)
                 form.InvInvoiceDeliveryChargeTextBox.Text = "5"
                 form.btnSave.Focus()
                 Assert.Equal(FormatCurrency(102), form.InvInvoiceTotalTextBox.Text)
