@@ -64,8 +64,8 @@ Namespace DevExpress.XtraGrid.Views.Base
     ''' pass ActiveFilterString, in list order; GridControl.NewItemRowHandle is the row being added.
     ''' A new row is begun (and InitNewRow raised) when a value is set in the new item row, and it
     ''' joins the rows when the focus leaves it and ValidateRow has found no error. Edits of the
-    ''' focused row stay pending until the focus moves or leaves the grid, the list is reset, or the BindingSource ends
-    ''' the edit: the focused row is the BindingSource's current row.
+    ''' focused row stay pending until the focus moves or leaves the grid, the list is reset, or
+    ''' the BindingSource ends the edit: the focused row is the BindingSource's current row.
     ''' </summary>
     Public Class ColumnView
         Inherits BaseView
