@@ -201,6 +201,8 @@ Partial Public Class Invoice
             If Not isDelete Then
                 'live record - need to apply new numbers if required
                 Set_Invoice_Number()
+                ' A toolbar button takes no focus, so the delivery box's LostFocus has not yet counted its last key.
+                If InvInvoiceDeliveryChargeTextBox.Focused Then Update_Invoice_Totals()
             End If
 
             ' Validate and EndEdit push pending control edits into the row. Update would send
@@ -516,7 +518,9 @@ Partial Public Class Invoice
 
     Private Sub InvInvoiceDeliveryChargeTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) _
             Handles InvInvoiceDeliveryChargeTextBox.LostFocus
-        Update_Invoice_Totals()
+        ' Mono disables the form under a dialog opened over it (the print preview), and the VAT
+        ' switch would then read off; the totals were counted when the invoice was saved before it.
+        If Me.Enabled Then Update_Invoice_Totals()
     End Sub
 
     Private Sub stpbtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpbtnPrint.Click

@@ -240,6 +240,29 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub A_delivery_charge_typed_then_printed_from_the_toolbar_is_printed_and_saved_with_its_VAT()
+        _data.Run("UPDATE tblSettings SET tblSetVAT = -1")
+        Arrange_Invoice()
+        Dim printed As String = ""
+        Shown(New Invoice(7, 1, 1), "Client",
+            Sub(form)
+                form.InvInvoiceDeliveryChargeTextBox.Focus()
+                form.InvInvoiceDeliveryChargeTextBox.Text = "30"
+                ' The toolbar's Print takes no focus; the preview over the form then takes it from the box.
+                Handling(Of DevExpress.XtraPrinting.Preview.PrintPreviewFormEx)(Sub() Click(form.stpbtnPrint),
+                    Sub(preview)
+                        printed = String.Join(" ", preview.PrintingSystem.Pages.Select(Function(p) p.Text))
+                        preview.Close()
+                    End Sub)
+                form.btnSave.Focus()
+                form.btnSave.PerformClick()
+            End Sub)
+
+        Assert.Contains(FormatCurrency(132), printed)
+        Assert.Equal({30D, 20D, 22D, 132D}, Rows(_data, "SELECT invInvoiceDeliveryCharge, invVATValue, invVatTotal, invInvoiceTotal FROM tblInvoice")(0).ItemArray.Select(Function(v) CDec(v)))
+    End Sub
+
+    <Fact>
     Public Sub Another_invoice_added_from_the_navigator_is_saved_with_the_clients_address_and_the_first_keeps_its_changes()
         Arrange_Invoice()
         Shown(New Invoice(7, 1, 1), "Client",
