@@ -274,7 +274,7 @@ Partial Public Class frmQuoteMaster
                         & "([qitSteps] * IsNull([calcItemPrice],0)) + (([qitSteps] * IsNull([calcItemPrice],0)) * " & dblAmt.ToString & ")," _
                         & "([calcTotalArea] * IsNull([calcItemPrice],0)) + (([calcTotalArea] * IsNull([calcItemPrice],0)) * " & dblAmt.ToString & "))"
                 Case 2
-                    colText.UnboundExpression = "([calcTotalArea] * IsNull([calcItemPrice],0)) + ([calcTotalArea] * IsNull([calcItemPrice],0)) * (calcLocationPcnt / 100) + ((([calcTotalArea] * IsNull([calcItemPrice],0)) + ([calcTotalArea] * IsNull([calcItemPrice],0)) * (calcLocationPcnt / 100) * IsNull([calcItemPrice],0)) * " & dblAmt.ToString & ")"
+                    colText.UnboundExpression = "([calcTotalArea] * IsNull([calcItemPrice],0)) + ([calcTotalArea] * IsNull([calcItemPrice],0)) * (calcLocationPcnt / 100) + ((([calcTotalArea] * IsNull([calcItemPrice],0)) + ([calcTotalArea] * IsNull([calcItemPrice],0)) * (calcLocationPcnt / 100)) * " & dblAmt.ToString & ")"
                 Case 3
                     ' Upholstery is priced from seat, place and back counts. For example, 3 seats
                     ' at 5.00 plus 2 backs at 4.00 is 23.00, and a 10 uplift makes it 25.30.

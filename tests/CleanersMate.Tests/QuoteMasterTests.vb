@@ -327,6 +327,23 @@ Public Class QuoteMasterTests
     End Sub
 
     <Fact>
+    Public Sub A_hard_floors_package_takes_its_uplift_of_the_line_priced_with_its_location()
+        Using data As New TestData, boxes As New MessageBoxes
+            Dim itemID, packageID As Integer
+            Dim clientID As Integer = Arrange_Carpets(itemID, packageID)
+            data.Run("UPDATE tblPackageItem SET plPackageItemTypeID = 2; UPDATE tblPackage SET tblPackageTypeID = 2, tblPackageAmt = 20; " &
+                     "INSERT INTO tblPackageLocation (plPackageLocationValue, plPackageLocationTypeID, plPackageLocationPcnt) VALUES ('Kitchen', 2, 10)")
+            Using quote As New frmQuoteMaster(2, clientID, 0)
+                quote.Show()
+                Enter_Line(quote, "Kitchen", itemID, 4, 5)
+
+                ' 4 x 5 = 20 units at 2.00 is 40.00, 44.00 with the kitchen's 10%; 20% on top of that: 52.80.
+                Assert.Equal(52.8D, CDec(quote.grdvwQuoteLines.GetRowCellValue(0, "Package" & packageID)))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_second_new_quote_of_a_client_is_saved_beside_the_first()
         Using data As New TestData, boxes As New MessageBoxes
             Dim itemID, packageID As Integer
