@@ -68,12 +68,12 @@ Partial Public Class Client
         Dim intClient As Integer
         Dim dialogResult As DialogResult
 
-        intClient = Convert.ToInt32(CliClientIDTextBox.Text)
-        frmInvoice = New Invoice(intClient, intInvoiceID, intType)
-
         Try
 
             If CliClientIDTextBox.Text <> "" Then
+
+                intClient = Convert.ToInt32(CliClientIDTextBox.Text)
+                frmInvoice = New Invoice(intClient, intInvoiceID, intType)
 
                 dialogResult = frmInvoice.ShowDialog(Me)
 
@@ -98,7 +98,7 @@ Partial Public Class Client
             MessageBox.Show(ex.Message, "Error Opening Invoice")
         Finally
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
-            frmInvoice.Dispose()
+            If frmInvoice IsNot Nothing Then frmInvoice.Dispose()
         End Try
         Cursor = Cursors.Default
 
@@ -204,9 +204,10 @@ Partial Public Class Client
     End Sub
     Sub Send_Email()
         Dim myMapi As SendFileTo.MAPI
+        Dim strEmail As String = CStr(Invoke(New Func(Of String)(Function() CliEmailTextBox.Text)))
 
         'send to email address. If no filname passed, then no attachment
-        If CliEmailTextBox.Text <> "" Then
+        If strEmail <> "" Then
             Try
                 Invoke(New Show_WaitDelegate(AddressOf Show_Wait), True, "Generating Email...")
                 myMapi = New SendFileTo.MAPI
@@ -216,7 +217,7 @@ Partial Public Class Client
                     myMapi.AddAttachment(emlAttLoc)
                 End If
 
-                myMapi.AddRecipientTo(CliEmailTextBox.Text)
+                myMapi.AddRecipientTo(strEmail)
                 myMapi.SendMailPopup(emlSubject, emlMessage)
 
             Catch ex As Exception
