@@ -493,7 +493,7 @@ Partial Public Class Client
 
                 Try
                     Dim cmdInsert2 As Object
-                    Dim myConnection2 As New System.Data.OleDb.OleDbConnection
+                    Dim myConnection2 As System.Data.OleDb.OleDbConnection = MyConnection
                     myConnection2.ConnectionString = strConn
                     myConnection2.Open()
                     ' Appointment rows are kept; only the link and the description change.
