@@ -46,19 +46,20 @@ Partial Public Class Client
                 End With
 
                 ' Do the update
-                Dim idbCon2 = New OleDbConnection(_Connection)
-                idbCon2.Open()
-                Dim myCmd As Object
-                myCmd = New OleDbCommand(strSQL, idbCon2)
-                ' OLE DB parameters are matched by position, not by name, so these must be added
-                ' in the order the ? marks appear: total first, then client ID.
-                myCmd.Parameters.AddWithValue("?", _ClientTotal)
-                myCmd.Parameters.AddWithValue("?", _ClientID)
-                myCmd.ExecuteNonQuery()
+                Using idbCon2 As New OleDbConnection(_Connection)
+                    idbCon2.Open()
+                    Dim myCmd As Object
+                    myCmd = New OleDbCommand(strSQL, idbCon2)
+                    ' OLE DB parameters are matched by position, not by name, so these must be added
+                    ' in the order the ? marks appear: total first, then client ID.
+                    myCmd.Parameters.AddWithValue("?", _ClientTotal)
+                    myCmd.Parameters.AddWithValue("?", _ClientID)
+                    myCmd.ExecuteNonQuery()
 
-                ' Tidy Up
-                myCmd.dispose()
-                _Connection = Nothing
+                    ' Tidy Up
+                    myCmd.dispose()
+                    _Connection = Nothing
+                End Using
 
             Catch ex As Exception
             End Try
@@ -337,6 +338,7 @@ Partial Public Class Client
     Private Sub stpbtnSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stpbtnSchedule.Click
 
         ' The calendar takes its context from these globals. An invoice ID of 0 means no invoice.
+        If CliClientIDTextBox.Text = "" Then Exit Sub
         gblAppInvoiceID = 0
         gblAppClientID = System.Convert.ToInt32(CliClientIDTextBox.Text)
 
@@ -411,6 +413,7 @@ Partial Public Class Client
     Private Sub strpbtnQuoteMaster_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strpbtnQuoteMaster.Click, NewQMToolStripButton.Click
 
         Dim _dlgResult As DialogResult
+        If CliClientIDTextBox.Text = "" Then Exit Sub
         Dim _ClientID As Integer = System.Convert.ToInt32(CliClientIDTextBox.Text)
         Dim QuoteMaster As New CleanersMate.frmNewQuote(_ClientID)
 
@@ -462,6 +465,7 @@ Partial Public Class Client
 
     Private Sub OpenQMToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenQMToolStripButton.Click
 
+        If TblQuoteMasterDataGridView.CurrentRow Is Nothing Then Exit Sub
         openQuoteMaster(0, passClientID, System.Convert.ToInt32(TblQuoteMasterDataGridView.CurrentRow.Cells(0).Value))
 
     End Sub
