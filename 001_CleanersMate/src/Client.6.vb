@@ -105,7 +105,7 @@ Partial Public Class Client
             If treeFiles.FocusedNode.GetValue("Type").ToString = "File" Then
                 fileExt = TryCast(treeFiles.FocusedNode.GetValue("Info"), FileSystemInfo).Extension
                 For Each strExt In masks
-                    If fileExt = strExt Then
+                    If String.Equals(fileExt, strExt, StringComparison.OrdinalIgnoreCase) Then
                         ' LoadAsync loads the image in the background, so the preview can appear
                         ' after this handler returns.
                         pictFilePreview.LoadAsync(TryCast(treeFiles.FocusedNode.GetValue("Info"), FileSystemInfo).FullName)
@@ -222,7 +222,6 @@ Partial Public Class Client
 
         Dim strFilename As String
         Dim strPath As String
-        Dim fromPath As String
         Dim strShortName As String
 
         strFilename = filedlgNewFile.FileName
@@ -241,10 +240,8 @@ Partial Public Class Client
                     strPath = CliFilesLocTextBox.Text
                 End If
 
-                fromPath = Path.GetDirectoryName(strFilename)
-                ' This strips the source folder and its separator, so C:\a\b.txt gives fromPath
-                ' C:\a (4 characters) and, skipping 5 characters, the name b.txt.
-                strShortName = strFilename.Substring(fromPath.Length + 1)
+                ' The copy keeps the source's file name, so C:\a\b.txt is copied as b.txt.
+                strShortName = Path.GetFileName(strFilename)
                 ' Without the overwrite argument, File.Copy throws when the target already exists,
                 ' and the catch below reports that.
                 File.Copy(strFilename, Path.Combine(strPath, strShortName))
