@@ -114,7 +114,7 @@ Partial Public Class Invoice
                 'Build the SQL statement testing the invInvoiceID linked to appInvoiceID
                 strSql = "SELECT COUNT(*) FROM tblAppointment WHERE appInvoiceID = ?"
                 'But only if the Appointment has not been completed
-                strSql = strSql & "  AND (appStartDate > #" & Now.ToString("MM/dd/yyyy") & "#)"
+                strSql = strSql & "  AND (appStartDate > #" & Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
 
 
                 'and execute against the database 
