@@ -27,7 +27,7 @@ Partial Public Class Invoice
             strSql = "SELECT appAppointmentID, appInvoiceID, appStartDate FROM tblAppointment " & _
             "WHERE appInvoiceID = ?"
             'Only update appointments in the future
-            strSql = strSql & "  AND (appStartDate > #" & Now.ToString("MM/dd/yyyy") & "#)"
+            strSql = strSql & "  AND (appStartDate > #" & Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
 
             Dim strConnection As String = My.Settings.cleanersmateConnectionString
             'Execute Query
@@ -150,11 +150,12 @@ Partial Public Class Invoice
                                 " WHERE cliClientID = " & passClientID
 
                     strConnection = My.Settings.cleanersmateConnectionString
-                    Dim ooleConnect = New OleDbConnection(strConnection)
-                    ooleConnect.Open()
-                    Dim oolecmdDelete = New OleDbCommand(strSql, ooleConnect)
-                    oolecmdDelete.ExecuteNonQuery()
-                    oolecmdDelete.dispose()
+                    Using ooleConnect As New OleDbConnection(strConnection)
+                        ooleConnect.Open()
+                        Dim oolecmdDelete = New OleDbCommand(strSql, ooleConnect)
+                        oolecmdDelete.ExecuteNonQuery()
+                        oolecmdDelete.dispose()
+                    End Using
                     ' End Update Invoice
                     ' ----------------------
                     strConnection = Nothing
@@ -186,8 +187,7 @@ Partial Public Class Invoice
 
     End Function
     ''' <summary>
-    ''' Any error here is swallowed, so a failed update leaves the appointment as it was without
-    ''' telling the user.
+    ''' Any error here is passed on to the caller, and the appointment is left as it was.
     ''' </summary>
     Public Sub Save_Appointment_Update(ByVal iNumber As Integer, ByVal mySubject As String, ByVal myLocation As String, ByVal myDescription As String)
         'Saves the appointment subject, location and description
@@ -199,31 +199,34 @@ Partial Public Class Invoice
 
             Dim cnn As OleDbConnection
             cnn = New OleDbConnection
+            Using cnn
 
-            cnn.ConnectionString = strConnection
-            cnn.Open()
+                cnn.ConnectionString = strConnection
+                cnn.Open()
 
-            ' The three ? markers are filled by position, so the AddWithValue calls below must
-            ' stay in subject, location, description order.
-            strEmail = "UPDATE tblAppointment" & " " & _
-                                                    "SET appSubject = ?"
+                ' The three ? markers are filled by position, so the AddWithValue calls below must
+                ' stay in subject, location, description order.
+                strEmail = "UPDATE tblAppointment" & " " & _
+                                                        "SET appSubject = ?"
 
-            strEmail = strEmail & ", appLocation = ?"
-            strEmail = strEmail & ", appDescription = ?"
+                strEmail = strEmail & ", appLocation = ?"
+                strEmail = strEmail & ", appDescription = ?"
 
-            ' iNumber is an Integer, so only digits can reach the SQL text.
-            strEmail = strEmail & " WHERE appAppointmentID = " & iNumber
+                ' iNumber is an Integer, so only digits can reach the SQL text.
+                strEmail = strEmail & " WHERE appAppointmentID = " & iNumber
 
-            Dim cmd As New OleDbCommand(strEmail, cnn)
-            ' Nothing is stored as "" rather than passed as a null parameter value.
-            cmd.Parameters.AddWithValue("?", If(mySubject, ""))
-            cmd.Parameters.AddWithValue("?", If(myLocation, ""))
-            cmd.Parameters.AddWithValue("?", If(myDescription, ""))
+                Dim cmd As New OleDbCommand(strEmail, cnn)
+                ' Nothing is stored as "" rather than passed as a null parameter value.
+                cmd.Parameters.AddWithValue("?", If(mySubject, ""))
+                cmd.Parameters.AddWithValue("?", If(myLocation, ""))
+                cmd.Parameters.AddWithValue("?", If(myDescription, ""))
 
-            cmd.ExecuteNonQuery()
-            cnn.Close()
-            cnn.Dispose()
+                cmd.ExecuteNonQuery()
+                cnn.Close()
+                cnn.Dispose()
+            End Using
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
