@@ -56,8 +56,8 @@ Partial Public Class Invoice
                 TblInvoiceDetailsBindingSource.EndEdit()
                 TblInvoiceDetailsTableAdapter.Update(CleanersmateDataSet.tblInvoiceDetails)
 
-                ' Set_New_Invoice_Number and CopyCurrentRecordToNewRecord show their own errors
-                ' and do not rethrow. A failure inside them still reaches this line.
+                ' Set_New_Invoice_Number shows its own errors and does not rethrow. A failure
+                ' inside it still reaches this line.
                 blnDone = True
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error in Convert to Invoice", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -73,7 +73,7 @@ Partial Public Class Invoice
     ''' <summary>
     ''' Appends a copy of bs.Current and leaves the new row as Current, still in edit until EndEdit.
     ''' Auto-increment and read-only columns are skipped so the database assigns the key. An empty
-    ''' strChangeField means no column is overridden. Errors are shown, not rethrown.
+    ''' strChangeField means no column is overridden. Errors are shown, then rethrown.
     ''' </summary>
     Private Shared Sub CopyCurrentRecordToNewRecord(ByVal bs As BindingSource, _
                                                     Optional ByVal strChangeField As String = "", _
@@ -113,6 +113,7 @@ Partial Public Class Invoice
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error in CopyCurrentRecord", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -135,14 +136,18 @@ Partial Public Class Invoice
                 "SET invInvoiceNumber = ? " & _
                 "WHERE invInvoiceID = ?"
             newConnection = New OleDbConnection(strConnectionString)
-            newConnection.Open()
-            newComanche = New OleDbCommand(newStrSQL, newConnection)
-            ' OleDb binds "?" parameters by position, not name, so they must be added in the same
-            ' order as the placeholders.
-            newComanche.Parameters.AddWithValue("?", strNum)
-            newComanche.Parameters.AddWithValue("?", InvoiceID)
-            newComanche.ExecuteNonQuery()
-            newConnection.Close()
+            Try
+                newConnection.Open()
+                newComanche = New OleDbCommand(newStrSQL, newConnection)
+                ' OleDb binds "?" parameters by position, not name, so they must be added in the same
+                ' order as the placeholders.
+                newComanche.Parameters.AddWithValue("?", strNum)
+                newComanche.Parameters.AddWithValue("?", InvoiceID)
+                newComanche.ExecuteNonQuery()
+                newConnection.Close()
+            Finally
+                newConnection.Dispose()
+            End Try
             strConnectionString = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Setting New Invoice Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -163,12 +168,16 @@ Partial Public Class Invoice
             Dim newStrSQL As String = "Update tblInvoice SET invSeqInv = ?" & _
                 " WHERE invInvoiceID = ?"
             newConnection = New OleDbConnection(strConnectionString)
-            newConnection.Open()
-            newComanche = New OleDbCommand(newStrSQL, newConnection)
-            newComanche.Parameters.AddWithValue("?", intNextSeq)
-            newComanche.Parameters.AddWithValue("?", InvoiceID)
-            newComanche.ExecuteNonQuery()
-            newConnection.Close()
+            Try
+                newConnection.Open()
+                newComanche = New OleDbCommand(newStrSQL, newConnection)
+                newComanche.Parameters.AddWithValue("?", intNextSeq)
+                newComanche.Parameters.AddWithValue("?", InvoiceID)
+                newComanche.ExecuteNonQuery()
+                newConnection.Close()
+            Finally
+                newConnection.Dispose()
+            End Try
             strConnectionString = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Setting New Invoice Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -415,7 +424,7 @@ Partial Public Class Invoice
             Dim conn As New OleDbConnection(strConnectionString)
             Try
                 Dim comanche As Object
-                Dim oleConnection As New OleDbConnection
+                Dim oleConnection As OleDbConnection = conn
                 oleConnection.ConnectionString = strConnectionString
                 oleConnection.Open()
 
@@ -528,7 +537,7 @@ Partial Public Class Invoice
         ' saved first or the printout would show old data.
         If Save_Invoice() Then
             Dim strConnectionString As String
-            Dim tx As New DevExpress.XtraReports.UI.XtraReport
+            Dim tx As DevExpress.XtraReports.UI.XtraReport
             Dim ds As New System.Data.DataSet
 
             'Establish a connection to the database
@@ -567,6 +576,7 @@ Partial Public Class Invoice
                 printTool1.PreviewForm.SaveState = False
 
                 printTool1.ShowPreviewDialog()
+                printTool1.Dispose()
 
                 AdapTableMain.Dispose()
                 AdapTableMain = Nothing
@@ -576,6 +586,7 @@ Partial Public Class Invoice
             Finally
                 ds.Dispose()
                 ds = Nothing
+                tx.Dispose()
                 strConnectionString = Nothing
             End Try
         End If
