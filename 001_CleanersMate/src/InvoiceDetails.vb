@@ -133,6 +133,7 @@ Public Class InvoiceDetails
         If Not (IsNumeric(sender.Text)) Then
             'set the error
             errProv.SetError(sender, "Please Enter an Amount, or 0")
+            e.Cancel = True
         End If
     End Sub
     Public Function Save_Details(Optional ByVal isDelete As Boolean = False) As Boolean
@@ -140,7 +141,7 @@ Public Class InvoiceDetails
         'standard record save function
         Try
             'first validate all fields  
-            If Me.Validate = False Then
+            If Me.ValidateChildren() = False Then
                 'if there is any error then report it
                 MessageBox.Show("Please check the form for errors", "Cannot Save Record!", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 blnRecordSaved = False
@@ -183,10 +184,10 @@ Public Class InvoiceDetails
     Private Sub TblInvoiceDetailsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblInvoiceDetailsBindingNavigatorSaveItem.Click
         'Save here just calls the same save functionality as the form close button
         'this is so that all the buttons in the navigator behave in the same way
-        Save_Details()
-
-        'set all buttons enabled - now that we have saved the record
-        Navigator_Buttons_Show(True)
+        If Save_Details() Then
+            'set all buttons enabled - now that we have saved the record
+            Navigator_Buttons_Show(True)
+        End If
 
     End Sub
     Private Sub InvoiceDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

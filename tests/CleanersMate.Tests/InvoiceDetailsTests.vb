@@ -41,6 +41,18 @@ Public Class InvoiceDetailsTests
     End Sub
 
     <Fact>
+    Public Sub A_price_that_is_no_amount_is_not_saved_from_the_navigator()
+        Shown(New InvoiceDetails(1, 1), "Invoice",
+            Sub(line)
+                line.DetDetailsServicePriceTextBox.Text = "abc"
+                Click(line.TblInvoiceDetailsBindingNavigatorSaveItem)
+                line.btnCancel.PerformClick()
+            End Sub)
+
+        Assert.Equal({"Cannot Save Record!: Please check the form for errors"}, _boxes.Shown)
+    End Sub
+
+    <Fact>
     Public Sub A_second_line_added_from_the_line_navigator_is_saved_with_the_first()
         Dim result As DialogResult = Shown(New InvoiceDetails(1, 1), "Invoice",
             Sub(line)
