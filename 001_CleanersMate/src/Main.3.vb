@@ -285,9 +285,9 @@ Partial Public Class Main
 
                 dMin = New Date(intThisYear - cboSalesYear.SelectedIndex, 1, 1)
                 dMax = New Date(intThisYear - cboSalesYear.SelectedIndex, 1, 1)
-                ' In the year-only case the range runs from 1 January to 1 January of the
-                ' following year.
-                dMax = dMax.AddYears(1)
+                ' In the year-only case the range runs from 1 January to the last second of
+                ' 31 December of the selected year.
+                dMax = dMax.AddYears(1).AddSeconds(-1)
                 dtSalesMoreThan.Value = dMin
                 dtSalesLessThan.Value = dMax
             End If
@@ -342,17 +342,17 @@ Partial Public Class Main
             If rdoSalesGreater.Checked Then
                 ' Jet reads #...# date literals month first, so every date here is written as
                 ' MM/dd/yyyy whatever the user's regional format is.
-                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt > #" & dtSalesMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy") & "#)"
+                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt > #" & dtSalesMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
             If rdoSalesLess.Checked Then
-                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt < #" & dtSalesLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt < #" & dtSalesLessThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
             If rdoSalesBetween.Checked Then
                 ' A month or year keeps the end it set; a date picked by hand (the combos cleared) runs
                 ' to the last second of its day.
-                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtSalesLessThan.Value.ToString(If(cboSalesYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'")) & "#)"
+                sSql &= strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & dtSalesMoreThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND #" & dtSalesLessThan.Value.ToString(If(cboSalesYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'"), System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
 
@@ -449,6 +449,7 @@ Partial Public Class Main
                 Dim strAttachments As String
                 Dim P As Integer
                 strAttachments = Generate_Sales_CSV()
+                If strAttachments = "" Then Exit Sub
                 ' Paths are split on commas, so no attachment path may itself contain a comma.
                 FilesToAttach = strAttachments.Split(CChar(","))
 

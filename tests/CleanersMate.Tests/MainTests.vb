@@ -106,6 +106,7 @@ Public Class MainTests
     <Fact>
     Public Sub A_year_chosen_on_Sales_and_a_month_on_Reports_stay_chosen_over_a_dialog_and_the_CSV_holds_that_year_alone()
         _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceTotal) VALUES (6, 1, 'INV6', 1, 4, '{0}-01-01 10:00:00', 10)", _year + 1))
+        _data.Run(String.Format("INSERT INTO tblInvoice (invInvoiceID, invClientID, invInvoiceNumber, invInvoiceTypeID, invInvoiceTermsID, invInvoiceCreated_dt, invInvoiceTotal) VALUES (7, 1, 'INV7', 1, 4, '{0}-01-01 00:00:00', 10)", _year + 1))
         _main.stpTabReports.PerformClick()
         Commit(_main.cboRepMonth, 2)
         _main.stpTabSales.PerformClick()
@@ -121,6 +122,7 @@ Public Class MainTests
         Assert.Equal(2, _main.cboRepMonth.SelectedIndex)
         Assert.Equal(5, File.ReadAllLines(csv).Length)
         Assert.DoesNotContain("INV6", File.ReadAllText(csv))
+        Assert.DoesNotContain("INV7", File.ReadAllText(csv))
     End Sub
 
     <Fact>
