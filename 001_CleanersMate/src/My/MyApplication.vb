@@ -26,6 +26,7 @@ Namespace My
             Dim commonfilechangedate As Date
             Dim localfilechangedate As Date
             Dim _virtualfile As String
+            Dim _copyFailed As Boolean = False
             Dim _myLicense As AuthenticatedLicenseProvider
             ' Windows redirects writes by non-elevated programs under Program Files to this
             ' per-user VirtualStore path, so an older install may have left its newer database
@@ -56,7 +57,9 @@ Namespace My
                 If Not System.IO.File.Exists(_newFile) Then
                     If System.IO.File.Exists(_existingFile) Then
                         If Not System.IO.File.Exists(_newFile) Then
+                            _copyFailed = True
                             System.IO.File.Copy(_existingFile, _newFile)
+                            _copyFailed = False
                         End If
                     Else
                         System.IO.File.Copy(_templateFile, _newFile)
@@ -78,7 +81,7 @@ Namespace My
             Try
                 ' Removing the migration source means the copy above happens only once. Later
                 ' starts find cleanersmate.mdb already present.
-                If System.IO.File.Exists(_existingFile) Then
+                If Not _copyFailed AndAlso System.IO.File.Exists(_existingFile) Then
                     System.IO.File.Delete(_existingFile)
                 End If
             Catch ex As Exception
