@@ -50,8 +50,8 @@ Public Class clsXMLSettings
                 _Languages.Add(myXPathNodeIter.Current.Value)
             Loop
         Else
-            ' A missing file leaves Languages as Nothing rather than empty.
-            _Languages = Nothing
+            ' A missing file leaves Languages empty.
+            _Languages.Clear()
         End If
     End Sub
 
@@ -64,32 +64,35 @@ Public Class clsXMLSettings
                 _LanguageIDs.Add(myXPathNodeIter.Current.Value)
             Loop
         Else
-            _LanguageIDs = Nothing
+            _LanguageIDs.Clear()
         End If
     End Sub
 
     Public Sub GetLabelValue(ByVal LabelName As String, ByVal RegionID As Integer)
         Dim loc As String = SettingsFile
-        Dim fs As New FileStream(loc, FileMode.Open)
-        Dim reader As XmlTextReader
-        Dim myXPathDoc As XPath.XPathDocument
-        Dim myXPathNavForRead As XPath.XPathNavigator
-        Dim myXPathNodeIterRead As XPath.XPathNodeIterator
+        Dim fs As New FileStream(loc, FileMode.Open, FileAccess.Read)
+        Try
+            Dim reader As XmlTextReader
+            Dim myXPathDoc As XPath.XPathDocument
+            Dim myXPathNavForRead As XPath.XPathNavigator
+            Dim myXPathNodeIterRead As XPath.XPathNodeIterator
 
-        reader = New XmlTextReader(fs)
-        ' Stops the reader from fetching external DTDs or entities named in the file.
-        reader.XmlResolver = Nothing
-        myXPathDoc = New XPath.XPathDocument(reader)
-        myXPathNavForRead = myXPathDoc.CreateNavigator 'A view of the node set
-        myXPathNavForRead.MoveToRoot()
-        ' RegionID is an Integer, so the predicate is numeric, e.g. labels[@id=2].
-        myXPathNodeIterRead = myXPathNavForRead.Select("descendant::labels[@id=" & RegionID & "]")
-        Do While myXPathNodeIterRead.MoveNext 'Iterate through the nodes
-            ' When several labels elements share the region id, the last one wins. With no match,
-            ' LabelValue keeps its previous value.
-            _LabelValue = myXPathNodeIterRead.Current.SelectSingleNode("descendant::" & LabelName).Value
-        Loop
-        fs.Dispose()
+            reader = New XmlTextReader(fs)
+            ' Stops the reader from fetching external DTDs or entities named in the file.
+            reader.XmlResolver = Nothing
+            myXPathDoc = New XPath.XPathDocument(reader)
+            myXPathNavForRead = myXPathDoc.CreateNavigator 'A view of the node set
+            myXPathNavForRead.MoveToRoot()
+            ' RegionID is an Integer, so the predicate is numeric, e.g. labels[@id=2].
+            myXPathNodeIterRead = myXPathNavForRead.Select("descendant::labels[@id=" & RegionID & "]")
+            Do While myXPathNodeIterRead.MoveNext 'Iterate through the nodes
+                ' When several labels elements share the region id, the last one wins. With no match,
+                ' LabelValue keeps its previous value.
+                _LabelValue = myXPathNodeIterRead.Current.SelectSingleNode("descendant::" & LabelName).Value
+            Loop
+        Finally
+            fs.Dispose()
+        End Try
     End Sub
 
     Public Sub WriteDBLoc(ByVal newValue As String, ByVal element As String)
