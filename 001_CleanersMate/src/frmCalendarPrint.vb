@@ -159,8 +159,8 @@ Partial Public Class frmCalendarPrint
         UnsubscribeEvents()
         Try
             If Not IsValidInterval(dteMonthStart.DateTime, dteMonthEnd.DateTime) Then
-                ' A start past the end is moved back to one month before the end.
-                dteMonthStart.EditValue = dteMonthEnd.DateTime.AddMonths(-1)
+                ' A start past the end is moved onto the end month, leaving a one-month range.
+                dteMonthStart.EditValue = dteMonthEnd.DateTime
             End If
         Catch ex As Exception
         End Try
