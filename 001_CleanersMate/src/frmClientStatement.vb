@@ -24,11 +24,12 @@ Public Class frmClientStatement
 
     ''' <summary>
     ''' These are handed to Send_Email, which may run on another thread. btnEmail_Click must set all
-    ''' three before it calls Check_Email.
+    ''' four before it calls Check_Email.
     ''' </summary>
     Dim emlSubject As String
     Dim emlMessage As String
     Dim emlAttLoc As String
+    Dim emlAddress As String
 
     ''' <summary>
     ''' Lets Send_Email, running on a worker thread, call Show_Wait on the UI thread through Invoke.
@@ -174,19 +175,19 @@ Public Class frmClientStatement
                 ' Only the date part is written, as MM/dd/yyyy because a #...# literal is read
                 ' month first. One day is added, so picking 10 March gives > #03/11/yyyy# and
                 ' invoices dated 10 March are left out.
-                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt > #" & dtMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy") & "#)"
+                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt > #" & dtMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 ' After the first condition the joiner becomes AND, so the client condition
                 ' appended last attaches correctly with or without a date condition.
                 strWhere = " AND "
-                ' strTitleExtra is only assigned when a date option is checked. With None checked
-                ' it keeps the text from the previous call.
+                ' strTitleExtra is only assigned here when a date option is checked. With None
+                ' checked, Build_Title clears it.
                 strTitleExtra = " Invoices Since " & dtMoreThan.Value.ToString("dd MM yyyy")
             End If
 
             If rdoLess.Checked Then
                 ' The literal is midnight at the start of the chosen day, so invoices dated that
                 ' day are excluded.
-                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt < #" & dtLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt < #" & dtLessThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWhere = " AND "
                 strTitleExtra = " Invoices Before " & dtLessThan.Value.ToString("dd MM yyyy")
 
@@ -195,7 +196,7 @@ Public Class frmClientStatement
             If rdoBetween.Checked = True Then
                 ' Between includes both ends. The start is midnight; the end keeps the time that
                 ' Build_Month set for a month or year, and a date set by hand runs to its last second.
-                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt Between #" & dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtLessThan.Value.ToString(If(cboYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'")) & "#)"
+                tempSQL = tempSQL & strWhere & "(tblInvoice.invInvoiceCreated_dt Between #" & dtMoreThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND #" & dtLessThan.Value.ToString(If(cboYear.SelectedIndex > -1, "MM/dd/yyyy HH:mm:ss", "MM/dd/yyyy '23:59:59'"), System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWhere = " AND "
                 strTitleExtra = " Invoices Between " & dtMoreThan.Value.ToString("dd MM yyyy") & " and " & dtLessThan.Value.ToString("dd MM yyyy")
             End If
@@ -373,9 +374,9 @@ Public Class frmClientStatement
                 If cboYear.SelectedIndex > -1 And cboMonth.SelectedIndex = -1 Then
                     Dim dtMore As New Date(intThisYear - cboYear.SelectedIndex, 1, 1)
                     Dim dtLess As New Date(intThisYear - cboYear.SelectedIndex, 1, 1)
-                    ' With only a year, the upper bound is 1 January of the following year, so
-                    ' Between also takes invoices at midnight on that day.
-                    dtLess = dtLess.AddYears(1)
+                    ' With only a year, the upper bound is the last second of 31 December of that
+                    ' year.
+                    dtLess = dtLess.AddYears(1).AddSeconds(-1)
 
                     dtMoreThan.Value = dtMore
                     dtLessThan.Value = dtLess
@@ -413,6 +414,9 @@ Public Class frmClientStatement
 
         ElseIf cboYear.SelectedIndex > -1 Then
             strTitleExtra = "Invoices for " & intThisYear - cboYear.SelectedIndex
+
+        ElseIf rdoNone.Checked Then
+            strTitleExtra = ""
 
         End If
         ' The user may edit the title before printing. The report takes txtTitle as it stands, and
@@ -530,7 +534,7 @@ Public Class frmClientStatement
     'Generates the email for sending.
     '----------------------------------------------------------------------------------------------------------------------------------------------
     Public Sub Send_Email()
-        If txtEmail.Text <> "" Then
+        If emlAddress <> "" Then
 
             Try
                 ' Send_Email runs off the UI thread, so the label is only touched through Invoke.
@@ -548,7 +552,7 @@ Public Class frmClientStatement
                 '-------------------------------------
                 'Add Address, subject and message
                 '-------------------------------------
-                mapi.AddRecipientTo(txtEmail.Text)
+                mapi.AddRecipientTo(emlAddress)
 
                 mapi.SendMailPopup(emlSubject, emlMessage)
             Catch ex As Exception
@@ -671,6 +675,7 @@ Public Class frmClientStatement
                 emlSubject = strSubject
                 emlMessage = strMessage
                 emlAttLoc = strSaveLoc
+                emlAddress = txtEmail.Text
 
                 ' In threaded mode this returns before the mail is composed.
                 Check_Email()

@@ -136,11 +136,12 @@ Public Class ReportTests
     <Fact>
     Public Sub A_statement_year_stays_chosen_over_its_print_preview()
         _data.Run("INSERT INTO tblClient (cliClientID, cliClientFirstName, cliClientLastName) VALUES (900, 'Jane', 'Smith')")
-        _data.Run(String.Format("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal) VALUES (900, 1, 3, 'INV0101', '{0}-03-01 00:00:00', 10)", Year(Now)))
+        _data.Run(String.Format("INSERT INTO tblInvoice (invClientID, invInvoiceTypeID, invInvoiceTermsID, invInvoiceNumber, invInvoiceCreated_dt, invInvoiceTotal) VALUES (900, 1, 3, 'INV0101', '{0}-03-01 00:00:00', 10), (900, 1, 3, 'INV0102', '{1}-01-01 00:00:00', 20)", Year(Now), Year(Now) + 1))
 
         Using frm As New frmClientStatement(900, "Jane Smith")
             frm.Show()
             Commit(frm.cboYear, 0)
+            Assert.Equal({"INV0101"}, frm.dgvResults.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Invoice").Value)))
             ' The preview is modal over the statement.
             Closing_Windows(Sub() frm.btnPrint.PerformClick(), Sub(preview) Return)
             Assert.Equal(0, frm.cboYear.SelectedIndex)
