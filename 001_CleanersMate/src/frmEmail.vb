@@ -5,6 +5,7 @@ Public Class frmEmail
     ''' </summary>
     Dim passNew As Integer
     Dim emailPrevControl As Object
+    Dim saveFailed As Boolean
   
     Public Sub New(ByVal blnNew As Boolean)
         InitializeComponent()
@@ -36,8 +37,9 @@ Public Class frmEmail
     Private Sub Save_Record()
 
         ' Validate pushes pending control edits into the bound row, and EndEdit commits that row
-        ' before Update writes the table. Errors are only shown, so callers carry on as if the
-        ' save worked.
+        ' before Update writes the table. Errors are shown and recorded in saveFailed for the
+        ' callers.
+        saveFailed = False
         Try
             ' Validate the datatable before saving
             Me.Validate()
@@ -51,6 +53,7 @@ Public Class frmEmail
             Me.TblEmailTableAdapter.Update(Me.CleanersmateDataSet.tblEmail)
         Catch err As Exception
             MessageBox.Show(err.Message, "Error Saving Email Template", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            saveFailed = True
         End Try
        
     End Sub
@@ -119,6 +122,7 @@ Public Class frmEmail
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Save_Record()
+        If saveFailed Then Exit Sub
         ' set global define
         If passNew = True Then
             Dim objTmp As Object
@@ -139,16 +143,17 @@ Public Class frmEmail
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Save_Record()
+        If saveFailed Then Exit Sub
        
         Dim objTmp As Object
         objTmp = TblEmailBindingSource.Current
         Try
-            ' On failure gblSelectedEmail keeps its earlier value while the result is still Yes.
+            ' Fails when there is no current row, which gives Cancel instead of Yes.
             gblSelectedEmail = objTmp.row.Item("emlEmailID")
+            Me.DialogResult = Windows.Forms.DialogResult.Yes
         Catch
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End Try
-
-        Me.DialogResult = Windows.Forms.DialogResult.Yes
 
         Me.Close()
     End Sub
@@ -186,10 +191,12 @@ Public Class frmEmail
         Try
             gblSelectedEmail = objTmp.row.Item("emlEmailID")
         Catch
+            Exit Sub
         End Try
 
         Dim frm As New frmSendEmail
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 End Class
