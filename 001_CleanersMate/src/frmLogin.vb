@@ -12,6 +12,7 @@ Public Class frmLogin
             'if there is only one user in the system, ask for no password and make that user the logged in user
             If TblUsersBindingSource.Count > 1 Then Exit Sub
             glbIntUser = 1
+            If TblUsersBindingSource.Count = 1 Then glbIntUser = CInt(CType(TblUsersBindingSource.Current, System.Data.DataRowView)("tblUsersID"))
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Hide()
         Catch ex As Exception

@@ -241,12 +241,16 @@ Public Class InvoiceDetailsTests
 
     <Fact>
     Public Sub A_single_user_is_logged_in_without_a_password()
-        glbIntUser = 0
-        Using owner As New Form With {.Name = "Main"}, login As New frmLogin
-            owner.Show()
-            Assert.Equal(DialogResult.OK, login.ShowDialog(owner))
-        End Using
-        Assert.Equal(1, glbIntUser)
+        ' The built-in user, then a user kept in its place.
+        For Each user As Integer In {1, 2}
+            If user = 2 Then _data.Run("UPDATE tblUsers SET tblUsersID = 2")
+            glbIntUser = 0
+            Using owner As New Form With {.Name = "Main"}, login As New frmLogin
+                owner.Show()
+                Assert.Equal(DialogResult.OK, login.ShowDialog(owner))
+            End Using
+            Assert.Equal(user, glbIntUser)
+        Next
     End Sub
 
     <Fact>
