@@ -40,9 +40,11 @@ Public Class frmNewQuote
         Dim QMaster As New frmQuoteMaster(TypeID, ClientID, QuoteID)
 
         Try
-            ' If ShowDialog throws, myResult keeps its earlier value.
+            ' If ShowDialog throws, myResult is set to Cancel.
             myResult = QMaster.ShowDialog(Me)
         Catch ex As Exception
+            myResult = System.Windows.Forms.DialogResult.Cancel
+            MessageBox.Show(ex.Message, "Error Opening Quote")
         Finally
             QMaster.Dispose()
             Me.Cursor = Cursors.Default
@@ -56,7 +58,8 @@ Public Class frmNewQuote
     End Sub
 
     Private Sub GridQuotes_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles GridQuotes.CellMouseDoubleClick
-        openQuoteMaster(0, passClientID, Convert.ToInt32(GridQuotes.CurrentRow.Cells(0).Value))
+        If e.RowIndex < 0 Then Exit Sub
+        openQuoteMaster(0, passClientID, Convert.ToInt32(GridQuotes.Rows(e.RowIndex).Cells(0).Value))
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -91,11 +94,14 @@ Public Class frmNewQuote
                     ' the quote is already gone and its items remain.
                     Dim dbConn As String = My.Settings.cleanersmateConnectionString
                     Dim dbQuote As Object = New System.Data.OleDb.OleDbConnection(dbConn)
-                    dbQuote.Open()
-                    Dim cmdQuote As Object = New System.Data.OleDb.OleDbCommand(strSQL, dbQuote)
-                    cmdQuote.Parameters.AddWithValue("?", QTID)
-                    cmdQuote.ExecuteNonQuery()
-                    dbQuote.close()
+                    Try
+                        dbQuote.Open()
+                        Dim cmdQuote As Object = New System.Data.OleDb.OleDbCommand(strSQL, dbQuote)
+                        cmdQuote.Parameters.AddWithValue("?", QTID)
+                        cmdQuote.ExecuteNonQuery()
+                    Finally
+                        dbQuote.close()
+                    End Try
                     dbConn = Nothing
                 End If
             End If
