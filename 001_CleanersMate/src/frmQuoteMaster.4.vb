@@ -134,7 +134,7 @@ Partial Public Class frmQuoteMaster
         If QuoSeqQuoTextBox.Text = "" Then
             Dim intStartNum As Integer = utils.Get_Settings_Int_Value("tblSetQuoStartNum")
             Dim intNextSeq As Integer
-            If InvSeqQuoTextBox.Text = "" Then
+            If QuoSeqQuoTextBox.Text = "" Then
                 intNextSeq = utils.GetNextSequenceNumber(2) 'Get the new next Sequence Number
                 QuoSeqQuoTextBox.Text = intNextSeq
             Else
