@@ -100,22 +100,24 @@ Partial Public Class frmQuoteMaster
             ' state was.
             grdvwQuoteLines.ActiveFilterString = "[qitHidePrint] = FALSE"
 
-            Dim frm As New repQuoteMaster
-            ' The report reads the quote from the database, which is why the quote is saved first.
-            frm.FilterString = "quoQuoteID = " & Convert.ToString(passQuoteID)
-            frm.lblHeader.Text = lblHeader.Text
-            'Position the gridControl left corner from the parent left corner, having Position things this way saves space on the paper
-            'Position the gridControl top corner from the parent top corner, having Position things this way saves space on the paper
-            'Setting the width of the gridcontrol as the same as the width of the report, otherwise report gets a horizontal scrollbar
-            'Setting the height of the gridcontrol or the gridcontrol would be big as a panel of the form
-            frm.AddWinControl(Me.grdQuotes, New Point(0, 0), New Size(970, 200))
-            Dim rpt As New DevExpress.XtraReports.UI.ReportPrintTool(frm)
-            rpt.Report.CreateDocument(False)
-            rpt.PreviewForm.Width = 930
-            rpt.PreviewForm.Height = 720
-            rpt.PreviewForm.SaveState = False
-            rpt.PreviewForm.PrintControl.Zoom = 0.85F
-            rpt.ShowPreviewDialog()
+            Using frm As New repQuoteMaster
+                ' The report reads the quote from the database, which is why the quote is saved first.
+                frm.FilterString = "quoQuoteID = " & Convert.ToString(passQuoteID)
+                frm.lblHeader.Text = lblHeader.Text
+                'Position the gridControl left corner from the parent left corner, having Position things this way saves space on the paper
+                'Position the gridControl top corner from the parent top corner, having Position things this way saves space on the paper
+                'Setting the width of the gridcontrol as the same as the width of the report, otherwise report gets a horizontal scrollbar
+                'Setting the height of the gridcontrol or the gridcontrol would be big as a panel of the form
+                frm.AddWinControl(Me.grdQuotes, New Point(0, 0), New Size(970, 200))
+                Using rpt As New DevExpress.XtraReports.UI.ReportPrintTool(frm)
+                    rpt.Report.CreateDocument(False)
+                    rpt.PreviewForm.Width = 930
+                    rpt.PreviewForm.Height = 720
+                    rpt.PreviewForm.SaveState = False
+                    rpt.PreviewForm.PrintControl.Zoom = 0.85F
+                    rpt.ShowPreviewDialog()
+                End Using
+            End Using
 
             Exit Sub
         Catch ex As Exception
