@@ -49,10 +49,12 @@ Public Class frmQuoteMasterSetup
               "WHERE (((tblMaintenance.tblMaintenanceID) Is Null))"
         Try
             Dim mConnStr As String = My.Settings.cleanersmateConnectionString
-            Dim conn = New OleDb.OleDbConnection(mConnStr)
-            conn.Open()
-            Dim cmd = New OleDb.OleDbCommand(Sql, conn)
-            cmd.ExecuteNonQuery()
+            Using conn = New OleDb.OleDbConnection(mConnStr)
+                conn.Open()
+                Using cmd = New OleDb.OleDbCommand(Sql, conn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
             mConnStr = Nothing
         Catch ex As Exception
             'Handled if tblMaintenance ID is null (no packages to add item to yet)
@@ -70,9 +72,11 @@ Public Class frmQuoteMasterSetup
         Dim column2 As DevExpress.XtraGrid.Columns.GridColumn = gv.Columns("plPackageTypeFeaturesID")
         ' Name and Feature are both required. Each missing value is flagged on its own cell.
         If gv.GetRowCellValue(e.RowHandle, column1) Is DBNull.Value Then
+            e.Valid = False
             gv.SetColumnError(column1, "You must enter a value for Name")
         End If
         If gv.GetRowCellValue(e.RowHandle, column2) Is DBNull.Value Then
+            e.Valid = False
             gv.SetColumnError(column2, "You must select a Feature")
         End If
     End Sub
@@ -165,9 +169,9 @@ Public Class frmQuoteMasterSetup
             ' Maintenance rows are saved before their items so that items added under a new
             ' maintenance row have a parent row to point to.
             Me.TblMaintenanceTableAdapter.Update(CleanersmateDataSet.tblMaintenance)
-            Me.TblMaintenanceItemTableAdapter.Update(CleanersmateDataSet.tblMaintenanceItem)
             Me.TblPackageBindingSource.EndEdit()
             Me.TblPackageTableAdapter.Update(CleanersmateDataSet.tblPackage)
+            Me.TblMaintenanceItemTableAdapter.Update(CleanersmateDataSet.tblMaintenanceItem)
             Me.TblPackageLocationBindingSource.EndEdit()
             Me.TblPackageLocationTableAdapter.Update(CleanersmateDataSet.tblPackageLocation)
             Me.TblPackageItemBindingSource.EndEdit()
@@ -210,6 +214,7 @@ Public Class frmQuoteMasterSetup
         Dim column As DevExpress.XtraGrid.Columns.GridColumn = gv.Columns("tblMaintenanceItemPackageID")
         ' A maintenance item must name the package it applies to.
         If gv.GetRowCellValue(e.RowHandle, column) Is DBNull.Value Then
+            e.Valid = False
             gv.SetColumnError(column, "You must select a Package to attach this Item to! ")
         End If
     End Sub
