@@ -31,8 +31,8 @@ Public Class frmRegion
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'Check if a valid selection has been made
         If TblSetRegionIDComboBox.Text <> "" Then
-            'And check that the tax rate is greater than -1
-            If TblSetTaxValueSpinEdit.Value > -1 Then
+            'And check that the tax rate is not negative
+            If TblSetTaxValueSpinEdit.Value >= 0 Then
                 Me.Validate()
                 'Write this information into the database
                 Me.TblSettingsBindingSource.EndEdit()
