@@ -41,6 +41,8 @@ Public Class frmSendSMS
         ' Over 160 characters the message goes as two texts, as lblInfo says.
         If txtMessage.TextLength > 160 Then
             lblChars.ForeColor = Color.Red
+        Else
+            lblChars.ForeColor = Color.DarkBlue
         End If
     End Sub
 
@@ -151,6 +153,8 @@ Public Class frmSendSMS
                     Else
                         MessageBox.Show("Please enter a Message to send!", "Message Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
+                Else
+                    MessageBox.Show("The From name must be between 3 and 11 characters.", "From Name Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             End If
 
@@ -163,6 +167,8 @@ Public Class frmSendSMS
                     Else
                         MessageBox.Show("Please enter a Message to send!", "Message Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
+                Else
+                    MessageBox.Show("The From name must be between 3 and 11 characters.", "From Name Required", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             End If
 
@@ -228,19 +234,20 @@ Public Class frmSendSMS
             ' marketingtypeID stays 0 when no 'SMS' row exists, so 0 means no type was found.
             If marketingtypeID > 0 Then
 
-                Dim conn As Object = New OleDb.OleDbConnection(connString)
-                conn.Open()
+                Using conn As New OleDb.OleDbConnection(connString)
+                    conn.Open()
 
-                Dim SQLInsert As String
-                SQLInsert = "INSERT INTO tblMarketing (mrkName, mrkDate, mrkMarketingTypeID, LastInsert) VALUES (" & _
-                "?, ?, " & marketingtypeID & ", -1)"
-                Dim comm As Object = New OleDb.OleDbCommand(SQLInsert, conn)
-                ' OleDb matches parameters by position, not by name, so these must be added in the
-                ' order of the ? marks.
-                comm.Parameters.AddWithValue("@mrkName", marketingName)
-                comm.Parameters.Add("@mrkDate", OleDb.OleDbType.Date).Value = Now()
-                comm.ExecuteNonQuery()
-                comm.dispose()
+                    Dim SQLInsert As String
+                    SQLInsert = "INSERT INTO tblMarketing (mrkName, mrkDate, mrkMarketingTypeID, LastInsert) VALUES (" & _
+                    "?, ?, " & marketingtypeID & ", -1)"
+                    Dim comm As Object = New OleDb.OleDbCommand(SQLInsert, conn)
+                    ' OleDb matches parameters by position, not by name, so these must be added in the
+                    ' order of the ? marks.
+                    comm.Parameters.AddWithValue("@mrkName", marketingName)
+                    comm.Parameters.Add("@mrkDate", OleDb.OleDbType.Date).Value = Now()
+                    comm.ExecuteNonQuery()
+                    comm.dispose()
+                End Using
                 da.Dispose()
                 connString = Nothing
 
