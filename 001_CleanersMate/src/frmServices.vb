@@ -1,9 +1,13 @@
 Public Class frmServices
 
+    ' Set by Do_Save when the last save attempt raised an error.
+    Private mSaveFailed As Boolean
+
     ''' <summary>
     ''' Errors are shown in a message box and not rethrown.
     ''' </summary>
     Public Sub Do_Save()
+        mSaveFailed = False
         Try
             ' Validate runs first so the price box, which binds on validation, writes its last
             ' typed value to the row before the edit is ended.
@@ -19,6 +23,7 @@ Public Class frmServices
             ' call.
             Me.PlServiceTableAdapter.Update(Me.CleanersmateDataSet.plService)
         Catch ex As Exception
+            mSaveFailed = True
             ' Code 5 is the only one given the invoice-link message; any other shows its number
             ' and text.
             If Err.Number = 5 Then
@@ -50,6 +55,7 @@ Public Class frmServices
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Do_Save()
+        If mSaveFailed Then Return
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Hide()
     End Sub

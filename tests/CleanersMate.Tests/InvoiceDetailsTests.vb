@@ -183,6 +183,9 @@ Public Class InvoiceDetailsTests
                 services.PlServiceBindingSource.Position = 0
                 Click(services.BindingNavigatorDeleteItem)
                 services.btnSave.PerformClick()
+                ' The failed save leaves the list open, to be put right or cancelled.
+                Assert.True(services.Visible)
+                services.btnCancel.PerformClick()
             End Sub)
 
         Assert.Equal("Error Saving Services: You cannot save this changes as the deleted Service is attached to existing Invoices", _boxes.Shown.Last())
