@@ -2318,7 +2318,7 @@ Partial Class frmSettings
         '
         Me.TblSetSMTPPortNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TblSettingsBindingSource, "tblSetSMTPPort", True))
         Me.TblSetSMTPPortNumericUpDown.Location = New System.Drawing.Point(383, 81)
-        Me.TblSetSMTPPortNumericUpDown.Maximum = New Decimal(New Integer() {1026, 0, 0, 0})
+        Me.TblSetSMTPPortNumericUpDown.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.TblSetSMTPPortNumericUpDown.Name = "TblSetSMTPPortNumericUpDown"
         Me.TblSetSMTPPortNumericUpDown.Size = New System.Drawing.Size(55, 20)
         Me.TblSetSMTPPortNumericUpDown.TabIndex = 15
