@@ -16,8 +16,9 @@ Public Class frmSingleLetter
     End Sub
 
     Private Sub btnGetFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetFile.Click
-        opnFile.ShowDialog()
-        txtFileLoc.Text = opnFile.FileName
+        If opnFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtFileLoc.Text = opnFile.FileName
+        End If
     End Sub
 
     ''' <summary>
@@ -43,7 +44,11 @@ Public Class frmSingleLetter
         ' open db connection
         dbCmd.Connection = dbconn
         dbconn.Open()
-        dbDA.Fill(dsTmp)
+        Try
+            dbDA.Fill(dsTmp)
+        Finally
+            dbconn.Dispose()
+        End Try
 
         dtTmp = dsTmp.Tables(0)
         Try
@@ -71,6 +76,7 @@ Public Class frmSingleLetter
         Dim objMailMergeFields As Word.MailMergeFields
         Dim objMailMergeSelection As Word.Selection
         ' main Word Application objects
+        blnMergeDone = False
         Try
             wrdApp = CreateObject("Word.Application")
 
@@ -91,6 +97,7 @@ Public Class frmSingleLetter
                 .Destination = Word.WdMailMergeDestination.wdSendToNewDocument
                 .Execute(False)
             End With
+            blnMergeDone = True
 
             ' Marking the template as saved and closing it with False keeps Word from prompting.
             ' The data source attached to the template is not kept.
@@ -195,6 +202,7 @@ Public Class frmSingleLetter
             If blnCSVSuccess Then
                 'Perform the merge
                 Merge_Letter()
+                If Not blnMergeDone Then Return
                 MrkDocumentTextBox.Text = txtFileLoc.Text
                 MrkNameTextBox.Text = System.IO.Path.GetFileNameWithoutExtension(txtFileLoc.Text)
 
@@ -335,4 +343,5 @@ Public Class frmSingleLetter
     End Sub
     Private wrdApp As Word.Application
     Private wrdDoc As Word._Document
+    Private blnMergeDone As Boolean
 End Class
