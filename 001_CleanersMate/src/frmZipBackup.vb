@@ -155,7 +155,7 @@ Public Class frmZipBackup
             Me.lblStatus.Invoke(New MethodInvoker(AddressOf SaveCompleted))
         Else
             ' Dividing Longs with / gives a Double, so 300 of 1,000 bytes shows as 30%.
-            Me.lblStatus.Text = String.Format("Done, Compressed {0} files, {1:N0}% of original", Me._nFilesCompleted, (100 * Me._totalBytesAfterCompress) / Me._totalBytesBeforeCompress)
+            Me.lblStatus.Text = String.Format("Done, Compressed {0} files, {1:N0}% of original", Me._nFilesCompleted, If(Me._totalBytesBeforeCompress = 0, 100.0, (100 * Me._totalBytesAfterCompress) / Me._totalBytesBeforeCompress))
             ResetState()
         End If
     End Sub
