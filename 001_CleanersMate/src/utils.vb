@@ -69,6 +69,7 @@ Module utils
         ps.StartInfo.UseShellExecute = True
         ps.StartInfo.RedirectStandardOutput = False
         ps.Start()
+        ExecuteFile = True
         ps.Dispose()
     End Function
 
@@ -514,10 +515,13 @@ L0:
             ' insert per table can be tracked.
             Dim strSQL As String = "Update " & strTable & " SET LastInsert = 0 WHERE LastInsert = " & CStr(True)
             Dim conn As Object = New OleDb.OleDbConnection(strCon)
-            conn.Open()
-            Dim cmd As Object = New OleDb.OleDbCommand(strSQL, conn)
-            cmd.ExecuteNonQuery()
-            conn.close()
+            Try
+                conn.Open()
+                Dim cmd As Object = New OleDb.OleDbCommand(strSQL, conn)
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.close()
+            End Try
             strCon = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.Message, _
@@ -690,17 +694,20 @@ L0:
         Results = Nothing
         Try
             Dim cnn As New OleDb.OleDbConnection(My.Settings.cleanersmateConnectionString)
-            cnn.Open()
-            Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand(strSQL, cnn)
-            Dim da As New OleDb.OleDbDataAdapter
-            da.SelectCommand = command
+            Try
+                cnn.Open()
+                Dim command As OleDb.OleDbCommand = New OleDb.OleDbCommand(strSQL, cnn)
+                Dim da As New OleDb.OleDbDataAdapter
+                da.SelectCommand = command
 
-            ds = New DataSet()
-            da.Fill(ds, "Results")
-            cnn.Close()
-            cnn.Dispose()
+                ds = New DataSet()
+                da.Fill(ds, "Results")
 
-            Results = ds.Tables(0)
+                Results = ds.Tables(0)
+            Finally
+                cnn.Close()
+                cnn.Dispose()
+            End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message, _
                 "Error Creating Data Table", _
@@ -755,21 +762,24 @@ L0:
     ''' </summary>
     Public Function DoesFieldExist(ByVal tblName As String, ByVal fldName As String, ByVal cnnStr As String) As Boolean
         Dim cnn As New System.Data.OleDb.OleDbConnection(cnnStr)
-        cnn.Open()
-        Dim dt As New DataTable
-        Dim _ExistingFieldIndex As Integer
-        Dim strSQL As String = "Select TOP 1 * from " & tblName
-        Dim da As New System.Data.OleDb.OleDbDataAdapter(strSQL, cnn)
-        da.Fill(dt)
-        _ExistingFieldIndex = dt.Columns.IndexOf(fldName)
-        If _ExistingFieldIndex = -1 Then
-            DoesFieldExist = False
-        Else
-            DoesFieldExist = True
-        End If
-        dt.Dispose()
-        cnn.Close()
-        cnn.Dispose()
+        Try
+            cnn.Open()
+            Dim dt As New DataTable
+            Dim _ExistingFieldIndex As Integer
+            Dim strSQL As String = "Select TOP 1 * from " & tblName
+            Dim da As New System.Data.OleDb.OleDbDataAdapter(strSQL, cnn)
+            da.Fill(dt)
+            _ExistingFieldIndex = dt.Columns.IndexOf(fldName)
+            If _ExistingFieldIndex = -1 Then
+                DoesFieldExist = False
+            Else
+                DoesFieldExist = True
+            End If
+            dt.Dispose()
+        Finally
+            cnn.Close()
+            cnn.Dispose()
+        End Try
     End Function
 
     ''' <summary>
