@@ -141,13 +141,13 @@ Partial Public Class Main
             ' Jet SQL reads #...# date literals in month/day/year order, so the value is formatted
             ' MM/dd/yyyy whatever the machine's locale. The comparison is against the day after
             ' the picked date.
-            strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt > #" & dtRepMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy") & "#)"
+            strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt > #" & dtRepMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
             strSQL2 += strWHERE
             strReportPeriod = "where Invoice Date is Greater than " & dtRepMoreThan.Value.ToString("dd MM yyyy")
         End If
 
         If rdoRepLess.Checked Then
-            strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt < #" & dtRepLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+            strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt < #" & dtRepLessThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
             strSQL2 += strWHERE
             strReportPeriod = "where Invoice Date is Less than " & dtRepLessThan.Value.ToString("dd MM yyyy")
         End If
@@ -165,7 +165,7 @@ Partial Public Class Main
             Else
                 ' Access Between includes both end dates; invoices carry the time they were made, so the
                 ' end date runs to its last second.
-                strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt Between #" & dtRepMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & dtRepLessThan.Value.ToString("MM/dd/yyyy") & " 23:59:59#)"
+                strWHERE = "WHERE (repInvoiceTotals.invInvoiceCreated_dt Between #" & dtRepMoreThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND #" & dtRepLessThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & " 23:59:59#)"
                 strSQL2 += strWHERE
                 strReportPeriod = "where Invoice Date is Between " & dtRepMoreThan.Value.ToString("dd MM yyyy") & " and " & dtRepLessThan.Value.ToString("dd MM yyyy")
             End If

@@ -272,19 +272,19 @@ Public Class frmFranchise
             If rdo1Greater.Checked Then
                 ' Only the date part is written, so this bound is midnight at the start of the day
                 ' after the picked date, and nothing from the picked day itself is included.
-                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt > #" & Me.dtMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy") & "#)"
+                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt > #" & Me.dtMoreThan.Value.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
             If rdo2Less.Checked Then
                 ' The bound is midnight at the start of the picked day, so invoices from that day
                 ' are not included.
-                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt < #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy") & "#)"
+                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt < #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
             If rdo3Between.Checked Then
                 ' The start bound carries no time, so it is midnight; the end bound is the last
                 ' second of its day, as Build_Month sets it, whether or not the date was picked by hand.
-                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & Me.dtMoreThan.Value.ToString("MM/dd/yyyy") & "# AND #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy '23:59:59'") & "#)"
+                strSQL = strSQL & strWHERE & "(tblInvoice.invInvoiceCreated_dt Between #" & Me.dtMoreThan.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# AND #" & Me.dtLessThan.Value.ToString("MM/dd/yyyy '23:59:59'", System.Globalization.CultureInfo.InvariantCulture) & "#)"
                 strWHERE = " AND "
             End If
 
