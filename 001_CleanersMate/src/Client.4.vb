@@ -492,7 +492,7 @@ Partial Public Class Client
                 MyConnection = New System.Data.OleDb.OleDbConnection(strConn)
 
                 Try
-                    Dim cmdInsert2 As Object
+                    Dim cmdUpdate As Object
                     Dim myConnection2 As System.Data.OleDb.OleDbConnection = MyConnection
                     myConnection2.ConnectionString = strConn
                     myConnection2.Open()
@@ -502,8 +502,8 @@ Partial Public Class Client
                     strSQLupdate += " WHERE appClientID = " & intClientID
 
 
-                    cmdInsert2 = New System.Data.OleDb.OleDbCommand(strSQLupdate, myConnection2)
-                    cmdInsert2.ExecuteNonQuery()
+                    cmdUpdate = New System.Data.OleDb.OleDbCommand(strSQLupdate, myConnection2)
+                    cmdUpdate.ExecuteNonQuery()
                     myConnection2.Close()
                     myConnection2.Dispose()
                 Catch ex As Exception

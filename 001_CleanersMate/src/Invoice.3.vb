@@ -152,9 +152,9 @@ Partial Public Class Invoice
                     strConnection = My.Settings.cleanersmateConnectionString
                     Using ooleConnect As New OleDbConnection(strConnection)
                         ooleConnect.Open()
-                        Dim oolecmdDelete = New OleDbCommand(strSql, ooleConnect)
-                        oolecmdDelete.ExecuteNonQuery()
-                        oolecmdDelete.dispose()
+                        Dim oolecmdUpdate = New OleDbCommand(strSql, ooleConnect)
+                        oolecmdUpdate.ExecuteNonQuery()
+                        oolecmdUpdate.dispose()
                     End Using
                     ' End Update Invoice
                     ' ----------------------
@@ -195,7 +195,7 @@ Partial Public Class Invoice
 
 
             Dim strConnection As String = My.Settings.cleanersmateConnectionString
-            Dim strEmail As String
+            Dim strSQL As String
 
             Dim cnn As OleDbConnection
             cnn = New OleDbConnection
@@ -206,16 +206,16 @@ Partial Public Class Invoice
 
                 ' The three ? markers are filled by position, so the AddWithValue calls below must
                 ' stay in subject, location, description order.
-                strEmail = "UPDATE tblAppointment" & " " & _
+                strSQL = "UPDATE tblAppointment" & " " & _
                                                         "SET appSubject = ?"
 
-                strEmail = strEmail & ", appLocation = ?"
-                strEmail = strEmail & ", appDescription = ?"
+                strSQL = strSQL & ", appLocation = ?"
+                strSQL = strSQL & ", appDescription = ?"
 
                 ' iNumber is an Integer, so only digits can reach the SQL text.
-                strEmail = strEmail & " WHERE appAppointmentID = " & iNumber
+                strSQL = strSQL & " WHERE appAppointmentID = " & iNumber
 
-                Dim cmd As New OleDbCommand(strEmail, cnn)
+                Dim cmd As New OleDbCommand(strSQL, cnn)
                 ' Nothing is stored as "" rather than passed as a null parameter value.
                 cmd.Parameters.AddWithValue("?", If(mySubject, ""))
                 cmd.Parameters.AddWithValue("?", If(myLocation, ""))

@@ -131,19 +131,19 @@ Partial Public Class Invoice
 
         Try
             Dim strConnectionString As String = My.Settings.cleanersmateConnectionString
-            Dim newComanche, newConnection As Object
+            Dim newCommand, newConnection As Object
             Dim newStrSQL As String = "Update tblInvoice " & _
                 "SET invInvoiceNumber = ? " & _
                 "WHERE invInvoiceID = ?"
             newConnection = New OleDbConnection(strConnectionString)
             Try
                 newConnection.Open()
-                newComanche = New OleDbCommand(newStrSQL, newConnection)
+                newCommand = New OleDbCommand(newStrSQL, newConnection)
                 ' OleDb binds "?" parameters by position, not name, so they must be added in the same
                 ' order as the placeholders.
-                newComanche.Parameters.AddWithValue("?", strNum)
-                newComanche.Parameters.AddWithValue("?", InvoiceID)
-                newComanche.ExecuteNonQuery()
+                newCommand.Parameters.AddWithValue("?", strNum)
+                newCommand.Parameters.AddWithValue("?", InvoiceID)
+                newCommand.ExecuteNonQuery()
                 newConnection.Close()
             Finally
                 newConnection.Dispose()
@@ -164,16 +164,16 @@ Partial Public Class Invoice
         'routine to set a new Invoice Sequence Number in place of the current one
         Try
             Dim strConnectionString As String = My.Settings.cleanersmateConnectionString
-            Dim newComanche, newConnection As Object
+            Dim newCommand, newConnection As Object
             Dim newStrSQL As String = "Update tblInvoice SET invSeqInv = ?" & _
                 " WHERE invInvoiceID = ?"
             newConnection = New OleDbConnection(strConnectionString)
             Try
                 newConnection.Open()
-                newComanche = New OleDbCommand(newStrSQL, newConnection)
-                newComanche.Parameters.AddWithValue("?", intNextSeq)
-                newComanche.Parameters.AddWithValue("?", InvoiceID)
-                newComanche.ExecuteNonQuery()
+                newCommand = New OleDbCommand(newStrSQL, newConnection)
+                newCommand.Parameters.AddWithValue("?", intNextSeq)
+                newCommand.Parameters.AddWithValue("?", InvoiceID)
+                newCommand.ExecuteNonQuery()
                 newConnection.Close()
             Finally
                 newConnection.Dispose()
@@ -423,7 +423,7 @@ Partial Public Class Invoice
 
             Dim conn As New OleDbConnection(strConnectionString)
             Try
-                Dim comanche As Object
+                Dim oleCommand As Object
                 Dim oleConnection As OleDbConnection = conn
                 oleConnection.ConnectionString = strConnectionString
                 oleConnection.Open()
@@ -435,10 +435,10 @@ Partial Public Class Invoice
                 strSQL &= ", appDescription = 'INVOICE DELETED!'" & vbCrLf & " + [appDescription]"
                 strSQL &= " WHERE appInvoiceID = ?"
 
-                comanche = New OleDbCommand(strSQL, oleConnection)
-                comanche.Parameters.AddWithValue("?", CInt(invoiceID))
+                oleCommand = New OleDbCommand(strSQL, oleConnection)
+                oleCommand.Parameters.AddWithValue("?", CInt(invoiceID))
 
-                comanche.ExecuteNonQuery()
+                oleCommand.ExecuteNonQuery()
 
                 oleConnection.Close()
                 oleConnection.Dispose()

@@ -206,16 +206,16 @@ Public Class frmSingleLetter
                 MrkDocumentTextBox.Text = txtFileLoc.Text
                 MrkNameTextBox.Text = System.IO.Path.GetFileNameWithoutExtension(txtFileLoc.Text)
 
-                Dim intTypeAray() As Integer = {0, 0}
-                Dim strValAray() As String = {"", ""}
+                Dim intTypeArray() As Integer = {0, 0}
+                Dim strValArray() As String = {"", ""}
                 ' Get_Type_Array replaces both arrays by reference. If it finds no rows or fails,
                 ' they stay {0,0} and {"",""}, so no "Letter" is found.
-                Get_Type_Array(intTypeAray, strValAray)
+                Get_Type_Array(intTypeArray, strValArray)
                 Dim intItem As Integer
-                Dim upperBound As Integer = intTypeAray.GetUpperBound(0)
+                Dim upperBound As Integer = intTypeArray.GetUpperBound(0)
                 Dim intTypeIndx As Integer = -1
                 For intItem = 0 To upperBound
-                    If strValAray(intItem) = "Letter" Then
+                    If strValArray(intItem) = "Letter" Then
                         intTypeIndx = intItem
                         ' Setting the counter to the upper bound makes this the last pass of the
                         ' loop.
