@@ -54,7 +54,7 @@ Public Class TableAdapterTests
             invoice.invInvoiceCreated_dt = New Date(2011, 5, 2)
             invoice.invInvoiceTotal = 42.1D
             ds.tblInvoice.AddtblInvoiceRow(invoice)
-            ' Saved, then refilled for the ID the database gave it, as Client.4.vb copies an invoice.
+            ' Saved, then refilled for the ID the database gave it, as Client.Invoices.vb copies an invoice.
             invoices.Update(ds.tblInvoice)
             invoices.Fill(ds.tblInvoice)
             Dim invoiceID As Integer = CType(ds.tblInvoice.Select("invInvoiceNumber = 'RT-1'")(0), cleanersmateDataSet.tblInvoiceRow).invInvoiceID
