@@ -123,8 +123,8 @@ Partial Public Class Main
         Dim decReportTotal, decReportVATTotal As Decimal
 
         strAND_Paid = ""
-        ' The invoice count query gets the same period filter and, when Paid is chosen, the paid
-        ' filter as well. It is used for the invoice count and the average.
+        ' The invoice count query gets the same period and archived source filters and, when Paid
+        ' is chosen, the paid filter as well. It is used for the invoice count and the average.
         strSQL2 = "SELECT Count(repInvoiceTotals.invInvoiceID) AS CountOfinvInvoiceID"
         ' The trailing space is needed because strWHERE is appended directly.
         strSQL2 += " FROM(repInvoiceTotals) "
@@ -185,6 +185,7 @@ Partial Public Class Main
             strWHERE = "WHERE (repInvoiceTotals.invInvoiceID Is Not Null)"
             strSQL2 += strWHERE
         End If
+        strSQL2 += strAND_Archived
 
         If rdoRepClientType.Checked Then
             strReportCategory = "Client Type"

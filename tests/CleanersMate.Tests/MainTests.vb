@@ -157,6 +157,14 @@ Public Class MainTests
         Assert.Equal("Total Invoices:  2", _main.lblReportInvoices.Text)
         Assert.Contains("90.00", _main.lblReportAverage.Text)
         Assert.True(_main.zGraph.Visible)
+
+        ' An invoice of an archived source is left out of the count as well as the total.
+        _data.Run("UPDATE plInvoiceSource SET plSourceArchive = -1 WHERE plSourceID = 4")
+        _data.Run("UPDATE tblInvoice SET invInvoiceSourceID = 4 WHERE invInvoiceID = 2")
+        _main.btnReports.PerformClick()
+        Assert.Contains("120.00", _main.lblReportTotal.Text)
+        Assert.Equal("Total Invoices:  1", _main.lblReportInvoices.Text)
+        Assert.Contains("120.00", _main.lblReportAverage.Text)
     End Sub
 
     <Fact>
