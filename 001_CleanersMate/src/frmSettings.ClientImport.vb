@@ -284,6 +284,7 @@ leaveUpload:
             Catch ex As Exception
                 ' if we have an error something has gone wrong, tell the user
                 MessageBox.Show(ex.Message, "Error in CopyCurrentRecord", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                allOK = False
             End Try
         End With
         Return allOK
@@ -324,6 +325,8 @@ leaveUpload:
 
             Try
                 For j As Integer = 0 To noOfRecs - 1
+                    ' errRow is the row being copied, so the failure message names that row.
+                    errRow = j
                     ' get record from imported data
                     Dim srcRec As DataRow = srcTable.Rows(j)
                     ' we will add the new clients to the end of the destination data
@@ -392,10 +395,6 @@ leaveUpload:
                         End If
                     Next
                     Me.Invoke(New UpdateProgressDelegate(AddressOf UpdateProgress), "Row " & (j + 1).ToString & " Checked OK", False)
-
-                    ' errRow is set only after a row has been fully copied, so the failure message
-                    ' built from it relies on the last row that got through.
-                    errRow = j
                 Next
                 ' The database save only happens after every row has been copied. An exception in
                 ' any row skips it.

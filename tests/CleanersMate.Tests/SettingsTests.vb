@@ -244,6 +244,37 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub A_file_that_could_not_be_opened_imports_nothing()
+        Dim csv As String = Path.Combine(_data.Folder, "clients.csv")
+        File.WriteAllText(csv, "cliClientRef,cliClientFirstName" & vbCrLf & "C0007,Ann" & vbCrLf)
+
+        ' Held open, as a spreadsheet holds the file it shows, so the file can't be read.
+        Using held As New FileStream(csv, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.Equal(DialogResult.Cancel, Import(csv))
+        End Using
+
+        Assert.Empty(Clients().Rows)
+        Assert.Equal("Error Occurred opening CSV file", _boxes.Shown.First().Split(":"c)(0))
+    End Sub
+
+    <Fact>
+    Public Sub A_row_that_cannot_be_copied_is_named_in_the_feedback()
+        Dim csv As String = Path.Combine(_data.Folder, "clients.csv")
+        File.WriteAllText(csv, "cliClientRef,cliClientFirstName,cliClientTotalSpend" & vbCrLf & "N1,Ann,10" & vbCrLf & "N2,Ben,lots" & vbCrLf)
+
+        Using dialogs As New FileDialogs(csv), form As New frmSettings
+            Shown(form, "Main", Sub(shownForm)
+                                    ShowPage(form.pgeImport)
+                                    form.btnGetFile.PerformClick()
+                                    form.btnOpenCSV.PerformClick()
+                                    Assert.Contains("Row 2 Failed", form.txtFeedback.Text)
+                                    form.btnCancel.PerformClick()
+                                End Sub)
+        End Using
+        Assert.Equal("Error in CopyCurrentRecord", _boxes.Shown.Last().Split(":"c)(0))
+    End Sub
+
+    <Fact>
     Public Sub A_file_opened_after_one_with_an_unknown_column_is_shown_and_imported()
         Dim csv As String = Path.Combine(_data.Folder, "clients.csv")
         File.WriteAllText(csv, "cliClientRef,cliClientFirstName,cliShoeSize" & vbCrLf & "C0007,Ann,5" & vbCrLf)
