@@ -246,6 +246,8 @@ Public Class frmRestoreWizard
             If File.Exists(RestoreFile) Then
                 ' This replaces the live database with the selected backup.
                 File.Copy(RestoreFile, OriginalFile, True)
+            Else
+                Return False
             End If
             Return True
         Catch ex As Exception

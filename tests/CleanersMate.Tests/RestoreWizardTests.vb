@@ -116,4 +116,25 @@ Public Class RestoreWizardTests
             Assert.True(wizard.IsDisposed)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A_backup_gone_by_the_time_it_is_restored_is_reported_not_restored()
+        Dim backup As String = Path.Combine(_dataFolder, "Backup", "01-12-26.mdb")
+        File.Copy(_data.DatabaseFile, backup)
+
+        Using wizard As New frmRestoreWizard
+            wizard.Show()
+            Application.DoEvents()
+            Click(wizard, "Next >")
+            wizard.lstBackups.SelectedIndex = 0
+            Click(wizard, "Next >")
+            wizard.rdogrpBackup.SelectedIndex = 1
+            Click(wizard, "Next >")
+            Assert.Same(wizard.wpSummary, wizard.WizardControl1.SelectedPage)
+
+            File.Delete(backup)
+            Assert.Equal({"Database Restore Failed"}, Answering(Sub() wizard.btnRestore.PerformClick()))
+            Assert.True(wizard.btnRestore.Enabled)
+        End Using
+    End Sub
 End Class
